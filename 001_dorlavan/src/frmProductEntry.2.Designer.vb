@@ -1,0 +1,4 @@
+Partial Class frmProductEntry
+    Inherits System.Windows.Forms.Form
+
+End Class

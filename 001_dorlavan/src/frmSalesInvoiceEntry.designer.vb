@@ -1,0 +1,64 @@
+Partial Class frmSalesInvoiceEntry
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents txtage As System.Windows.Forms.TextBox
+    Friend WithEvents cmbsex As System.Windows.Forms.ComboBox
+    Friend WithEvents age As System.Windows.Forms.ColumnHeader
+    Friend WithEvents sex As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents dgv2 As System.Windows.Forms.DataGridView
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents txtmethod As System.Windows.Forms.TextBox
+    Friend WithEvents txtheading As System.Windows.Forms.TextBox
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents txtbillingid As System.Windows.Forms.TextBox
+    Friend WithEvents txtrepno As System.Windows.Forms.TextBox
+    Friend WithEvents txtcomment As System.Windows.Forms.TextBox
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents txtrepid As System.Windows.Forms.TextBox
+    Friend WithEvents btnreprint As System.Windows.Forms.Button
+    Friend WithEvents LinkLabel3 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel4 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtaddpack As System.Windows.Forms.Button
+    Friend WithEvents cmbpackage As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents LinkLabel5 As System.Windows.Forms.LinkLabel
+    Friend WithEvents btnpackclose As System.Windows.Forms.Button
+    Friend WithEvents txtproid As System.Windows.Forms.TextBox
+    Friend WithEvents cbformula As System.Windows.Forms.CheckBox
+    Friend WithEvents cmbdmy As System.Windows.Forms.ComboBox
+    Friend WithEvents txtreportingdate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents txtpackagetest As System.Windows.Forms.TextBox
+    Friend WithEvents cmbtitle As System.Windows.Forms.ComboBox
+    Friend WithEvents txtdocid As System.Windows.Forms.TextBox
+    Friend WithEvents txtdoctor As System.Windows.Forms.TextBox
+    Friend WithEvents lstdoctor As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader4 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents doc As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents txtbalance As System.Windows.Forms.TextBox
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents txtremarks As System.Windows.Forms.TextBox
+    Friend WithEvents cmbgroup As System.Windows.Forms.ComboBox
+    Friend WithEvents gb3 As System.Windows.Forms.GroupBox
+    Friend WithEvents dgv3 As System.Windows.Forms.DataGridView
+    Friend WithEvents Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents btnnext As System.Windows.Forms.Button
+    Friend WithEvents gbpricechange As System.Windows.Forms.GroupBox
+    Friend WithEvents btnchangerate As System.Windows.Forms.Button
+    Friend WithEvents LinkLabel8 As System.Windows.Forms.LinkLabel
+    Friend WithEvents txtdid As System.Windows.Forms.TextBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+
+End Class

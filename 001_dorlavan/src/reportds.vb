@@ -1,0 +1,6 @@
+Partial Class reportds
+    Partial Class DataTable1DataTable
+
+    End Class
+
+End Class
