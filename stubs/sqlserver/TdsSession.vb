@@ -113,6 +113,13 @@ Public Class TdsSession
             Done(&HFD, 2, 0, 0)
             Return False
         End If
+        If BitConverter.ToUInt16(msg, 80) > 0 Then
+            ' Integrated security: the Windows login is taken as it is, after one NTLM challenge.
+            Dim token = Ntlm.Challenge()
+            w.Write(CByte(&HED)) : w.Write(CUShort(token.Length)) : w.Write(token)
+            Send()
+            If ReadMessage(New Byte) Is Nothing Then Return False
+        End If
         db = Open(file)
         EnvChange(1, BVarChar(database), BVarChar("master"))
         EnvChange(7, {5, 9, 4, &HD0, 0, &H34}, {0})
@@ -193,6 +200,21 @@ Public Class TdsSession
         Execute(sql, values.Skip(2).ToList(), True)
     End Sub
 
+    ' SQL Server leaves the identity column out of "insert into T values (...)"; SQLite wants the columns named.
+    Private Function NameColumns(t As List(Of String)) As List(Of String)
+        Dim at = If(t.Count > 3 AndAlso t(1).ToLowerInvariant() = "into", 2, 1)
+        If t(0).ToLowerInvariant() <> "insert" OrElse t.Count <= at + 1 OrElse t(at + 1).ToLowerInvariant() <> "values" Then Return t
+        Dim cols As New List(Of String)
+        Using cmd As New SqliteCommand("pragma table_info(" & t(at) & ")", db), r = cmd.ExecuteReader()
+            While r.Read()
+                If Not (CLng(r("pk")) = 1 AndAlso CStr(r("type")).ToLowerInvariant() = "integer") Then cols.Add("[" & CStr(r("name")) & "]")
+            End While
+        End Using
+        Dim named As New List(Of String)(t)
+        named.Insert(at + 1, "(" & String.Join(",", cols) & ")")
+        Return named
+    End Function
+
     Private Sub Execute(batch As String, params As List(Of SqliteParameter), rpc As Boolean)
         Dim inner As Byte = If(rpc, &HFF, &HFD)
         Try
@@ -213,7 +235,7 @@ Public Class TdsSession
                     Done(inner, more, &HC3, 0)
                     Continue For
                 End If
-                Dim sql = TSql.ToSqlite(statements(n))
+                Dim sql = TSql.ToSqlite(NameColumns(statements(n)))
                 Using cmd As New SqliteCommand(sql, db)
                     For Each prm In params
                         If sql.IndexOf(prm.ParameterName, StringComparison.OrdinalIgnoreCase) >= 0 Then cmd.Parameters.Add(New SqliteParameter(prm.ParameterName, TdsValue.ForSqlite(prm.Value)))

@@ -44,7 +44,7 @@ Public Module Ui
 
     Private Sub Tick(sender As Object, e As EventArgs)
         For Each f In Application.OpenForms.Cast(Of Form).ToList()
-            If Not f.Modal OrElse Not f.Visible OrElse seen.Contains(f) Then Continue For
+            If f.InvokeRequired OrElse Not f.Modal OrElse Not f.Visible OrElse seen.Contains(f) Then Continue For
             seen.Add(f)
             Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             If text IsNot Nothing Then said.Add(CStr(text.GetValue(f)))
