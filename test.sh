@@ -6,7 +6,7 @@ dotnet build suite.slnx -nologo -v q
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 export MONO_IOMAP=all
 status=0
-for dll in tests/*/bin/Debug/net48/*Tests.dll; do
+for dll in tests/*/bin/Debug/net48/*Tests.dll tests/*/bin/Debug/net48/*Tests.exe; do
   (cd "$(dirname "$dll")" && timeout 900 xvfb-run -a mono "$runner" "$(basename "$dll")" -parallel none -noshadow) || status=1
 done
 exit $status

@@ -164,7 +164,7 @@ Public Class Form1
         Dim qry As String
         Try
             With con
-                .ConnectionString = "Server=203.0.113.10;Database=labdata;uid=<db-user>;pwd=<db-password>"
+                .ConnectionString = "Server=" & My.Settings.licenceserver & ";Database=labdata;uid=<db-user>;pwd=<db-password>"
 
                 .Open()
                 qry = "select actcode,uniqe_id,next_verify FROM tblkey where uniqe_id=@uid and macid=@macid and [current_status]!= '0' order by kid desc"
@@ -218,7 +218,7 @@ Public Class Form1
             Try
                 ac = RijndaelSimple.Encrypt("/1900-01-01/" & shno)
                 With con
-                    .ConnectionString = "Server=203.0.113.10;Database=labdata;uid=<db-user>;pwd=<db-password>"
+                    .ConnectionString = "Server=" & My.Settings.licenceserver & ";Database=labdata;uid=<db-user>;pwd=<db-password>"
 
                     .Open()
                     qry = "update tblrequest set accode=@accode,validity='1900-01-01' where macid=@macid"
