@@ -115,7 +115,7 @@ Public Class Registration
             Dim str As String, acode As String
             Try
                 Dim dstr As String = RijndaelSimple.Encrypt("/1900-01-01/" & serialNumber)
-                con.ConnectionString = "Server=203.0.113.10;Database=lab_registry;uid=<DB_USER>;pwd=<DB_PASSWORD>"
+                con.ConnectionString = "Server=" & My.Settings.licenceserver & ";Database=lab_registry;uid=<DB_USER>;pwd=<DB_PASSWORD>"
                 con.Open()
 
                 str = "update tblrequest set accode=@accode,validity='1900-01-01' where macid=@macid"
@@ -183,7 +183,7 @@ Public Class Registration
         serialNumber = wmiDrive("VolumeSerialNumber").ToString()
         Try
 
-            con.ConnectionString = "Server=203.0.113.10;Database=lab_registry;uid=<DB_USER>;pwd=<DB_PASSWORD>"
+            con.ConnectionString = "Server=" & My.Settings.licenceserver & ";Database=lab_registry;uid=<DB_USER>;pwd=<DB_PASSWORD>"
             con.Open()
             str = "select actcode,uniqe_id,next_verify FROM tblkey where uniqe_id=@key and macid=@macid and [current_status]!= '0' order by kid desc"
             da.SelectCommand = New SqlCommand(str, con)
@@ -217,7 +217,7 @@ Public Class Registration
 
     Private Sub PP_SaveHeader_And_Details()
         Dim con As New SqlConnection
-        con.ConnectionString = "Server=203.0.113.10;Database=lab_registry;uid=<DB_USER>;pwd=<DB_PASSWORD>"
+        con.ConnectionString = "Server=" & My.Settings.licenceserver & ";Database=lab_registry;uid=<DB_USER>;pwd=<DB_PASSWORD>"
         con.Open()
         Dim da2 As New SqlDataAdapter
         Dim trans As SqlTransaction
@@ -273,7 +273,7 @@ Public Class Registration
             Exit Sub
         End If
         Dim con As New SqlConnection
-        con.ConnectionString = "Server=203.0.113.10;Database=lab_registry;uid=<DB_USER>;pwd=<DB_PASSWORD>"
+        con.ConnectionString = "Server=" & My.Settings.licenceserver & ";Database=lab_registry;uid=<DB_USER>;pwd=<DB_PASSWORD>"
         con.Open()
         Dim da2 As New SqlDataAdapter
         Dim trans As SqlTransaction
@@ -331,7 +331,7 @@ Public Class Registration
     Private Sub btnnewregistration_Click(sender As Object, e As EventArgs) Handles btnnewregistration.Click
 
         Dim con As New SqlConnection
-        con.ConnectionString = "Server=203.0.113.10;Database=lab_registry;uid=<DB_USER>;pwd=<DB_PASSWORD>"
+        con.ConnectionString = "Server=" & My.Settings.licenceserver & ";Database=lab_registry;uid=<DB_USER>;pwd=<DB_PASSWORD>"
         con.Open()
 
         Dim da2 As New SqlDataAdapter
@@ -393,7 +393,7 @@ Public Class Registration
             Exit Sub
         End If
         Dim con As New SqlConnection
-        con.ConnectionString = "Server=203.0.113.10;Database=lab_registry;uid=<DB_USER>;pwd=<DB_PASSWORD>"
+        con.ConnectionString = "Server=" & My.Settings.licenceserver & ";Database=lab_registry;uid=<DB_USER>;pwd=<DB_PASSWORD>"
         con.Open()
         Dim da2 As New SqlDataAdapter
         Dim trans As SqlTransaction
@@ -455,7 +455,7 @@ Public Class Registration
         serialNumber = wmiDrive("VolumeSerialNumber").ToString()
         Dim str As String
         Try
-            con.ConnectionString = "Server=203.0.113.10;Database=lab_registry;uid=<DB_USER>;pwd=<DB_PASSWORD>"
+            con.ConnectionString = "Server=" & My.Settings.licenceserver & ";Database=lab_registry;uid=<DB_USER>;pwd=<DB_PASSWORD>"
             con.Open()
 
             str = "insert into tblrequest1 ([edate],[firm],[adress],[cp],[mob],[macid],[validity],[accode],[payment],[anydesk],[remarks],[skey],[current_status],[ftp]) values (getdate(),@firm,@adress,@cp,@mob,@macid,(getdate()+4),'',(SELECT SUBSTRING(CONVERT(VARCHAR(255), NEWID()),0,14)),'','','','','')"
@@ -489,7 +489,7 @@ Public Class Registration
         serialNumber = wmiDrive("VolumeSerialNumber").ToString()
         Dim str As String, acode As String
         Try
-            con.ConnectionString = "Server=203.0.113.10;Database=lab_registry;uid=<DB_USER>;pwd=<DB_PASSWORD>"
+            con.ConnectionString = "Server=" & My.Settings.licenceserver & ";Database=lab_registry;uid=<DB_USER>;pwd=<DB_PASSWORD>"
             con.Open()
             str = "select validity,payment from tblrequest1 where macid=@macid order by rid desc"
             da.SelectCommand = New SqlCommand(str, con)
