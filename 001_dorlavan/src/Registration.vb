@@ -32,7 +32,16 @@ Public Class Registration
         Dim MyQuery As String
         valdate = ndt.Month.ToString & "/" & ndt.Day.ToString & "/" & ndt.Year.ToString
         Try
+            MyQuery = "insert into tblfirm (User_Name,User_Address,User_GSTIN,User_Cname,User_Mobile,user_email,user_emailpswd,user_key) values (@name,@adds,@gst,@cname,@mobile,@email,@emailpswd,@key)"
             mycmd.InsertCommand = New SqlCommand(MyQuery, con)
+            mycmd.InsertCommand.Parameters.AddWithValue("@name", Me.txtname.Text)
+            mycmd.InsertCommand.Parameters.AddWithValue("@adds", Me.txtadds.Text)
+            mycmd.InsertCommand.Parameters.AddWithValue("@gst", Me.txtgst.Text)
+            mycmd.InsertCommand.Parameters.AddWithValue("@cname", Me.txtcontact.Text)
+            mycmd.InsertCommand.Parameters.AddWithValue("@mobile", Me.txtno.Text)
+            mycmd.InsertCommand.Parameters.AddWithValue("@email", Me.txtgmail.Text)
+            mycmd.InsertCommand.Parameters.AddWithValue("@emailpswd", Me.txtgmailpassword.Text)
+            mycmd.InsertCommand.Parameters.AddWithValue("@key", Me.txtregkey.Text)
             mycmd.InsertCommand.ExecuteNonQuery()
             My.Settings.ackey = txtfooter.Text
             My.Settings.Save()

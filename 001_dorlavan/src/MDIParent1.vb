@@ -1,0 +1,30 @@
+Imports System.Management
+
+''' <summary>
+''' The main window: shows Login inside it, and after login the menus that the user's rights allow.
+''' </summary>
+Public Class MDIParent1
+    Private Sub MDIParent1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Until login the caption holds the system ID, which Login compares with the licence.
+        Dim disk = New ManagementObject(String.Format("win32_logicaldisk.deviceid=""{0}:""", "C"))
+        disk.Get()
+        Me.Text = disk("VolumeSerialNumber").ToString()
+        Login.Show()
+    End Sub
+
+    Private Sub AgentRateToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AgentRateToolStripMenuItem.Click
+        agentratemaster.Show()
+    End Sub
+
+    Private Sub AutoRefRangeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AutoRefRangeToolStripMenuItem.Click
+        autorefrange.Show()
+    End Sub
+
+    Private Sub ReceiptToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ReceiptToolStripMenuItem.Click
+        ReceiptEntry.Show()
+    End Sub
+
+    Private Sub profileToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles profileToolStripMenuItem.Click
+        Registration.Show()
+    End Sub
+End Class

@@ -1,0 +1,17 @@
+''' <summary>
+''' The background of the main window after login: the firm's details and the shortcut buttons
+''' that the user's rights enable, each opening the form that its menu opens.
+''' </summary>
+Public Class frmBG
+    Private Sub frmBG_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.MdiParent = MDIParent1
+    End Sub
+
+    Private Sub f8_Click(sender As Object, e As EventArgs) Handles f8.Click
+        agentratemaster.Show()
+    End Sub
+
+    Private Sub f9_Click(sender As Object, e As EventArgs) Handles f9.Click
+        autorefrange.Show()
+    End Sub
+End Class
