@@ -283,10 +283,8 @@ Public Class Registration
         End If
         Dim con As New SqlConnection
         con.ConnectionString = "Server=" & My.Settings.licenceserver & ";Database=lab_registry;uid=<DB_USER>;pwd=<DB_PASSWORD>"
-        con.Open()
         Dim da2 As New SqlDataAdapter
         Dim trans As SqlTransaction
-        trans = con.BeginTransaction
 
         Dim da As New SqlDataAdapter
         Dim dt As New DataTable
@@ -298,6 +296,9 @@ Public Class Registration
         serialNumber = wmiDrive("VolumeSerialNumber").ToString()
         Dim str As String, acode As String, cid As String
         Try
+            ' A licence server that cannot be reached or refuses the login ends in the message below.
+            con.Open()
+            trans = con.BeginTransaction
             Dim dstr As String = RijndaelSimple.Encrypt("/1900-01-01/" & serialNumber)
             str = "SELECT * from tblclient where keyid=@key"
             da.SelectCommand = New SqlCommand(str, con, trans)
@@ -330,7 +331,7 @@ Public Class Registration
             con.Close()
             MsgBox("Request sent successfully, You will receive activation key shortly.", MsgBoxStyle.Information)
         Catch ex As Exception
-            trans.Rollback()
+            If trans IsNot Nothing Then trans.Rollback()
             If con.State = ConnectionState.Open Then con.Close()
             MsgBox("Error - check your internet connection & try again.", MsgBoxStyle.Critical)
         End Try
@@ -341,11 +342,9 @@ Public Class Registration
 
         Dim con As New SqlConnection
         con.ConnectionString = "Server=" & My.Settings.licenceserver & ";Database=lab_registry;uid=<DB_USER>;pwd=<DB_PASSWORD>"
-        con.Open()
 
         Dim da2 As New SqlDataAdapter
         Dim trans As SqlTransaction
-        trans = con.BeginTransaction
 
         Dim da As New SqlDataAdapter
         Dim dt As New DataTable
@@ -358,6 +357,9 @@ Public Class Registration
         Dim str As String, acode As String, cid As String, dstr As String
         Dim idcolumn As Object
         Try
+            ' A licence server that cannot be reached or refuses the login ends in the message below.
+            con.Open()
+            trans = con.BeginTransaction
             dstr = RijndaelSimple.Encrypt("/1900-01-01/" & serialNumber)
             str = "insert into tblclient ([regdate],[firm],[adress],[cp],[mob],[keyid],[remarks],[email]) values (getdate(),@firm,@adress,@cp,@mob,(SELECT SUBSTRING(CONVERT(VARCHAR(255), NEWID()),0,14)),'',@email)"
             str = str & " select scope_identity()"
@@ -380,7 +382,7 @@ Public Class Registration
             con.Close()
             MsgBox("Request sent successfully, You will receive activation key shortly.", MsgBoxStyle.Information)
         Catch ex As Exception
-            trans.Rollback()
+            If trans IsNot Nothing Then trans.Rollback()
             If con.State = ConnectionState.Open Then con.Close()
             MsgBox("Error - check your internet connection & try again.", MsgBoxStyle.Critical)
         End Try

@@ -73,42 +73,52 @@ Partial Class frmBG
         '
         Me.GroupBox1.Location = New System.Drawing.Point(12, 120)
         Me.GroupBox1.Size = New System.Drawing.Size(600, 230)
+        Me.F1.Name = "F1"
         Me.F1.Location = New System.Drawing.Point(10, 20)
         Me.F1.Size = New System.Drawing.Size(280, 34)
         Me.F1.Text = "F1 New Entry"
         Me.GroupBox1.Controls.Add(Me.F1)
+        Me.F2.Name = "F2"
         Me.F2.Location = New System.Drawing.Point(300, 20)
         Me.F2.Size = New System.Drawing.Size(280, 34)
         Me.F2.Text = "F2 View Entry"
         Me.GroupBox1.Controls.Add(Me.F2)
+        Me.F3.Name = "F3"
         Me.F3.Location = New System.Drawing.Point(10, 60)
         Me.F3.Size = New System.Drawing.Size(280, 34)
         Me.F3.Text = "F3 Pending Reports"
         Me.GroupBox1.Controls.Add(Me.F3)
+        Me.F4.Name = "F4"
         Me.F4.Location = New System.Drawing.Point(300, 60)
         Me.F4.Size = New System.Drawing.Size(280, 34)
         Me.F4.Text = "F4 Doctor Reference"
         Me.GroupBox1.Controls.Add(Me.F4)
+        Me.f5.Name = "f5"
         Me.f5.Location = New System.Drawing.Point(10, 100)
         Me.f5.Size = New System.Drawing.Size(280, 34)
         Me.f5.Text = "F5 Cash Book"
         Me.GroupBox1.Controls.Add(Me.f5)
+        Me.f6.Name = "f6"
         Me.f6.Location = New System.Drawing.Point(300, 100)
         Me.f6.Size = New System.Drawing.Size(280, 34)
         Me.f6.Text = "F6 Backup"
         Me.GroupBox1.Controls.Add(Me.f6)
+        Me.f7.Name = "f7"
         Me.f7.Location = New System.Drawing.Point(10, 140)
         Me.f7.Size = New System.Drawing.Size(280, 34)
         Me.f7.Text = "F7 Test Entry"
         Me.GroupBox1.Controls.Add(Me.f7)
+        Me.f8.Name = "f8"
         Me.f8.Location = New System.Drawing.Point(300, 140)
         Me.f8.Size = New System.Drawing.Size(280, 34)
         Me.f8.Text = "F8 Associate Rate"
         Me.GroupBox1.Controls.Add(Me.f8)
+        Me.f9.Name = "f9"
         Me.f9.Location = New System.Drawing.Point(10, 180)
         Me.f9.Size = New System.Drawing.Size(280, 34)
         Me.f9.Text = "F9 Auto Ref. Range"
         Me.GroupBox1.Controls.Add(Me.f9)
+        Me.f10.Name = "f10"
         Me.f10.Location = New System.Drawing.Point(300, 180)
         Me.f10.Size = New System.Drawing.Size(280, 34)
         Me.f10.Text = "F10 Test List"

@@ -35,12 +35,6 @@ Public Class Form1Tests
         Return f
     End Function
 
-    Private Shared Function VolumeSerial() As String
-        Dim disk = New ManagementObject("win32_logicaldisk.deviceid=""C:""")
-        disk.Get()
-        Return disk("VolumeSerialNumber").ToString()
-    End Function
-
     ' A local FTP server (Debian's python3-pyftpdlib) with one user who may write.
     Private Function FtpServer(root As String, port As Integer) As Process
         Directory.CreateDirectory(root)

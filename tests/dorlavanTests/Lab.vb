@@ -1,0 +1,59 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports System.Reflection
+Imports dorlavan
+
+' The program's database on the SQL Server stand-in, made from its schema script, with the
+' program's settings pointed at it.
+Friend Module Lab
+    Public ReadOnly Server As String = Setup()
+    Public ReadOnly Forms As dorlavan.My.MyProject.MyForms = dorlavan.My.MyProject.Forms
+
+    Private Function Setup() As String
+        Dim dir As String = Nothing
+        Dim s = StandIn.Start(dir)
+        StandIn.RunScript(s, Path.Combine(Path.GetDirectoryName(GetType(Lab).Assembly.Location), "schema.sql"))
+        dorlavan.My.MySettings.Default.dbserver = s
+        dorlavan.My.MySettings.Default.dbname = "oxylabdb"
+        dorlavan.My.MySettings.Default("licenceserver") = s
+        Return s
+    End Function
+
+    Public Function Sql(text As String, ParamArray values As Object()) As Object
+        Using c As New SqlConnection("Data Source=" & Server & ";Initial Catalog=oxylabdb;User ID=sa;Password=x;Pooling=False"), cmd As New SqlCommand(text, c)
+            For i = 0 To values.Length - 1 Step 2
+                cmd.Parameters.AddWithValue(CStr(values(i)), values(i + 1))
+            Next
+            c.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ' Calls a private method of a form, as its own buttons do.
+    Public Sub CallPrivate(target As Object, name As String, ParamArray args As Object())
+        target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Public).Invoke(target, args)
+    End Sub
+
+    ' Raises a control's Click as a press would, hidden or not.
+    Public Sub Click(c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    Public Sub ClickLink(link As LinkLabel)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+    End Sub
+
+    ' Shows the main window as the program starts, with Login inside it.
+    Public Function StartProgram() As MDIParent1
+        Dim main = Forms.MDIParent1
+        Ui.Run(Sub() main.Show())
+        Return main
+    End Function
+
+    Public Sub CloseAll()
+        For Each f In Application.OpenForms.Cast(Of Form).ToList()
+            If TypeOf f Is MDIParent1 OrElse f.GetType().Assembly Is GetType(MDIParent1).Assembly Then f.Close()
+        Next
+        GlobalValues.con.Close()
+    End Sub
+End Module
