@@ -8,7 +8,6 @@ Partial Class MDIParent1
         Me.TestEntryToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem("Test Entry")
         Me.TestListToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem("Test List")
         Me.AgentRateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem("Associate Rate")
-        Me.AutoRefRangeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem("Auto Reference Range")
         Me.BillingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem("Billing")
         Me.NewEntryToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem("New Entry")
         Me.ReceiptToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem("Receipt")
@@ -29,7 +28,7 @@ Partial Class MDIParent1
         '
         'MenuStrip1
         '
-        Me.MasterToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TestEntryToolStripMenuItem, Me.TestListToolStripMenuItem, Me.AgentRateToolStripMenuItem, Me.AutoRefRangeToolStripMenuItem})
+        Me.MasterToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TestEntryToolStripMenuItem, Me.TestListToolStripMenuItem, Me.AgentRateToolStripMenuItem})
         Me.BillingToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewEntryToolStripMenuItem, Me.ReceiptToolStripMenuItem})
         Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MasterToolStripMenuItem, Me.BillingToolStripMenuItem, Me.ReportsToolStripMenuItem, Me.CBToolStripMenuItem, Me.ToolStripMenuItem1, Me.profileToolStripMenuItem, Me.ToolStripMenuItem2, Me.DocrefToolStripMenuItem, Me.ToolStripMenuItem3, Me.whatsappmenu})
         Me.MenuStrip1.Name = "MenuStrip1"
@@ -64,7 +63,6 @@ Partial Class MDIParent1
     Friend WithEvents TestEntryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TestListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AgentRateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AutoRefRangeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BillingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NewEntryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ReceiptToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

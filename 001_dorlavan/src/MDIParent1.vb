@@ -16,10 +16,6 @@ Public Class MDIParent1
         agentratemaster.Show()
     End Sub
 
-    Private Sub AutoRefRangeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AutoRefRangeToolStripMenuItem.Click
-        autorefrange.Show()
-    End Sub
-
     Private Sub ReceiptToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ReceiptToolStripMenuItem.Click
         ReceiptEntry.Show()
     End Sub

@@ -116,12 +116,12 @@ Partial Class frmBG
         Me.f9.Name = "f9"
         Me.f9.Location = New System.Drawing.Point(10, 180)
         Me.f9.Size = New System.Drawing.Size(280, 34)
-        Me.f9.Text = "F9 Auto Ref. Range"
+        Me.f9.Text = "F9 Test List"
         Me.GroupBox1.Controls.Add(Me.f9)
         Me.f10.Name = "f10"
         Me.f10.Location = New System.Drawing.Point(300, 180)
         Me.f10.Size = New System.Drawing.Size(280, 34)
-        Me.f10.Text = "F10 Test List"
+        Me.f10.Text = "F10 Doctor Master"
         Me.GroupBox1.Controls.Add(Me.f10)
         '
         'frmBG

@@ -10,8 +10,4 @@ Public Class frmBG
     Private Sub f8_Click(sender As Object, e As EventArgs) Handles f8.Click
         agentratemaster.Show()
     End Sub
-
-    Private Sub f9_Click(sender As Object, e As EventArgs) Handles f9.Click
-        autorefrange.Show()
-    End Sub
 End Class

@@ -100,6 +100,26 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub EveryMenuOfTheRightsOpensItsForm()
+        Sql("insert into tbluser (userid,pass,role,access,level) values ('all',@p,'admin','master,new-entry,profile','1')", "@p", Forms.User_Entry.pswd_en("pw"))
+        Sql("insert into tblagent (agname) values ('Walk-in')")
+        LoginAs("all", "pw")
+        Dim main = Forms.MDIParent1
+        Dim menus As New Dictionary(Of ToolStripMenuItem, Func(Of Form)) From {
+            {main.AgentRateToolStripMenuItem, Function() Forms.agentratemaster},
+            {main.ReceiptToolStripMenuItem, Function() Forms.ReceiptEntry},
+            {main.profileToolStripMenuItem, Function() Forms.Registration}}
+        For Each m In menus
+            Dim item = m.Key
+            Dim said = Ui.Run(Sub() item.PerformClick())
+            Assert.True(m.Value()().Visible, item.Text & String.Join(";", said))
+            Assert.Same(main, m.Value()().MdiParent)
+        Next
+        Ui.Run(Sub() Forms.frmBG.f8.PerformClick())
+        Assert.True(Forms.agentratemaster.Visible)
+    End Sub
+
+    <Fact>
     Public Sub WrongPasswordIsRefused()
         Sql("insert into tbluser (userid,pass,role,access,level) values ('desk',@p,'staff','master','2')", "@p", Forms.User_Entry.pswd_en("pw"))
         Assert.Equal({"Sorry, The Username or Password was incorrect."}, LoginAs("desk", "nope"))
