@@ -12,6 +12,14 @@ Public Class MDIParent1
         Login.Show()
     End Sub
 
+    Private Sub TestEntryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TestEntryToolStripMenuItem.Click
+        frmProductEntry.Show()
+    End Sub
+
+    Private Sub TestListToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TestListToolStripMenuItem.Click
+        frmProductMaster.Show()
+    End Sub
+
     Private Sub AgentRateToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AgentRateToolStripMenuItem.Click
         agentratemaster.Show()
     End Sub

@@ -7,6 +7,14 @@ Public Class frmBG
         Me.MdiParent = MDIParent1
     End Sub
 
+    Private Sub f7_Click(sender As Object, e As EventArgs) Handles f7.Click
+        frmProductEntry.Show()
+    End Sub
+
+    Private Sub f9_Click(sender As Object, e As EventArgs) Handles f9.Click
+        frmProductMaster.Show()
+    End Sub
+
     Private Sub f8_Click(sender As Object, e As EventArgs) Handles f8.Click
         agentratemaster.Show()
     End Sub

@@ -524,6 +524,14 @@ Partial Public Class frmProductEntry
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         PP_Save_Rrange()
     End Sub
+    Private Sub LinkLabel8_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel8.LinkClicked
+        CopyCells()
+    End Sub
+
+    Private Sub dgv_KeyDown(sender As Object, e As KeyEventArgs) Handles dgv.KeyDown
+        If e.Control AndAlso e.KeyCode = Keys.C Then CopyCells()
+    End Sub
+
     Private Sub CopyCells()
         ' GetClipboardContent returns Nothing when no cells are selected, and SetDataObject does
         ' not accept Nothing.

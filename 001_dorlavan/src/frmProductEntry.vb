@@ -19,6 +19,17 @@ Partial Public Class frmProductEntry
     Private Sub btnsave_Click(sender As Object, e As EventArgs) Handles btnsave.Click
         PP_SaveHeader_And_Details()
     End Sub
+
+    ''' <summary>
+    ''' Saves the product: a new one while txtid is empty, else the one that txtid names.
+    ''' </summary>
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        If txtid.Text = "" Then
+            pp_save()
+        Else
+            pp_update()
+        End If
+    End Sub
     ''' <summary>
     ''' Adds a new product after validation and a duplicate-name check. The insert runs only while
     ''' txtid is empty.

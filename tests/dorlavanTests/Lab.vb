@@ -7,7 +7,12 @@ Imports dorlavan
 ' program's settings pointed at it.
 Friend Module Lab
     Public ReadOnly Server As String = Setup()
-    Public ReadOnly Forms As dorlavan.My.MyProject.MyForms = dorlavan.My.MyProject.Forms
+    ' The program's default form instances, which belong to the thread that asks.
+    Public ReadOnly Property Forms As dorlavan.My.MyProject.MyForms
+        Get
+            Return dorlavan.My.MyProject.Forms
+        End Get
+    End Property
 
     Private Function Setup() As String
         Dim dir As String = Nothing
@@ -52,8 +57,9 @@ Friend Module Lab
 
     Public Sub CloseAll()
         For Each f In Application.OpenForms.Cast(Of Form).ToList()
-            If TypeOf f Is MDIParent1 OrElse f.GetType().Assembly Is GetType(MDIParent1).Assembly Then f.Close()
+            If f.GetType().Assembly Is GetType(MDIParent1).Assembly Then f.Close() : f.Dispose()
         Next
+        Application.DoEvents()
         GlobalValues.con.Close()
     End Sub
 End Module

@@ -1,4 +1,0 @@
-Partial Class frmProductEntry
-    Inherits System.Windows.Forms.Form
-
-End Class
