@@ -56,9 +56,9 @@ Public Class ReceiptEntry
 
         Try
             If txtid.Text = "" Then
-                ' The values list names no columns, so it relies on tblreceipt's column order:
-                ' client, amount, mode, date, with rh_id generated.
-                Dim sql As String = "insert into tblreceipt values(@clientid,@amount,@mode,@date)"
+                ' tblreceipt also holds the invoice payments (theaderid, tamount, ...), so the
+                ' client receipt names its own columns: client, amount, mode, date.
+                Dim sql As String = "insert into tblreceipt (client_id,amount,mode,[date]) values(@clientid,@amount,@mode,@date)"
                 Dim lsId As Object
                 Dim invid As String
                 ' The batch returns the identity of the inserted row, so ExecuteScalar yields the
