@@ -134,9 +134,14 @@ Public Class MasterFormsTests
     End Sub
 
     <Fact>
-    Public Sub ReceiptForATypedNameThatWasNotPickedIsRefused()
-        Sql("insert into tblclient (clientname,mobile) values ('Ravi Kumar','98450')")
+    Public Sub ReceiptForATypedNameThatWasNotPickedIsRefusedAndBalanceWithoutReceipts()
+        Dim client = Sql("insert into tblclient (clientname,mobile) values ('Ravi Kumar','98450') select scope_identity()")
+        Sql("insert into tblSalesInvoiceHeader (clientid,total) values (@c,1500)", "@c", client)
         Dim f = Receipt()
+        f.txtclientid.Text = client.ToString()
+        f.btngetamt.PerformClick()
+        Assert.Equal("1500", f.txtbalamt.Text)
+        f.txtclientid.Text = ""
         f.txtname.Text = "Somebody New"
         f.txtamount.Text = "100"
         Assert.Equal({"No New Client Will Be Added From Here, Please Select The client Name From List."}, Ui.Run(Sub() f.btnsave.PerformClick()))

@@ -76,12 +76,16 @@ Public Class MasterTests
     End Sub
 
     <Fact>
-    Public Sub ProductWithABlankNameIsRefusedAndColoured()
+    Public Sub ProductWithABlankOrDuplicateNameIsRefused()
+        Sql("insert into tblproduct (productname,price) values ('ESR',80)")
         Dim f = TestEntry()
         f.txtprice.Text = "100"
+        f.cmbunit.Text = "Test"
         Assert.Equal({"Chould Not Save ,Pls Check The Colored Values"}, Ui.Run(Sub() f.Button4.PerformClick()))
         Assert.Equal(Color.LightPink, f.txtname.BackColor)
-        Assert.Equal(0, CInt(Sql("select count(*) from tblproduct")))
+        f.txtname.Text = "ESR"
+        Assert.Equal({"Product Already Exists."}, Ui.Run(Sub() f.Button4.PerformClick()))
+        Assert.Equal(1, CInt(Sql("select count(*) from tblproduct")))
     End Sub
 
     <Fact>

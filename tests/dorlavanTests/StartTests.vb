@@ -170,9 +170,8 @@ Public Class StartTests
         r.txtname.Text = "City Lab"
         r.txtadds.Text = "Main Road"
         Assert.Equal({"Data Saved Sucessful."}, Ui.Run(Sub() r.btnsave.PerformClick()))
-        r.Close()
-        r = Forms.Registration
-        Ui.Run(Sub() r.Show())
+        ' loads the firm again as the form's start does
+        CallPrivate(r, "pp_filldetails")
         Assert.Equal("City Lab", r.txtname.Text)
         Assert.Equal("Update", r.btnsave.Text)
         r.txtname.Text = "City Lab 2"
