@@ -28,6 +28,10 @@ Public Class MDIParent1
         ReceiptEntry.Show()
     End Sub
 
+    Private Sub DocrefToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DocrefToolStripMenuItem.Click
+        agentrefreport.Show()
+    End Sub
+
     Private Sub profileToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles profileToolStripMenuItem.Click
         Registration.Show()
     End Sub

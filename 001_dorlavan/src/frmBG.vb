@@ -7,6 +7,10 @@ Public Class frmBG
         Me.MdiParent = MDIParent1
     End Sub
 
+    Private Sub F4_Click(sender As Object, e As EventArgs) Handles F4.Click
+        agentrefreport.Show()
+    End Sub
+
     Private Sub f7_Click(sender As Object, e As EventArgs) Handles f7.Click
         frmProductEntry.Show()
     End Sub

@@ -99,6 +99,10 @@ Public Module TSql
             Dim nextIsParen = i + 1 < t.Count AndAlso t(i + 1) = "("
             If w.StartsWith("N'") OrElse w.StartsWith("n'") Then
                 w = w.Substring(1)
+            ElseIf Regex.IsMatch(w, "^'\d{1,2}/\d{1,2}/\d{4}'$") Then
+                ' a date literal read as month/day/year, as SQL Server reads it beside a date
+                Dim p = w.Trim("'"c).Split("/"c)
+                w = "'" & p(2) & "-" & p(0).PadLeft(2, "0"c) & "-" & p(1).PadLeft(2, "0"c) & "'"
             ElseIf lw = "dbo" AndAlso i + 1 < t.Count AndAlso t(i + 1) = "." OrElse lw = "[dbo]" AndAlso i + 1 < t.Count AndAlso t(i + 1) = "." Then
                 i += 2 : Continue While
             ElseIf lw = "isnull" AndAlso nextIsParen Then
