@@ -24,6 +24,10 @@ Public Class MDIParent1
         agentratemaster.Show()
     End Sub
 
+    Private Sub NewEntryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NewEntryToolStripMenuItem.Click
+        frmSalesInvoiceEntry.Show()
+    End Sub
+
     Private Sub ReceiptToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ReceiptToolStripMenuItem.Click
         ReceiptEntry.Show()
     End Sub

@@ -7,6 +7,10 @@ Public Class frmBG
         Me.MdiParent = MDIParent1
     End Sub
 
+    Private Sub F1_Click(sender As Object, e As EventArgs) Handles F1.Click
+        frmSalesInvoiceEntry.Show()
+    End Sub
+
     Private Sub F4_Click(sender As Object, e As EventArgs) Handles F4.Click
         agentrefreport.Show()
     End Sub
@@ -17,6 +21,10 @@ Public Class frmBG
 
     Private Sub f9_Click(sender As Object, e As EventArgs) Handles f9.Click
         frmProductMaster.Show()
+    End Sub
+
+    Private Sub f10_Click(sender As Object, e As EventArgs) Handles f10.Click
+        docmaster.Show()
     End Sub
 
     Private Sub f8_Click(sender As Object, e As EventArgs) Handles f8.Click

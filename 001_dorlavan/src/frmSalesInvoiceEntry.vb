@@ -37,7 +37,7 @@ Partial Public Class frmSalesInvoiceEntry
     Friend WithEvents reporting1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents unit1 As System.Windows.Forms.DataGridViewTextBoxColumn
 
-    Dim daH As SqlClient.SqlDataAdapter
+    Dim daH As New SqlClient.SqlDataAdapter
     Private Sub frmSalesInvoiceEntry_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         MdiParent = MDIParent1
         Me.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedSingle
