@@ -135,9 +135,9 @@ Partial Public Class frmSalesInvoiceEntry
         Try
             ' The picker text is re-parsed and sent as a fixed yyyy-MM-dd HH:mm:ss string.
             Dim dtp As String = CDate(txttdate.Text).ToString("yyyy-MM-dd HH:mm:ss")
-            ' The insert has no column list, so the values must follow tblreceipt's column order
-            ' exactly.
-            Dim sql As String = "insert into tblreceipt values (@theaderid,@tamount,@tmode,@tpaymentdate,@tremarks,@tuserid)"
+            ' tblreceipt also holds the client receipts (client_id, amount, ...), so the payment names
+            ' its own columns.
+            Dim sql As String = "insert into tblreceipt (theaderid,tamount,tmode,tpaymentdate,tremarks,tuserid) values (@theaderid,@tamount,@tmode,@tpaymentdate,@tremarks,@tuserid)"
             da.InsertCommand = New SqlCommand(sql, con)
             da.InsertCommand.Parameters.AddWithValue("@theaderid", txtid.Text)
             da.InsertCommand.Parameters.AddWithValue("@tamount", txttamount.Text)

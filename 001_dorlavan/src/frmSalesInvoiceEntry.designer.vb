@@ -334,7 +334,7 @@ Partial Class frmSalesInvoiceEntry
         Me.cmbtitle.Name = "cmbtitle"
         Me.cmbtitle.Location = New System.Drawing.Point(540, 58)
         Me.cmbtitle.Size = New System.Drawing.Size(120, 24)
-        Me.cmbtitle.Items.AddRange(New Object() {"Mr.", "Mrs.", "Ms.", "Baby", "Master", "Dr."})
+        Me.cmbtitle.Items.AddRange(New Object() {"MR.", "MRS.", "MS.", "MISS", "MAST.", "BABY", "SHRI", "SMT.", "DR."})
         '
         'Label4
         '
@@ -1042,6 +1042,8 @@ Partial Class frmSalesInvoiceEntry
         Me.Panel4.Controls.Add(Me.dgv2)
         Me.Bold.Name = "Bold"
         Me.Bold.HeaderText = "Bold"
+        Me.Bold.TrueValue = 1
+        Me.Bold.FalseValue = 0
         Me.Detete.Name = "Detete"
         Me.Detete.HeaderText = "Delete"
         Me.Detete.Text = "Delete"

@@ -22,7 +22,7 @@ create table tblSalesInvoiceHeader (id int identity(1,1) primary key, invno nvar
 create table tblSalesInvoiceDetails (id int identity(1,1) primary key, headerid int, productid int, productname nvarchar(200), description nvarchar(400), unit nvarchar(50), qty float, price float, amount float, reporting nvarchar(50))
 create table tblSalesInvoicelables (id int identity(1,1) primary key, headerid int, productid int, productname nvarchar(200), description nvarchar(400))
 create table tblreportheader (reid int identity(1,1) primary key, heading nvarchar(200), billingid int, userid nvarchar(50), repdate datetime, method nvarchar(200), repno int, comment nvarchar(2000), newpage nvarchar(20))
-create table tblreportdetails (redid int identity(1,1) primary key, reid int, val1 nvarchar(400), val2 nvarchar(400), val3 nvarchar(400), val4 nvarchar(400), val5 nvarchar(400), min nvarchar(50), max nvarchar(50), bold nvarchar(50), testcode nvarchar(50), indv_method nvarchar(200))
+create table tblreportdetails (redid int identity(1,1) primary key, reid int, val1 nvarchar(400), val2 nvarchar(400), val3 nvarchar(400), val4 nvarchar(400), val5 nvarchar(400), min nvarchar(50), max nvarchar(50), bold int, testcode nvarchar(50), indv_method nvarchar(200))
 -- tblreceipt holds the invoice payments and the client receipts (ReceiptEntry) alike.
 create table tblreceipt (rh_id int identity(1,1) primary key, theaderid int, tamount float, tmode nvarchar(50), tpaymentdate datetime, tremarks nvarchar(400), tuserid int, client_id int, amount float, mode nvarchar(50), [date] datetime)
 GO

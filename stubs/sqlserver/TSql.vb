@@ -67,10 +67,11 @@ Public Module TSql
         Return t.StartsWith("'") OrElse Regex.IsMatch(t, "^(n?var)?n?char$|^n?text$", RegexOptions.IgnoreCase)
     End Function
 
-    ' A string literal, or a cast/convert to a character type, on that side of a '+'.
-    Private Function Stringy(t As List(Of String), i As Integer) As Boolean
+    ' A string literal, a character column of the database, or a cast/convert to a character
+    ' type, on that side of a '+'.
+    Private Function Stringy(t As List(Of String), i As Integer, textColumns As ICollection(Of String)) As Boolean
         If i < 0 OrElse i >= t.Count Then Return False
-        If t(i).StartsWith("'") Then Return True
+        If t(i).StartsWith("'") OrElse textColumns.Contains(t(i).Trim("[", "]")) Then Return True
         Dim open = -1
         If t(i) = ")" Then
             Dim depth = 0
@@ -89,7 +90,7 @@ Public Module TSql
     End Function
 
     ' Rewrites one statement's tokens into SQLite's dialect.
-    Public Function ToSqlite(src As List(Of String)) As String
+    Public Function ToSqlite(src As List(Of String), textColumns As ICollection(Of String)) As String
         Dim t As New List(Of String)(src)
         Dim limits As New Dictionary(Of Integer, String)   ' paren depth -> pending LIMIT
         Dim sb As New StringBuilder, depth = 0
@@ -161,7 +162,7 @@ Public Module TSql
                 If i + 2 < t.Count AndAlso Lower(t(i + 1)) = "primary" Then i += 2
             ElseIf lw = "max" AndAlso i > 0 AndAlso t(i - 1) = "(" AndAlso i + 1 < t.Count AndAlso t(i + 1) = ")" AndAlso i > 1 AndAlso IsText(t(i - 2)) Then
                 w = "4000"
-            ElseIf w = "+" AndAlso (Stringy(t, i - 1) OrElse Stringy(t, i + 1)) Then
+            ElseIf w = "+" AndAlso (Stringy(t, i - 1, textColumns) OrElse Stringy(t, i + 1, textColumns)) Then
                 w = "||"
             ElseIf lw = "delete" AndAlso i + 1 < t.Count AndAlso Lower(t(i + 1)) <> "from" Then
                 w = "delete from"

@@ -200,6 +200,18 @@ Public Class TdsSession
         Execute(sql, values.Skip(2).ToList(), True)
     End Sub
 
+    ' The names of the database's character columns, which '+' joins as text.
+    Private Function TextColumns() As HashSet(Of String)
+        Dim names As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
+        Using cmd As New SqliteCommand("select p.name, p.type from sqlite_master m, pragma_table_info(m.name) p where m.type='table'", db), r = cmd.ExecuteReader()
+            While r.Read()
+                Dim type = CStr(r(1)).ToLowerInvariant()
+                If type.Contains("char") OrElse type.Contains("text") Then names.Add(CStr(r(0)))
+            End While
+        End Using
+        Return names
+    End Function
+
     ' SQL Server leaves the identity column out of "insert into T values (...)"; SQLite wants the columns named.
     Private Function NameColumns(t As List(Of String)) As List(Of String)
         Dim at = If(t.Count > 3 AndAlso t(1).ToLowerInvariant() = "into", 2, 1)
@@ -235,7 +247,7 @@ Public Class TdsSession
                     Done(inner, more, &HC3, 0)
                     Continue For
                 End If
-                Dim sql = TSql.ToSqlite(NameColumns(statements(n)))
+                Dim sql = TSql.ToSqlite(NameColumns(statements(n)), TextColumns())
                 Using cmd As New SqliteCommand(sql, db)
                     For Each prm In params
                         If sql.IndexOf(prm.ParameterName, StringComparison.OrdinalIgnoreCase) >= 0 Then cmd.Parameters.Add(New SqliteParameter(prm.ParameterName, TdsValue.ForSqlite(prm.Value)))

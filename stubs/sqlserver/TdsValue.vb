@@ -180,6 +180,8 @@ Public Module TdsValue
     End Function
 
     Private Sub WriteValue(w As BinaryWriter, k As Kind, v As Object)
+        ' SQL Server stores '' given to a number column as 0 and to a date column as 1900-01-01.
+        If TypeOf v Is String AndAlso k <> Kind.Str AndAlso CStr(v).Trim() = "" Then v = If(k = Kind.DT, epoch, CObj(0))
         If TypeOf v Is String AndAlso k <> Kind.Str AndAlso Not IsNumeric(v) AndAlso Not IsDate(v) Then v = DBNull.Value
         If IsDBNull(v) Then
             If k = Kind.Str OrElse k = Kind.Bin Then w.Write(ULong.MaxValue) Else w.Write(CByte(0))

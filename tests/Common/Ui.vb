@@ -48,11 +48,14 @@ Public Module Ui
             seen.Add(f)
             Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             If text IsNot Nothing Then said.Add(CStr(text.GetValue(f)))
-            If answers.Count > 0 Then
-                answers.Dequeue()(f)
-            Else
+            ' The queued answer goes to the first dialog it fits; others are closed by their first button.
+            Try
+                If answers.Count = 0 Then Throw New InvalidOperationException()
+                answers.Peek()(f)
+                answers.Dequeue()
+            Catch ex As InvalidOperationException
                 All(f).OfType(Of Button).First().PerformClick()
-            End If
+            End Try
         Next
     End Sub
 

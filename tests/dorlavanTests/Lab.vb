@@ -39,6 +39,11 @@ Friend Module Lab
         target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Public).Invoke(target, args)
     End Sub
 
+    ' Raises a control's event through its On... method, as the user's action would.
+    Public Sub Raise(target As Object, method As String, args As EventArgs)
+        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {args})
+    End Sub
+
     ' Raises a control's Click as a press would, hidden or not.
     Public Sub Click(c As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
@@ -53,6 +58,14 @@ Friend Module Lab
         Dim main = Forms.MDIParent1
         Ui.Run(Sub() main.Show())
         Return main
+    End Function
+
+    ' Starts the program and logs in behind the licence check, as its login goes on once it passes.
+    Public Function LoginAs(user As String, password As String) As List(Of String)
+        StartProgram()
+        Forms.Login.txtuser.Text = user
+        Forms.Login.txtpassword.Text = password
+        Return Ui.Run(Sub() CallPrivate(Forms.Login, "pp_login"))
     End Function
 
     Public Sub CloseAll()

@@ -15,10 +15,6 @@ Public Class MasterFormsTests
         CloseAll()
     End Sub
 
-    Private Shared Sub Raise(target As Object, method As String, args As EventArgs)
-        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {args})
-    End Sub
-
     <Fact>
     Public Sub AgentRatesAreAddedChangedAndListed()
         Sql("insert into tblagent (agname) values ('Apollo')")

@@ -17,14 +17,6 @@ Public Class StartTests
         CloseAll()
     End Sub
 
-    Private Function LoginAs(user As String, password As String) As List(Of String)
-        Dim main = StartProgram()
-        Forms.Login.txtuser.Text = user
-        Forms.Login.txtpassword.Text = password
-        ' behind the licence check, as the program's login goes on once it passes
-        Return Ui.Run(Sub() CallPrivate(Forms.Login, "pp_login"))
-    End Function
-
     <Fact>
     Public Sub StartShowsLoginInsideTheMainWindowWithTheSystemId()
         Dim main = StartProgram()
