@@ -8,7 +8,10 @@ export MONO_IOMAP=all
 # the lab's locale: dates read and written as dd-MM-yyyy
 export LANG=en_IN.UTF-8
 status=0
+log=$(mktemp)
 for dll in tests/*/bin/Debug/net48/*Tests.dll tests/*/bin/Debug/net48/*Tests.exe; do
-  (cd "$(dirname "$dll")" && timeout 900 xvfb-run -a mono "$runner" "$(basename "$dll")" -parallel none -noshadow) || status=1
+  (cd "$(dirname "$dll")" && timeout 900 xvfb-run -a -s "-screen 0 1400x950x24" mono "$runner" "$(basename "$dll")" -parallel none -noshadow) | tee -a "$log" || status=1
 done
+# one closing line for all the test assemblies
+awk '/Total: [0-9]+, Errors/ {gsub(",",""); t+=$3; e+=$5; f+=$7} END {print t-e-f " passed, " e+f " failed"}' "$log"
 exit $status
