@@ -200,8 +200,12 @@ Public Class TdsSession
         Execute(sql, values.Skip(2).ToList(), True)
     End Sub
 
-    ' The names of the database's character columns, which '+' joins as text.
+    Private textNames As HashSet(Of String)
+
+    ' The names of the database's character columns, which '+' joins as text; read again after
+    ' a statement that changes tables.
     Private Function TextColumns() As HashSet(Of String)
+        If textNames IsNot Nothing Then Return textNames
         Dim names As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
         Using cmd As New SqliteCommand("select p.name, p.type from sqlite_master m, pragma_table_info(m.name) p where m.type='table'", db), r = cmd.ExecuteReader()
             While r.Read()
@@ -209,6 +213,7 @@ Public Class TdsSession
                 If type.Contains("char") OrElse type.Contains("text") Then names.Add(CStr(r(0)))
             End While
         End Using
+        textNames = names
         Return names
     End Function
 
@@ -238,6 +243,7 @@ Public Class TdsSession
                     If Not IO.File.Exists(FileOf(dataDir, name)) Then Throw New Exception("Database '" & name & "' does not exist. Make sure that the name is entered correctly.")
                     db.Dispose()
                     db = Open(FileOf(dataDir, name))
+                    textNames = Nothing
                     EnvChange(1, BVarChar(name), BVarChar("master"))
                     Done(inner, more, 0, 0)
                     Continue For
@@ -247,6 +253,7 @@ Public Class TdsSession
                     Done(inner, more, &HC3, 0)
                     Continue For
                 End If
+                If {"create", "alter", "drop"}.Contains(statements(n)(0).ToLowerInvariant()) Then textNames = Nothing
                 Dim sql = TSql.ToSqlite(NameColumns(statements(n)), TextColumns())
                 Using cmd As New SqliteCommand(sql, db)
                     For Each prm In params
