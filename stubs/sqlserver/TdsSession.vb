@@ -240,9 +240,9 @@ Public Class TdsSession
                 Dim more As Short = If(n < statements.Count - 1 OrElse rpc, &H11, &H10)
                 If statements(n)(0).ToLowerInvariant() = "use" Then
                     Dim name = statements(n)(1).Trim("[", "]")
-                    If Not IO.File.Exists(FileOf(dataDir, name)) Then Throw New Exception("Database '" & name & "' does not exist. Make sure that the name is entered correctly.")
+                    Dim file = Admin.Existing(dataDir, name)
                     db.Dispose()
-                    db = Open(FileOf(dataDir, name))
+                    db = Open(file)
                     textNames = Nothing
                     EnvChange(1, BVarChar(name), BVarChar("master"))
                     Done(inner, more, 0, 0)

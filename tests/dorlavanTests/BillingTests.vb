@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports CrystalDecisions.CrystalReports.Engine
 Imports dorlavan
 
@@ -48,10 +47,6 @@ Public Class BillingTests
         f.txtproduct.Text = ""
         f.txtproduct.Text = name
         Return Ui.Run(Sub() Pick(f.lststudent))
-    End Function
-
-    Private Shared Function Column(grid As DataGridView, name As String) As String()
-        Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) If(r.Cells(name).Value, "").ToString()).ToArray()
     End Function
 
     ' A new patient's invoice with CBC and LFT, the doctor picked from the list.

@@ -39,6 +39,11 @@ Friend Module Lab
         target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Public).Invoke(target, args)
     End Sub
 
+    ' The values of one column of a grid, row by row.
+    Public Function Column(grid As DataGridView, name As String) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) If(r.Cells(name).Value, "").ToString()).ToArray()
+    End Function
+
     ' Raises a control's event through its On... method, as the user's action would.
     Public Sub Raise(target As Object, method As String, args As EventArgs)
         target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {args})

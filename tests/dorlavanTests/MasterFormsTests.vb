@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports dorlavan
 
 ' Associate rates, automatic reference ranges and client receipts.

@@ -23,14 +23,6 @@ Public Class MasterTests
         CloseAll()
     End Sub
 
-    Private Shared Sub CellClick(grid As DataGridView, col As Integer, row As Integer)
-        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(col, row)})
-    End Sub
-
-    Private Shared Function Column(grid As DataGridView, name As String) As String()
-        Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) If(r.Cells(name).Value, "").ToString()).ToArray()
-    End Function
-
     Private Shared Sub AddDetail(f As frmProductEntry, test As String, code As String)
         f.txtval1.Text = test
         f.txtval6.Text = "1"
@@ -68,7 +60,7 @@ Public Class MasterTests
         Assert.Equal("Haematology", f.cmbtype.Text)
         Assert.Equal({"Haemoglobin", "WBC"}, Column(f.dgv, "val1"))
         Assert.Equal({"HB", "WBC"}, Column(f.dgv, "testcode"))
-        CellClick(f.dgv, 1, 0)
+        Raise(f.dgv, "OnCellClick", New DataGridViewCellEventArgs(1, 0))
         Assert.Equal({"Data Saved..,"}, Ui.Run(Sub() f.btnsave.PerformClick()))
         Assert.Equal(1, CInt(Sql("select count(*) from tbltestheader")))
         Assert.Equal("WBC", Sql("select val1 from tbltestdetails where hid=@id", "@id", id))
@@ -124,7 +116,7 @@ Public Class MasterTests
         f.txtsc.Text = "R"
         f.btnadd_billing.PerformClick()
         Assert.Equal({"Data Saved..,"}, Ui.Run(Sub() f.Button2.PerformClick()))
-        CellClick(f.dgv, 0, 1)
+        Raise(f.dgv, "OnCellClick", New DataGridViewCellEventArgs(0, 1))
         Assert.True(f.GroupBox4.Visible)
         f.txtrr.Text = "4000 - 11000"
         f.txthi.Text = "11000"
@@ -132,10 +124,10 @@ Public Class MasterTests
         f.Button1.PerformClick()
         Assert.Equal({"Data Saved..,"}, Ui.Run(Sub() f.Button3.PerformClick()))
         f.dgv1.Rows.Clear()
-        CellClick(f.dgv, 2, 1)
+        Raise(f.dgv, "OnCellClick", New DataGridViewCellEventArgs(2, 1))
         Assert.Equal({"Repeat after a week"}, Column(f.dgv1, "test"))
         f.dgvrr.Rows.Clear()
-        CellClick(f.dgv, 0, 1)
+        Raise(f.dgv, "OnCellClick", New DataGridViewCellEventArgs(0, 1))
         Assert.Equal({"4000 - 11000"}, Column(f.dgvrr, "rrname"))
         Assert.Equal({"11000"}, Column(f.dgvrr, "hi"))
     End Sub
@@ -151,7 +143,7 @@ Public Class MasterTests
         Ui.Run(Sub() Forms.MDIParent1.TestListToolStripMenuItem.PerformClick())
         Dim list = Forms.frmProductMaster
         Assert.Equal({"Lipid Profile"}, Column(list.dgv, "productname"))
-        Ui.Run(Sub() GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(list.dgv, {New DataGridViewCellEventArgs(1, 0)}))
+        Ui.Run(Sub() Raise(list.dgv, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 0)))
         Assert.Same(f, Forms.frmProductEntry)
         Assert.Equal("Lipid Profile", f.txtname.Text)
         Assert.Equal("600", f.txtprice.Text)
