@@ -7,6 +7,8 @@ runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.conso
 export MONO_IOMAP=all
 # the lab's locale: dates read and written as dd-MM-yyyy
 export LANG=en_IN.UTF-8
+# the programs' user settings start anew each run
+export XDG_DATA_HOME=$(mktemp -d)
 status=0
 log=$(mktemp)
 for dll in tests/*/bin/Debug/net48/*Tests.dll tests/*/bin/Debug/net48/*Tests.exe; do

@@ -112,6 +112,48 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub FormsClosedByTheirCloseButtonsOpenAgainFromTheirMenus()
+        Sql("insert into tbluser (userid,pass,role,access,level) values ('all',@p,'admin','master,profile','1')", "@p", Forms.User_Entry.pswd_en("pw"))
+        LoginAs("all", "pw")
+        Dim main = Forms.MDIParent1
+        ' an error that reaches the message loop fails the test (it would repeat endlessly)
+        Dim failed As Threading.ThreadExceptionEventHandler = Sub(s, e) Throw e.Exception
+        AddHandler Application.ThreadException, failed
+        Try
+            For Each m In New Dictionary(Of ToolStripMenuItem, Func(Of Form)) From {
+                {main.TestEntryToolStripMenuItem, Function() Forms.frmProductEntry},
+                {main.profileToolStripMenuItem, Function() Forms.Registration},
+                {main.ReceiptToolStripMenuItem, Function() Forms.ReceiptEntry}}
+                Dim item = m.Key
+                Ui.Run(Sub() item.PerformClick())
+                Dim first = m.Value()()
+                Ui.Run(Sub() Click(first.Controls.Find("btnclose", True)(0)))
+                For i = 1 To 20
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(10)
+                Next
+                Assert.True(first.IsDisposed)
+                Ui.Run(Sub() item.PerformClick())
+                Assert.True(m.Value()().Visible, item.Text)
+            Next
+        Finally
+            RemoveHandler Application.ThreadException, failed
+        End Try
+    End Sub
+
+    ' Mono's Save would write a user setting never assigned as "": the start gives each its value.
+    <Fact>
+    Public Sub SavedSettingsKeepTheirDefaults()
+        StartProgram()
+        dorlavan.My.MySettings.Default.Save()
+        ' read back from the saved file, as the next start reads it
+        Dim saved As New dorlavan.My.MySettings
+        Assert.Equal("auto", saved.invno)
+        Assert.Equal(0, saved.agentfeature)
+        Assert.Equal(Server, saved.dbserver)
+    End Sub
+
+    <Fact>
     Public Sub WrongPasswordIsRefused()
         Sql("insert into tbluser (userid,pass,role,access,level) values ('desk',@p,'staff','master','2')", "@p", Forms.User_Entry.pswd_en("pw"))
         Assert.Equal({"Sorry, The Username or Password was incorrect."}, LoginAs("desk", "nope"))
@@ -133,10 +175,16 @@ Public Class StartTests
         dorlavan.My.MySettings.Default.whatsapp = 1
         Sql("insert into tbluser (userid,pass,role,access,level) values ('wa',@p,'staff','master','2')", "@p", Forms.User_Entry.pswd_en("pw"))
         Dim before = Running("pdfupload.exe").Count
+        ' as the README starts the program: MONO_PATH names its folder
+        Environment.SetEnvironmentVariable("MONO_PATH", Path.GetDirectoryName(GetType(MDIParent1).Assembly.Location))
         LoginAs("wa", "pw")
+        Threading.Thread.Sleep(3000)
         Dim started = Running("pdfupload.exe")
+        ' it found its libraries beside it
+        Dim loaded = started.Select(Function(p) File.ReadAllText("/proc/" & p.Id & "/maps").Contains("wmi.dll")).ToList()
         started.ForEach(Sub(p) p.Kill())
         Assert.Equal(before + 1, started.Count)
+        Assert.Contains(True, loaded)
         Assert.True(Forms.MDIParent1.whatsappmenu.Available)
     End Sub
 
