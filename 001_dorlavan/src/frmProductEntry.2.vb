@@ -12,7 +12,7 @@ Partial Public Class frmProductEntry
         ' The inner joins need at least one detail row and a matching category. A test with no
         ' detail rows returns nothing, so the form keeps whatever it showed before. Header fields
         ' repeat on every row and are read from row 0.
-        q = "select d.*,f.*,catname from  tbltestheader d , tbltestdetails f, tblcategory g where d.testid=f.hid and d.type=g.catid and d.testid=@id order by f.did asc"
+        q = "select d.*,f.*,catname from  tbltestheader d , tbltestdetails f, tblcategory g where d.testid=f.hid and d.type=g.catid and d.productid=@id order by f.did asc"
         da1.SelectCommand = New SqlCommand(q, con)
         da1.SelectCommand.Parameters.AddWithValue("@id", If(id, ""))
         da1.Fill(dt1)
@@ -211,7 +211,9 @@ Partial Public Class frmProductEntry
             dgv.Rows.Remove(dgv.Rows(e.RowIndex))
         ElseIf e.ColumnIndex = 2 Then
             pp_1(dgv.Rows(e.RowIndex).Cells(11).Value)
-            cmbtcode.Text = dgv.Rows(e.RowIndex).Cells(11).Value
+            ' cmbtcode lists the test's codes by name: the row's code is its value
+            ppt(txtid.Text)
+            cmbtcode.SelectedValue = dgv.Rows(e.RowIndex).Cells(11).Value
             GroupBox3.Visible = True
         ElseIf e.ColumnIndex = 0 Then
             pp_2(dgv.Rows(e.RowIndex).Cells(11).Value)

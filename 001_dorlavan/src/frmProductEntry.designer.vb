@@ -955,6 +955,8 @@ Partial Class frmProductEntry
         'frmProductEntry
         '
         Me.ClientSize = New System.Drawing.Size(1180, 665)
+        Me.Controls.Add(Me.GroupBox3)
+        Me.Controls.Add(Me.GroupBox4)
         Me.Controls.Add(Me.txtchk)
         Me.Controls.Add(Me.txtid)
         Me.Controls.Add(Me.btnclose)
@@ -970,8 +972,6 @@ Partial Class frmProductEntry
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.Panel1)
-        Me.Controls.Add(Me.GroupBox4)
-        Me.Controls.Add(Me.GroupBox3)
         Me.Text = "Test Entry"
         Me.Name = "frmProductEntry"
         CType(Me.dgv, System.ComponentModel.ISupportInitialize).EndInit()

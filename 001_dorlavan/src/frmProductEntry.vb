@@ -21,10 +21,10 @@ Partial Public Class frmProductEntry
     End Sub
 
     ''' <summary>
-    ''' Saves the product: a new one while txtid is empty, else the one that txtid names.
+    ''' Saves the product: a new one while txtproid is empty, else the one that txtproid names.
     ''' </summary>
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
-        If txtid.Text = "" Then
+        If txtproid.Text = "" Then
             pp_save()
         Else
             pp_update()
@@ -78,7 +78,7 @@ Partial Public Class frmProductEntry
 
     End Sub
     ''' <summary>
-    ''' Saves changes to the product identified by txtid. The duplicate-name check is skipped when
+    ''' Saves changes to the product identified by txtproid. The duplicate-name check is skipped when
     ''' the name is unchanged.
     ''' </summary>
     Private Sub pp_update()
@@ -109,7 +109,7 @@ y:      Try
             da.UpdateCommand.Parameters.AddWithValue("@price", txtprice.Text)
             da.UpdateCommand.Parameters.AddWithValue("@gst", cmbgst.Text)
             da.UpdateCommand.Parameters.AddWithValue("@opbal", txtopbal.Text)
-            da.UpdateCommand.Parameters.AddWithValue("@id", txtid.Text)
+            da.UpdateCommand.Parameters.AddWithValue("@id", txtproid.Text)
             da.UpdateCommand.ExecuteNonQuery()
             MsgBox("Data Updated Successfully", MsgBoxStyle.OkOnly)
             PP_ClearAll()

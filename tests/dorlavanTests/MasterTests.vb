@@ -31,12 +31,21 @@ Public Class MasterTests
         f.btnadd.PerformClick()
     End Sub
 
-    ' A new test with two detail rows, saved from the Master menu's test entry.
+    ' Opens a product from the Test List, as a double click on its row does.
+    Private Function Open(name As String) As frmProductEntry
+        Ui.Run(Sub() Forms.MDIParent1.TestListToolStripMenuItem.PerformClick())
+        Dim list = Forms.frmProductMaster
+        Dim row = Array.IndexOf(Column(list.dgv, "productname"), name)
+        Ui.Run(Sub() Raise(list.dgv, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, row)))
+        Return Forms.frmProductEntry
+    End Function
+
+    ' A new test with two detail rows for the product CBC, opened from the Test List.
     Private Function NewTest() As frmProductEntry
-        Dim f = TestEntry()
-        f.txtname.Text = "CBC"
+        Sql("insert into tblproduct (productname,unit,price) values ('CBC','Test',250)")
+        TestEntry()
+        Dim f = Open("CBC")
         f.cmbtype.SelectedIndex = 0
-        f.txtprice.Text = "250"
         f.txtheading.Text = "Complete Blood Count"
         f.dgv.Rows.Clear()
         AddDetail(f, "Haemoglobin", "HB")
@@ -44,6 +53,12 @@ Public Class MasterTests
         Assert.Equal({"Data Saved..,"}, Ui.Run(Sub() f.btnsave.PerformClick()))
         Return f
     End Function
+
+    ' A test saved straight into the database for a product, with one detail row.
+    Private Shared Sub SavedTest(product As Object, name As String, detail As String)
+        Dim id = Sql("insert into tbltestheader (productid,productname,type,newpage) values (@p,@n,@c,'0') select scope_identity()", "@p", product.ToString(), "@n", name, "@c", Sql("select catid from tblcategory").ToString())
+        Sql("insert into tbltestdetails (hid,val1,testcode) values (@h,@v,@v)", "@h", id, "@v", detail)
+    End Sub
 
     <Fact>
     Public Sub SavedTestLoadsAgainAndAnEditReplacesItsDetails()
@@ -53,9 +68,11 @@ Public Class MasterTests
         Assert.Equal("Complete Blood Count", Sql("select heading from tbltestheader where testid=@id", "@id", id))
         Dim catid = Sql("select catid from tblcategory")
         Assert.Equal(catid.ToString(), Sql("select type from tbltestheader where testid=@id", "@id", id))
+        Assert.Equal(Sql("select productid from tblproduct").ToString(), Sql("select productid from tbltestheader"))
         ClickLink(f.LinkLabel1)
         Assert.Equal("", f.txtname.Text)
-        f.PP_Filldetails_TEST(id)
+        Open("CBC")
+        Assert.Equal(id, f.txtid.Text)
         Assert.Equal("CBC", f.txtname.Text)
         Assert.Equal("Haematology", f.cmbtype.Text)
         Assert.Equal({"Haemoglobin", "WBC"}, Column(f.dgv, "val1"))
@@ -111,6 +128,8 @@ Public Class MasterTests
         Dim f = NewTest()
         ClickLink(f.LinkLabel4)
         Assert.True(f.GroupBox3.Visible)
+        ' both boxes stand in front of the grid and the other group boxes
+        Assert.Equal({0, 1}, {f.Controls.GetChildIndex(f.GroupBox3), f.Controls.GetChildIndex(f.GroupBox4)})
         f.cmbtcode.SelectedValue = "WBC"
         f.txtsuggestion.Text = "Repeat after a week"
         f.txtsc.Text = "R"
@@ -130,6 +149,44 @@ Public Class MasterTests
         Raise(f.dgv, "OnCellClick", New DataGridViewCellEventArgs(0, 1))
         Assert.Equal({"4000 - 11000"}, Column(f.dgvrr, "rrname"))
         Assert.Equal({"11000"}, Column(f.dgvrr, "hi"))
+    End Sub
+
+    ' Tests made in another order than their products: each product opens with its own test.
+    <Fact>
+    Public Sub ProductsOpenFromTheListWithTheirOwnTestsAndSaveOnlyThemselves()
+        Sql("insert into tblproduct (productname,unit,price) values ('Sample Tube','Piece',20)")
+        Dim cbc = Sql("insert into tblproduct (productname,unit,price) values ('CBC','Test',250) select scope_identity()")
+        Dim sugar = Sql("insert into tblproduct (productname,unit,price) values ('Sugar','Test',90) select scope_identity()")
+        SavedTest(sugar, "Sugar", "Glucose")
+        SavedTest(cbc, "CBC", "Haemoglobin")
+        TestEntry()
+        Dim f = Open("Sample Tube")
+        Assert.Equal(("Sample Tube", ""), (f.txtname.Text, f.txtid.Text))
+        For Each p In {("Sugar", "Glucose", "95"), ("CBC", "Haemoglobin", "260")}
+            Open(p.Item1)
+            Assert.Equal(p.Item1, f.txtname.Text)
+            Assert.Equal({p.Item2}, Column(f.dgv, "val1"))
+            f.txtprice.Text = p.Item3
+            Assert.Equal({"Data Updated Successfully"}, Ui.Run(Sub() f.Button4.PerformClick()))
+        Next
+        Assert.Equal(20.0, Sql("select price from tblproduct where productname='Sample Tube'"))
+        Assert.Equal(95.0, Sql("select price from tblproduct where productid=@id", "@id", sugar))
+        Assert.Equal(260.0, Sql("select price from tblproduct where productid=@id", "@id", cbc))
+    End Sub
+
+    ' A row's Suggestion cell opens that row's code; its suggestions are saved under it alone.
+    <Fact>
+    Public Sub SuggestionCellSavesUnderItsRowsCode()
+        Dim f = NewTest()
+        Sql("insert into tblsuggestions (suname,proid,susc,testid,abnormal) values ('Iron rich diet','HB','S',@t,'0')", "@t", f.txtid.Text)
+        Raise(f.dgv, "OnCellClick", New DataGridViewCellEventArgs(2, 1))
+        Assert.True(f.GroupBox3.Visible)
+        Assert.Equal("WBC", f.cmbtcode.SelectedValue)
+        f.txtsuggestion.Text = "Repeat after a week"
+        f.btnadd_billing.PerformClick()
+        Assert.Equal({"Data Saved..,"}, Ui.Run(Sub() f.Button2.PerformClick()))
+        Assert.Equal("WBC", Sql("select proid from tblsuggestions where suname='Repeat after a week'"))
+        Assert.Equal("HB", Sql("select proid from tblsuggestions where suname='Iron rich diet'"))
     End Sub
 
     <Fact>
