@@ -34,7 +34,7 @@ Public Class Print
         Dim ids = billingid.Split(","c).Where(Function(x) x.Trim() <> "").ToList()
         Dim names = Enumerable.Range(0, ids.Count).Select(Function(i) "@b" & i).ToList()
         Dim str As String = "select b.id,a.invno,a.edate,a.remarks,b.description,c.clientname,c.adress,c.mobile,c.sex,c.age,c.dmy,e.docname,e.hospital,g.agid,g.agname,c.title,c.father,c.upid," &
-            "d.reid,d.heading,d.repdate,d.billingid,d.method,d.repno,d.comment,d.newpage,f.redid,f.val1,f.val2,f.val3,f.val4,f.val5,f.min,f.max,f.bold,f.indv_method,k.catname," &
+            "d.reid,d.heading,d.repdate,d.billingid,d.method,d.repno,d.comment,d.newpage,f.redid,f.val1,f.val2,f.val3,f.val4,f.val5,nullif(f.min,'') as min,nullif(f.max,'') as max,f.bold,f.indv_method,k.catname," &
             "h.User_Name,h.User_Address,h.User_Scheme,h.User_User,h.User_Pass,h.User_Status,h.User_GSTIN " &
             "from tblreportheader d inner join tblreportdetails f on d.reid=f.reid inner join tblSalesInvoiceDetails b on d.billingid=b.id " &
             "inner join tblSalesInvoiceHeader a on a.id=b.headerid inner join tblclient c on a.clientid=c.clientid " &

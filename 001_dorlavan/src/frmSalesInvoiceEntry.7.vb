@@ -405,9 +405,12 @@ Partial Public Class frmSalesInvoiceEntry
             Dim sum As Decimal
             For Each dr As DataGridViewRow In dgv.Rows
                 ' Val reads a blank or non-numeric price as 0, so such rows add nothing to the
-                ' subtotal.
-                sum = Val(sum) + Val(dr.Cells("price").Value)
-
+                ' subtotal. The row being changed counts at its new price.
+                If dr.Cells("did").Value = txtdid.Text Then
+                    sum = Val(sum) + Val(txtprice.Text)
+                Else
+                    sum = Val(sum) + Val(dr.Cells("price").Value)
+                End If
             Next
             txtsubtotal.Text = sum
             ' CDate throws on text it can't parse. That happens before any update, and the Catch

@@ -26,3 +26,8 @@ create table tblreportdetails (redid int identity(1,1) primary key, reid int, va
 -- tblreceipt holds the invoice payments and the client receipts (ReceiptEntry) alike.
 create table tblreceipt (rh_id int identity(1,1) primary key, theaderid int, tamount float, tmode nvarchar(50), tpaymentdate datetime, tremarks nvarchar(400), tuserid int, client_id int, amount float, mode nvarchar(50), [date] datetime)
 GO
+-- The default associate "-" (agid 1, as a new invoice takes it) and the first user, admin with
+-- the password admin (stored as User_Entry.pswd_en gives it) and every right that Login knows.
+insert into tblagent (agname) values ('-')
+insert into tbluser (userid,pass,role,access,level) values ('admin','8c6976e5b5410415bde908bd4dee15dfb167a9c873fc4bb8a81f6f2ab448a918','admin','master,new-entry,view_entry,cashbook,user,mis_report,profile,setting,backup','1')
+GO

@@ -34,8 +34,8 @@ Public Class BillingTests
     End Sub
 
     ' Billing > New Entry, behind the licence check: the validity that the key would give lies ahead.
-    Private Shared Function Billing() As frmSalesInvoiceEntry
-        LoginAs("desk", "pw")
+    Private Shared Function Billing(Optional user As String = "desk", Optional password As String = "pw") As frmSalesInvoiceEntry
+        Assert.Empty(LoginAs(user, password))
         Forms.frmBG.lblvalidity.Text = Date.Today.AddDays(30).ToString("yyyy-MM-dd")
         Ui.Run(Sub() Forms.MDIParent1.NewEntryToolStripMenuItem.PerformClick())
         Return Forms.frmSalesInvoiceEntry
@@ -50,8 +50,8 @@ Public Class BillingTests
     End Function
 
     ' A new patient's invoice with CBC and LFT, the doctor picked from the list.
-    Private Shared Function NewInvoice() As frmSalesInvoiceEntry
-        Dim f = Billing()
+    Private Shared Function NewInvoice(Optional user As String = "desk", Optional password As String = "pw") As frmSalesInvoiceEntry
+        Dim f = Billing(user, password)
         f.cmbtitle.Text = "MR."
         f.txtname.Text = "Anil Sharma"
         f.txtage.Text = "2"
@@ -79,6 +79,26 @@ Public Class BillingTests
         Assert.Equal(50.0, Sql("select discount from tblSalesInvoiceHeader where id=@id", "@id", id))
         Assert.Equal("Anil Sharma", Sql("select c.clientname from tblclient c, tblSalesInvoiceHeader h where h.clientid=c.clientid and h.id=@id", "@id", id))
         Assert.Equal(2, CInt(Sql("select count(*) from tblSalesInvoiceDetails where headerid=@id", "@id", id)))
+    End Sub
+
+    ' On a database made from schema.sql alone, admin bills with the default associate "-".
+    <Fact>
+    Public Sub NewDatabaseLetsAdminBillAndReopenWithTheDefaultAssociate()
+        Dim dir As String = Nothing
+        Dim s = StandIn.Start(dir)
+        StandIn.RunScript(s, IO.Path.Combine(IO.Path.GetDirectoryName(GetType(Lab).Assembly.Location), "schema.sql"))
+        SqlOn(s, "insert into tbldoctor (docname) values ('Dr. Rao') insert into tbltestheader (productname,price,newpage) values ('CBC',250,'0') insert into tbltestheader (productname,price,newpage) values ('LFT',400,'0')")
+        dorlavan.My.MySettings.Default.dbserver = s
+        Try
+            Dim f = NewInvoice("admin", "admin")
+            Dim id = f.txtid.Text
+            CloseAll()
+            f = Billing("admin", "admin")
+            f.txtid.Text = id
+            Assert.Equal(("Anil Sharma", "-", "650"), (f.txtname.Text, f.txtagent.Text, f.txtsubtotal.Text))
+        Finally
+            dorlavan.My.MySettings.Default.dbserver = Server
+        End Try
     End Sub
 
     <Fact>
@@ -116,12 +136,15 @@ Public Class BillingTests
         Dim f = Billing()
         f.txtid.Text = id
         Assert.Equal(("Anil Sharma", "Dr. Rao", "650"), (f.txtname.Text, f.txtdoctor.Text, f.txtsubtotal.Text))
+        f.txtdiscountamount.Text = "50"
         Raise(f.dgv, "OnCellDoubleClick", New DataGridViewCellEventArgs(7, 1))
         Assert.True(f.gbpricechange.Visible)
         f.txtprice.Text = "350"
         Assert.Empty(Ui.Run(Sub() f.btnchangerate.PerformClick()))
         Assert.Equal(350.0, Sql("select price from tblSalesInvoiceDetails where productname='LFT'"))
         Assert.Equal("600", f.txtsubtotal.Text)
+        ' the stored totals are the stored lines' sum, less the discount
+        Assert.Equal((600.0, 550.0), (Sql("select subtotal from tblSalesInvoiceHeader where id=@id", "@id", id), Sql("select total from tblSalesInvoiceHeader where id=@id", "@id", id)))
         Ui.Press("Yes")
         Assert.Equal({"Do you want delete test & report ?", "Data Deleted."}, Ui.Run(Sub() Raise(f.dgv, "OnCellClick", New DataGridViewCellEventArgs(0, 0))))
         Assert.Equal({"LFT"}, Column(f.dgv, "ProductName"))

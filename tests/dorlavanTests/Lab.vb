@@ -25,7 +25,11 @@ Friend Module Lab
     End Function
 
     Public Function Sql(text As String, ParamArray values As Object()) As Object
-        Using c As New SqlConnection("Data Source=" & Server & ";Initial Catalog=oxylabdb;User ID=sa;Password=x;Pooling=False"), cmd As New SqlCommand(text, c)
+        Return SqlOn(Server, text, values)
+    End Function
+
+    Public Function SqlOn(server As String, text As String, ParamArray values As Object()) As Object
+        Using c As New SqlConnection("Data Source=" & server & ";Initial Catalog=oxylabdb;User ID=sa;Password=x;Pooling=False"), cmd As New SqlCommand(text, c)
             For i = 0 To values.Length - 1 Step 2
                 cmd.Parameters.AddWithValue(CStr(values(i)), values(i + 1))
             Next

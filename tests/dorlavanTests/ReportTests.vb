@@ -82,13 +82,15 @@ Public Class ReportTests
     Public Sub TestReportShowsTheEnteredResultsOfTheBillingIds()
         Dim reid = Sql("insert into tblreportheader (heading,billingid,repdate,repno,newpage) values ('HAEMATOLOGY',@b,@d,1,'0') select scope_identity()", "@b", cbcLine, "@d", Date.Today)
         Sql("insert into tblreportdetails (reid,val1,val2,min,max) values (@r,'Haemoglobin','13.5','12','16')", "@r", reid)
-        Sql("insert into tblreportdetails (reid,val1,val2,min,max) values (@r,'WBC','7200','4000','11000')", "@r", reid)
+        ' a qualitative row: no range, stored as '' by result entry
+        Sql("insert into tblreportdetails (reid,val1,val2,min,max) values (@r,'Malaria Parasite','Not Seen','','')", "@r", reid)
         StartProgram()
         Forms.Print.txtactivereport.Text = "cbc_dc"
         Forms.Print.txtbillingid.Text = cbcLine.ToString() & ",0"
         Ui.Run(Sub() Forms.Print.Show())
         Dim rpt = Shown()
-        Assert.Equal({"Haemoglobin", "WBC"}, rpt.Rows.Rows.Cast(Of DataRow).Select(Function(r) r("val1").ToString()).ToArray())
+        Assert.Equal({"Haemoglobin", "Malaria Parasite"}, rpt.Rows.Rows.Cast(Of DataRow).Select(Function(r) r("val1").ToString()).ToArray())
+        Assert.Equal({"12", ""}, rpt.Rows.Rows.Cast(Of DataRow).Select(Function(r) r("min").ToString()).ToArray())
         Assert.Equal(("13.5", "HAEMATOLOGY", "Ravi Kumar"), (rpt.Rows.Rows(0)("val2").ToString(), rpt.Rows.Rows(0)("heading").ToString(), rpt.Rows.Rows(0)("clientname").ToString()))
         Assert.Equal("cbc_dc", rpt.Parameters("report"))
     End Sub
