@@ -32,7 +32,6 @@ Partial Class Print
         Me.Controls.Add(Me.TextBox1)
         Me.Name = "Print"
         Me.Text = "Print"
-        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
         Me.PerformLayout()
     End Sub

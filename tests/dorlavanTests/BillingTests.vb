@@ -202,5 +202,8 @@ Public Class BillingTests
         Assert.True(Forms.Print.Visible)
         Assert.Equal({"CBC", "LFT"}, Shown().Rows.Rows.Cast(Of DataRow).Select(Function(r) r("productname").ToString()).ToArray())
         Assert.Equal(f.txtid.Text, Forms.Print.TextBox1.Text)
+        ' with the report window open, the menus still open their forms
+        Ui.Run(Sub() Forms.MDIParent1.TestEntryToolStripMenuItem.PerformClick())
+        Assert.True(Forms.frmProductEntry.Visible)
     End Sub
 End Class
