@@ -16,11 +16,18 @@ Public Class MDIParent1
         Dim disk = New ManagementObject(String.Format("win32_logicaldisk.deviceid=""{0}:""", "C"))
         disk.Get()
         Me.Text = disk("VolumeSerialNumber").ToString()
-        Login.Show()
+        ShowChild(Login)
     End Sub
 
-    ' Under Mono a child form that sets MdiParent in its Load leaves its first window behind; once
-    ' the form is closed, that window's messages would reach the disposed form: destroy it instead.
+    ' Under Mono a form that sets MdiParent in its own Load gets a second window: set it before Show.
+    Public Sub ShowChild(f As Form)
+        f.MdiParent = Me
+        f.Show()
+    End Sub
+
+    ' The windows that the forms' own code opens set MdiParent in their Load and, under Mono, leave
+    ' their first window behind; once such a form is closed, that window's messages would reach the
+    ' disposed form: destroy it instead.
     Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
         Dim c = Control.FromHandle(m.HWnd)
         If c Is Nothing OrElse Not c.IsDisposed Then Return False
@@ -31,30 +38,30 @@ Public Class MDIParent1
     End Function
 
     Private Sub TestEntryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TestEntryToolStripMenuItem.Click
-        frmProductEntry.Show()
+        ShowChild(frmProductEntry)
     End Sub
 
     Private Sub TestListToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TestListToolStripMenuItem.Click
-        frmProductMaster.Show()
+        ShowChild(frmProductMaster)
     End Sub
 
     Private Sub AgentRateToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AgentRateToolStripMenuItem.Click
-        agentratemaster.Show()
+        ShowChild(agentratemaster)
     End Sub
 
     Private Sub NewEntryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NewEntryToolStripMenuItem.Click
-        frmSalesInvoiceEntry.Show()
+        ShowChild(frmSalesInvoiceEntry)
     End Sub
 
     Private Sub ReceiptToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ReceiptToolStripMenuItem.Click
-        ReceiptEntry.Show()
+        ShowChild(ReceiptEntry)
     End Sub
 
     Private Sub DocrefToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DocrefToolStripMenuItem.Click
-        agentrefreport.Show()
+        ShowChild(agentrefreport)
     End Sub
 
     Private Sub profileToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles profileToolStripMenuItem.Click
-        Registration.Show()
+        ShowChild(Registration)
     End Sub
 End Class

@@ -251,7 +251,7 @@ Public Class ReceiptEntry
     End Sub
     Private Sub txtname_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtname.Leave
         ' The list stays visible when focus went to it, so the user can still make a choice.
-        If lstproduct.Focused = False Then
+        If ActiveControl IsNot lstproduct Then
             lstproduct.Visible = False
         End If
         Dim dt As DataTable = New DataTable

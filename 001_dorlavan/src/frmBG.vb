@@ -8,19 +8,19 @@ Public Class frmBG
     End Sub
 
     Private Sub F1_Click(sender As Object, e As EventArgs) Handles F1.Click
-        frmSalesInvoiceEntry.Show()
+        MDIParent1.ShowChild(frmSalesInvoiceEntry)
     End Sub
 
     Private Sub F4_Click(sender As Object, e As EventArgs) Handles F4.Click
-        agentrefreport.Show()
+        MDIParent1.ShowChild(agentrefreport)
     End Sub
 
     Private Sub f7_Click(sender As Object, e As EventArgs) Handles f7.Click
-        frmProductEntry.Show()
+        MDIParent1.ShowChild(frmProductEntry)
     End Sub
 
     Private Sub f9_Click(sender As Object, e As EventArgs) Handles f9.Click
-        frmProductMaster.Show()
+        MDIParent1.ShowChild(frmProductMaster)
     End Sub
 
     Private Sub f10_Click(sender As Object, e As EventArgs) Handles f10.Click
@@ -28,6 +28,6 @@ Public Class frmBG
     End Sub
 
     Private Sub f8_Click(sender As Object, e As EventArgs) Handles f8.Click
-        agentratemaster.Show()
+        MDIParent1.ShowChild(agentratemaster)
     End Sub
 End Class

@@ -44,7 +44,7 @@ Partial Public Class frmSalesInvoiceEntry
     End Sub
     Private Sub txtdoctor_Leave(sender As Object, e As EventArgs) Handles txtdoctor.Leave
         ' The list stays up only when focus moved into it, as the Down key does.
-        If lstdoctor.Focused = True Then
+        If ActiveControl Is lstdoctor Then
         Else
             lstdoctor.Visible = False
         End If

@@ -83,7 +83,7 @@ Partial Class Form1
         '
         Me.Label1.AutoSize = True
         Me.Label1.Font = New System.Drawing.Font("Calibri", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label1.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.Label1.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Label1.Location = New System.Drawing.Point(19, 69)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(83, 15)
@@ -223,7 +223,7 @@ Partial Class Form1
         '
         'txtexportpath
         '
-        Me.txtexportpath.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.txtexportpath.ForeColor = System.Drawing.SystemColors.ControlText
         Me.txtexportpath.Location = New System.Drawing.Point(21, 141)
         Me.txtexportpath.Name = "txtexportpath"
         Me.txtexportpath.Size = New System.Drawing.Size(208, 26)
@@ -232,7 +232,7 @@ Partial Class Form1
         'Button5
         '
         Me.Button5.Font = New System.Drawing.Font("Calibri", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button5.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.Button5.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Button5.Location = New System.Drawing.Point(224, 140)
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(27, 28)
@@ -243,7 +243,7 @@ Partial Class Form1
         'Label2
         '
         Me.Label2.AutoSize = True
-        Me.Label2.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.Label2.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Label2.Location = New System.Drawing.Point(18, 119)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(79, 18)

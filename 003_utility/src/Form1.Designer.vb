@@ -106,7 +106,7 @@ Partial Class Form1
         '
         'txtdatapath
         '
-        Me.txtdatapath.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.txtdatapath.ForeColor = System.Drawing.SystemColors.ControlText
         Me.txtdatapath.Location = New System.Drawing.Point(14, 47)
         Me.txtdatapath.Multiline = True
         Me.txtdatapath.Name = "txtdatapath"
@@ -116,7 +116,7 @@ Partial Class Form1
         'Label5
         '
         Me.Label5.AutoSize = True
-        Me.Label5.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.Label5.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Label5.Location = New System.Drawing.Point(11, 25)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(90, 18)
@@ -126,7 +126,7 @@ Partial Class Form1
         'Button5
         '
         Me.Button5.Font = New System.Drawing.Font("Calibri", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button5.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.Button5.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Button5.Location = New System.Drawing.Point(291, 60)
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(27, 28)
@@ -136,7 +136,7 @@ Partial Class Form1
         '
         'txtserver
         '
-        Me.txtserver.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.txtserver.ForeColor = System.Drawing.SystemColors.ControlText
         Me.txtserver.FormattingEnabled = True
         Me.txtserver.Items.AddRange(New Object() {"MSSQLSERVER", "SQLEXPRESS"})
         Me.txtserver.Location = New System.Drawing.Point(14, 140)
@@ -148,7 +148,7 @@ Partial Class Form1
         'Label1
         '
         Me.Label1.AutoSize = True
-        Me.Label1.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.Label1.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Label1.Location = New System.Drawing.Point(10, 119)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(48, 18)
@@ -190,7 +190,7 @@ Partial Class Form1
         'Button10
         '
         Me.Button10.Font = New System.Drawing.Font("Calibri", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button10.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.Button10.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Button10.Location = New System.Drawing.Point(12, 125)
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(85, 53)
@@ -201,7 +201,7 @@ Partial Class Form1
         'Button9
         '
         Me.Button9.Font = New System.Drawing.Font("Calibri", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button9.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.Button9.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Button9.Location = New System.Drawing.Point(12, 39)
         Me.Button9.Name = "Button9"
         Me.Button9.Size = New System.Drawing.Size(85, 53)
@@ -212,7 +212,7 @@ Partial Class Form1
         'Button8
         '
         Me.Button8.Font = New System.Drawing.Font("Calibri", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button8.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.Button8.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Button8.Location = New System.Drawing.Point(355, 212)
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(84, 53)
@@ -223,7 +223,7 @@ Partial Class Form1
         'Button6
         '
         Me.Button6.Font = New System.Drawing.Font("Calibri", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button6.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.Button6.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Button6.Location = New System.Drawing.Point(12, 211)
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(86, 53)

@@ -73,7 +73,7 @@ Partial Class dbrepair
         '
         'txtserver
         '
-        Me.txtserver.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.txtserver.ForeColor = System.Drawing.SystemColors.ControlText
         Me.txtserver.FormattingEnabled = True
         Me.txtserver.Items.AddRange(New Object() {".\SQLEXPRESS", "."})
         Me.txtserver.Location = New System.Drawing.Point(17, 106)
@@ -84,7 +84,7 @@ Partial Class dbrepair
         'Label1
         '
         Me.Label1.AutoSize = True
-        Me.Label1.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.Label1.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Label1.Location = New System.Drawing.Point(13, 85)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(48, 18)
@@ -94,7 +94,7 @@ Partial Class dbrepair
         'Label3
         '
         Me.Label3.AutoSize = True
-        Me.Label3.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.Label3.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Label3.Location = New System.Drawing.Point(14, 28)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(46, 18)

@@ -101,6 +101,16 @@ Public Class BillingTests
         End Try
     End Sub
 
+    ' A mouse press on the list moves the focus into it from the box: the list stays open.
+    <Fact>
+    Public Sub ListStaysOpenWhenTheFocusMovesIntoIt()
+        Dim f = Billing()
+        f.txtdoctor.Focus()
+        f.txtdoctor.Text = "rao"
+        Ui.Run(Sub() f.lstdoctor.Focus())
+        Assert.True(f.lstdoctor.Visible)
+    End Sub
+
     <Fact>
     Public Sub AgeInMonthsAndDaysGivesDays()
         Dim f = Billing()

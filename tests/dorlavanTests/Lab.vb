@@ -62,6 +62,16 @@ Friend Module Lab
         GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
     End Sub
 
+    ' Whether the control's window lies inside the form's window, as Mono's windowing layer has it.
+    Public Function Inside(c As Control, f As Form) As Boolean
+        Dim parentOf = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("GetParent", BindingFlags.NonPublic Or BindingFlags.Static)
+        Dim h = c.Handle
+        Do Until h = IntPtr.Zero OrElse h = f.Handle
+            h = CType(parentOf.Invoke(Nothing, {h, False}), IntPtr)
+        Loop
+        Return h = f.Handle
+    End Function
+
     ' Shows the main window as the program starts, with Login inside it.
     Public Function StartProgram() As MDIParent1
         Dim main = Forms.MDIParent1

@@ -29,7 +29,8 @@ Public Class MasterFormsTests
         f.cmbtest.SelectedValue = t1
         f.txtprice.Text = "150"
         Assert.Equal({"Data Saved Sucessfully"}, Ui.Run(Sub() f.btnadd_billing.PerformClick()))
-        Assert.True(f.dgv1.Visible)
+        ' the grid hidden in Load shows in the form's window
+        Assert.True(f.dgv1.Visible AndAlso Inside(f.dgv1, f))
         Assert.Equal("CBC", f.dgv1.Rows(0).Cells("Test").Value)
         f.dgv1.Rows(0).Cells(6).Value = 175
         Raise(f.dgv1, "OnCellEndEdit", New DataGridViewCellEventArgs(6, 0))
@@ -107,8 +108,12 @@ Public Class MasterFormsTests
         Sql("insert into tblSalesInvoiceHeader (clientid,total) values (@c,1500)", "@c", client)
         Sql("insert into tblreceipt (client_id,amount,mode) values (@c,1000,'Cash')", "@c", client)
         Dim f = Receipt()
+        f.txtname.Focus()
         f.txtname.Text = "ravi"
         Assert.Equal(1, f.lstproduct.Items.Count)
+        ' the focus moving into the list, as a mouse press does, leaves it open
+        Ui.Run(Sub() f.lstproduct.Focus())
+        Assert.True(f.lstproduct.Visible)
         f.lstproduct.Items(0).Selected = True
         Raise(f.lstproduct, "OnKeyDown", New KeyEventArgs(Keys.Enter))
         Assert.Equal(client.ToString(), f.txtclientid.Text)

@@ -100,6 +100,8 @@ Public Class MasterTests
     <Fact>
     Public Sub RowsMoveUpAndDownAndCopy()
         Dim f = TestEntry()
+        ' Load runs once: its one blank row
+        Assert.Equal(1, f.dgv.Rows.Count)
         f.dgv.Rows.Clear()
         AddDetail(f, "A", "1")
         AddDetail(f, "B", "2")
