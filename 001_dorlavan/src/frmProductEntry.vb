@@ -32,7 +32,7 @@ Partial Public Class frmProductEntry
     End Sub
     ''' <summary>
     ''' Adds a new product after validation and a duplicate-name check. The insert runs only while
-    ''' txtid is empty.
+    ''' txtproid is empty.
     ''' </summary>
     Private Sub pp_save()
         Dim da As New SqlClient.SqlDataAdapter
@@ -51,7 +51,7 @@ Partial Public Class frmProductEntry
             Exit Sub
         End If
         Try
-            If txtid.Text = "" Then
+            If txtproid.Text = "" Then
                 ' There is no column list, so values bind by the table's column order. These eight
                 ' parameters must stay in the same order as tblproduct's columns.
                 sql = "insert into tblproduct values (@name,@type,@unit,@hsn,@desc,@price,@gst,@opbal)"
@@ -159,7 +159,7 @@ y:      Try
     ''' Empties every input, grid and check box, and hides GroupBox3 and GroupBox4. After this the
     ''' form is ready for a new entry.
     ''' </summary>
-    Private Sub PP_ClearAll()
+    Public Sub PP_ClearAll()
         txtid.Clear()
         txtchk.Clear()
         cmbunit.ResetText()

@@ -18,7 +18,9 @@ Public Class frmProductMaster
 
     Private Sub dgv_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgv.CellDoubleClick
         If e.RowIndex < 0 Then Exit Sub
-        frmProductEntry.Show()
+        ' Each product opens on a cleared test entry, as its New link leaves it.
+        MDIParent1.ShowChild(frmProductEntry)
+        frmProductEntry.PP_ClearAll()
         frmProductEntry.PP_Filldetails(dgv.Rows(e.RowIndex).Cells("productid").Value.ToString)
     End Sub
 End Class

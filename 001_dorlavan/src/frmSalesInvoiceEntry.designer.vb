@@ -626,35 +626,35 @@ Partial Class frmSalesInvoiceEntry
         'btnsave
         '
         Me.btnsave.Name = "btnsave"
-        Me.btnsave.Location = New System.Drawing.Point(540, 510)
+        Me.btnsave.Location = New System.Drawing.Point(210, 540)
         Me.btnsave.Size = New System.Drawing.Size(100, 26)
         Me.btnsave.Text = "Save"
         '
         'btnnew
         '
         Me.btnnew.Name = "btnnew"
-        Me.btnnew.Location = New System.Drawing.Point(650, 510)
+        Me.btnnew.Location = New System.Drawing.Point(320, 540)
         Me.btnnew.Size = New System.Drawing.Size(100, 26)
         Me.btnnew.Text = "New"
         '
         'btnclose
         '
         Me.btnclose.Name = "btnclose"
-        Me.btnclose.Location = New System.Drawing.Point(760, 510)
+        Me.btnclose.Location = New System.Drawing.Point(430, 540)
         Me.btnclose.Size = New System.Drawing.Size(100, 26)
         Me.btnclose.Text = "Close"
         '
         'Button5
         '
         Me.Button5.Name = "Button5"
-        Me.Button5.Location = New System.Drawing.Point(870, 510)
+        Me.Button5.Location = New System.Drawing.Point(10, 540)
         Me.Button5.Size = New System.Drawing.Size(100, 26)
         Me.Button5.Text = "Button5"
         '
         'Button7
         '
         Me.Button7.Name = "Button7"
-        Me.Button7.Location = New System.Drawing.Point(980, 510)
+        Me.Button7.Location = New System.Drawing.Point(110, 540)
         Me.Button7.Size = New System.Drawing.Size(100, 26)
         Me.Button7.Text = "Button7"
         '
@@ -740,7 +740,7 @@ Partial Class frmSalesInvoiceEntry
         'txttdate
         '
         Me.txttdate.Name = "txttdate"
-        Me.txttdate.Location = New System.Drawing.Point(100, 20)
+        Me.txttdate.Location = New System.Drawing.Point(100, 10)
         Me.txttdate.Size = New System.Drawing.Size(150, 24)
         Me.txttdate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.txttdate.CustomFormat = "dd-MM-yyyy HH:mm:ss"
@@ -749,14 +749,14 @@ Partial Class frmSalesInvoiceEntry
         'txttamount
         '
         Me.txttamount.Name = "txttamount"
-        Me.txttamount.Location = New System.Drawing.Point(350, 20)
+        Me.txttamount.Location = New System.Drawing.Point(350, 10)
         Me.txttamount.Size = New System.Drawing.Size(150, 24)
         Me.Panel3.Controls.Add(Me.txttamount)
         '
         'txttmode
         '
         Me.txttmode.Name = "txttmode"
-        Me.txttmode.Location = New System.Drawing.Point(100, 48)
+        Me.txttmode.Location = New System.Drawing.Point(100, 38)
         Me.txttmode.Size = New System.Drawing.Size(120, 24)
         Me.txttmode.Items.AddRange(New Object() {"Cash", "Card", "UPI", "Cheque"})
         Me.Panel3.Controls.Add(Me.txttmode)
@@ -764,14 +764,14 @@ Partial Class frmSalesInvoiceEntry
         'txttremark
         '
         Me.txttremark.Name = "txttremark"
-        Me.txttremark.Location = New System.Drawing.Point(320, 48)
+        Me.txttremark.Location = New System.Drawing.Point(320, 38)
         Me.txttremark.Size = New System.Drawing.Size(150, 24)
         Me.Panel3.Controls.Add(Me.txttremark)
         '
         'Button8
         '
         Me.Button8.Name = "Button8"
-        Me.Button8.Location = New System.Drawing.Point(10, 76)
+        Me.Button8.Location = New System.Drawing.Point(10, 66)
         Me.Button8.Size = New System.Drawing.Size(100, 26)
         Me.Button8.Text = "Add Payment"
         Me.Panel3.Controls.Add(Me.Button8)
@@ -779,7 +779,7 @@ Partial Class frmSalesInvoiceEntry
         'LinkLabel6
         '
         Me.LinkLabel6.Name = "LinkLabel6"
-        Me.LinkLabel6.Location = New System.Drawing.Point(120, 76)
+        Me.LinkLabel6.Location = New System.Drawing.Point(120, 66)
         Me.LinkLabel6.Size = New System.Drawing.Size(90, 24)
         Me.LinkLabel6.Text = "New"
         Me.Panel3.Controls.Add(Me.LinkLabel6)
@@ -787,7 +787,7 @@ Partial Class frmSalesInvoiceEntry
         'LinkLabel11
         '
         Me.LinkLabel11.Name = "LinkLabel11"
-        Me.LinkLabel11.Location = New System.Drawing.Point(220, 76)
+        Me.LinkLabel11.Location = New System.Drawing.Point(220, 66)
         Me.LinkLabel11.Size = New System.Drawing.Size(90, 24)
         Me.LinkLabel11.Text = "X"
         Me.Panel3.Controls.Add(Me.LinkLabel11)
@@ -1083,8 +1083,8 @@ Partial Class frmSalesInvoiceEntry
         'dgvt
         '
         Me.dgvt.Name = "dgvt"
-        Me.dgvt.Location = New System.Drawing.Point(10, 60)
-        Me.dgvt.Size = New System.Drawing.Size(540, 130)
+        Me.dgvt.Location = New System.Drawing.Point(10, 96)
+        Me.dgvt.Size = New System.Drawing.Size(540, 100)
         Me.dgvt.AllowUserToAddRows = False
         Me.dgvt.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.tedit, Me.DataGridViewButtonColumn3, Me.tid, Me.tdate, Me.tamount, Me.tmode, Me.tremark, Me.tuserid})
         Me.Panel3.Controls.Add(Me.dgvt)

@@ -29,5 +29,5 @@ GO
 -- The default associate "-" (agid 1, as a new invoice takes it) and the first user, admin with
 -- the password admin (stored as User_Entry.pswd_en gives it) and every right that Login knows.
 insert into tblagent (agname) values ('-')
-insert into tbluser (userid,pass,role,access,level) values ('admin','8c6976e5b5410415bde908bd4dee15dfb167a9c873fc4bb8a81f6f2ab448a918','admin','master,new-entry,view_entry,cashbook,user,mis_report,profile,setting,backup','1')
+insert into tbluser (userid,pass,role,access,level) values ('admin','8c6976e5b5410415bde908bd4dee15dfb167a9c873fc4bb8a81f6f2ab448a918','admin','master,new-entry,view_entry,cashbook,user,mis_report,profile,setting,backup','admin')
 GO

@@ -96,6 +96,13 @@ Public Class BillingTests
             f = Billing("admin", "admin")
             f.txtid.Text = id
             Assert.Equal(("Anil Sharma", "-", "650"), (f.txtname.Text, f.txtagent.Text, f.txtsubtotal.Text))
+            ' admin's level lets a payment be deleted
+            Ui.Run(Sub() f.Button9.PerformClick())
+            Ui.Run(Sub() f.Button8.PerformClick())
+            Assert.Equal(1, f.dgvt.Rows.Count)
+            Ui.Press("Yes")
+            Ui.Run(Sub() Raise(f.dgvt, "OnCellClick", New DataGridViewCellEventArgs(1, 0)))
+            Assert.Equal(0, CInt(SqlOn(s, "select count(*) from tblreceipt")))
         Finally
             dorlavan.My.MySettings.Default.dbserver = Server
         End Try

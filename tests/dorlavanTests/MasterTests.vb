@@ -174,6 +174,10 @@ Public Class MasterTests
         Assert.Equal(20.0, Sql("select price from tblproduct where productname='Sample Tube'"))
         Assert.Equal(95.0, Sql("select price from tblproduct where productid=@id", "@id", sugar))
         Assert.Equal(260.0, Sql("select price from tblproduct where productid=@id", "@id", cbc))
+        ' a product without a test, opened after CBC, shows no test
+        Open("CBC")
+        Open("Sample Tube")
+        Assert.Equal(("", 0), (f.txtid.Text, f.dgv.Rows.Count))
     End Sub
 
     ' A row's Suggestion cell opens that row's code; its suggestions are saved under it alone.
@@ -197,6 +201,10 @@ Public Class MasterTests
         f.txtname.Text = "Lipid Profile"
         f.txtprice.Text = "600"
         f.cmbunit.Text = "Test"
+        ' Save Product after the test's Save still inserts the product
+        f.cmbtype.SelectedIndex = 0
+        AddDetail(f, "HDL", "HDL")
+        Assert.Equal({"Data Saved..,"}, Ui.Run(Sub() f.btnsave.PerformClick()))
         Assert.Equal({"Data Saved Successfully"}, Ui.Run(Sub() f.Button4.PerformClick()))
         Assert.Equal("", f.txtname.Text)
         Ui.Run(Sub() Forms.MDIParent1.TestListToolStripMenuItem.PerformClick())
