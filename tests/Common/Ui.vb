@@ -50,12 +50,15 @@ Public Module Ui
             If text IsNot Nothing Then said.Add(CStr(text.GetValue(f)))
             ' The queued answer goes to the first dialog it fits; others are closed by their first button.
             Try
-                If answers.Count = 0 Then Throw New InvalidOperationException()
-                answers.Peek()(f)
-                answers.Dequeue()
+                If answers.Count > 0 Then
+                    answers.Peek()(f)
+                    answers.Dequeue()
+                    Continue For
+                End If
             Catch ex As InvalidOperationException
-                All(f).OfType(Of Button).First().PerformClick()
+                ' the answer's button is not on this dialog: it waits for the next one
             End Try
+            All(f).OfType(Of Button).First().PerformClick()
         Next
     End Sub
 
