@@ -131,6 +131,7 @@ Public Class ReceiptEntry
         txtclientid.Clear()
         txtname.Clear() : txtmobile.Clear() : txtbalamt.Clear()
         txtamount.Clear()
+        cmbmode.SelectedIndex = -1
         cmbmode.ResetText()
         lstproduct.Visible = False
         btngetamt.Visible = True
@@ -251,7 +252,7 @@ Public Class ReceiptEntry
     End Sub
     Private Sub txtname_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtname.Leave
         ' The list stays visible when focus went to it, so the user can still make a choice.
-        If ActiveControl IsNot lstproduct Then
+        If ActiveControl IsNot lstproduct AndAlso Not lstproduct.Contains(ActiveControl) Then
             lstproduct.Visible = False
         End If
         Dim dt As DataTable = New DataTable

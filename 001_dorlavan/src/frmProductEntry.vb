@@ -169,6 +169,7 @@ y:      Try
 
         cmbgst.Text = ""
         txtname.Clear()
+        cmbtype.SelectedIndex = -1
         cmbtype.ResetText()
         cmbunit.ResetText()
         txthsn.Clear()

@@ -227,7 +227,7 @@ Partial Public Class frmSalesInvoiceEntry
 
     Private Sub txtproduct_Leave(sender As Object, e As EventArgs) Handles txtproduct.Leave
         ' Keeps the list open when focus moves into it, so an item can still be picked.
-        If ActiveControl Is lststudent Then Exit Sub
+        If ActiveControl Is lststudent OrElse lststudent.Contains(ActiveControl) Then Exit Sub
         GroupBox2.Visible = False
 
     End Sub

@@ -44,7 +44,7 @@ Partial Public Class frmSalesInvoiceEntry
     End Sub
     Private Sub txtdoctor_Leave(sender As Object, e As EventArgs) Handles txtdoctor.Leave
         ' The list stays up only when focus moved into it, as the Down key does.
-        If ActiveControl Is lstdoctor Then
+        If ActiveControl Is lstdoctor OrElse lstdoctor.Contains(ActiveControl) Then
         Else
             lstdoctor.Visible = False
         End If

@@ -24,7 +24,7 @@ Partial Public Class frmSalesInvoiceEntry
     Private Sub txtagent_Leave(sender As Object, e As EventArgs) Handles txtagent.Leave
         ' When focus has moved into the suggestion list, keep it visible so the user can pick from
         ' it.
-        If ActiveControl Is lstagent Then Return
+        If ActiveControl Is lstagent OrElse lstagent.Contains(ActiveControl) Then Return
         lstagent.Visible = False
     End Sub
     ''' <summary>

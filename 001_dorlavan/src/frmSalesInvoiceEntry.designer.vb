@@ -1143,6 +1143,8 @@ Partial Class frmSalesInvoiceEntry
         Me.id.Text = "Id"
         Me.id.Width = 0
         Me.lstproduct.Columns.Add("Name", 150)
+        Me.lstproduct.Columns.Add("Age", 50)
+        Me.lstproduct.Columns.Add("Sex", 60)
         Me.lstproduct.Columns.Add("Mobile", 150)
         '
         'lststudent

@@ -240,7 +240,7 @@ Partial Public Class frmSalesInvoiceEntry
     Private Sub txtname_Leave(sender As Object, e As EventArgs) Handles txtname.Leave
         ' The list stays open while it has focus, so a click on an item is not lost when the name
         ' box loses focus.
-        If ActiveControl Is lstproduct Then
+        If ActiveControl Is lstproduct OrElse lstproduct.Contains(ActiveControl) Then
 
         Else
             lstproduct.Visible = False

@@ -116,6 +116,11 @@ Public Class BillingTests
         f.txtdoctor.Text = "rao"
         Ui.Run(Sub() f.lstdoctor.Focus())
         Assert.True(f.lstdoctor.Visible)
+        Pick(f.lstdoctor)
+        f.txtdoctor.Focus()
+        f.txtdoctor.Text = "ra"
+        Ui.Run(Sub() ItemArea(f.lstdoctor).Focus())
+        Assert.True(f.lstdoctor.Visible)
     End Sub
 
     <Fact>

@@ -62,6 +62,11 @@ Friend Module Lab
         GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
     End Sub
 
+    ' The list's own item area, which Mono focuses from the second press into the list on.
+    Public Function ItemArea(list As ListView) As Control
+        Return CType(GetType(ListView).GetField("item_control", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(list), Control)
+    End Function
+
     ' Whether the control's window lies inside the form's window, as Mono's windowing layer has it.
     Public Function Inside(c As Control, f As Form) As Boolean
         Dim parentOf = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("GetParent", BindingFlags.NonPublic Or BindingFlags.Static)

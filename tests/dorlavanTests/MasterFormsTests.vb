@@ -131,6 +131,12 @@ Public Class MasterFormsTests
         Assert.Equal("", f.txtid.Text)
         f.pp_filldetails(id)
         Assert.Equal(("Ravi Kumar", "250", "NEFT", id), (f.txtname.Text, f.txtamount.Text, f.cmbmode.Text, f.txtrecno.Text))
+        f.btnnew.PerformClick()
+        Assert.Equal(-1, f.cmbmode.SelectedIndex)
+        f.txtname.Focus()
+        f.txtname.Text = "ravi"
+        Ui.Run(Sub() ItemArea(f.lstproduct).Focus())
+        Assert.True(f.lstproduct.Visible)
     End Sub
 
     <Fact>

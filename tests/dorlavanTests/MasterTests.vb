@@ -71,6 +71,7 @@ Public Class MasterTests
         Assert.Equal(Sql("select productid from tblproduct").ToString(), Sql("select productid from tbltestheader"))
         ClickLink(f.LinkLabel1)
         Assert.Equal("", f.txtname.Text)
+        Assert.Equal(-1, f.cmbtype.SelectedIndex)
         Open("CBC")
         Assert.Equal(id, f.txtid.Text)
         Assert.Equal("CBC", f.txtname.Text)
