@@ -346,7 +346,8 @@ Partial Public Class frmSalesInvoiceEntry
                 val5 = dr.Cells("val5").Value
                 min = dr.Cells("min").Value
                 max = dr.Cells("max").Value
-                bold = dr.Cells("bold").Value
+                ' Mono's check box cell commits True or False in place of the column's TrueValue or FalseValue.
+                bold = If(TypeOf dr.Cells("bold").Value Is Boolean, If(dr.Cells("bold").Value, Me.Bold.TrueValue, Me.Bold.FalseValue), dr.Cells("bold").Value)
                 testcode = dr.Cells("testcode").Value
                 indv_method = dr.Cells("method").Value
                 str = "insert into tblreportdetails (reid,val1,val2,val3,val4,val5,min,max,bold,testcode,indv_method)"

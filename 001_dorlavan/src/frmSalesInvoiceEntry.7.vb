@@ -464,8 +464,9 @@ Partial Public Class frmSalesInvoiceEntry
 
     Private Sub dgv2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles dgv2.KeyPress
         ' A character key on the grid while the selection is in its last row runs btnnext_Click,
-        ' which saves the report and moves on.
-        If dgv2.SelectedCells(0).RowIndex + 1 = dgv2.Rows.Count Then
+        ' which saves the report and moves on. A key that starts editing a cell goes into the cell, as
+        ' on Windows (Mono raises the grid's KeyPress for it too).
+        If dgv2.IsCurrentCellInEditMode = False AndAlso dgv2.SelectedCells(0).RowIndex + 1 = dgv2.Rows.Count Then
             btnnext_Click(sender, e)
 
         End If

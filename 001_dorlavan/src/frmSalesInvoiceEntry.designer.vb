@@ -235,7 +235,7 @@ Partial Class frmSalesInvoiceEntry
         '
         Me.Panel5.Name = "Panel5"
         Me.Panel5.Location = New System.Drawing.Point(10, 570)
-        Me.Panel5.Size = New System.Drawing.Size(600, 140)
+        Me.Panel5.Size = New System.Drawing.Size(600, 165)
         '
         'Label3
         '
@@ -856,7 +856,7 @@ Partial Class frmSalesInvoiceEntry
         'btnnext
         '
         Me.btnnext.Name = "btnnext"
-        Me.btnnext.Location = New System.Drawing.Point(10, 132)
+        Me.btnnext.Location = New System.Drawing.Point(230, 76)
         Me.btnnext.Size = New System.Drawing.Size(100, 26)
         Me.btnnext.Text = "Next"
         Me.Panel4.Controls.Add(Me.btnnext)
@@ -911,7 +911,7 @@ Partial Class frmSalesInvoiceEntry
         '
         Me.LinkLabel10.Name = "LinkLabel10"
         Me.LinkLabel10.Location = New System.Drawing.Point(10, 20)
-        Me.LinkLabel10.Size = New System.Drawing.Size(90, 24)
+        Me.LinkLabel10.Size = New System.Drawing.Size(90, 20)
         Me.LinkLabel10.Text = "X"
         Me.gb3.Controls.Add(Me.LinkLabel10)
         '
@@ -919,7 +919,7 @@ Partial Class frmSalesInvoiceEntry
         '
         Me.LinkLabel9.Name = "LinkLabel9"
         Me.LinkLabel9.Location = New System.Drawing.Point(10, 20)
-        Me.LinkLabel9.Size = New System.Drawing.Size(90, 24)
+        Me.LinkLabel9.Size = New System.Drawing.Size(90, 20)
         Me.LinkLabel9.Text = "X"
         Me.GroupBox2.Controls.Add(Me.LinkLabel9)
         '
@@ -1035,8 +1035,8 @@ Partial Class frmSalesInvoiceEntry
         'dgv2
         '
         Me.dgv2.Name = "dgv2"
-        Me.dgv2.Location = New System.Drawing.Point(10, 100)
-        Me.dgv2.Size = New System.Drawing.Size(540, 190)
+        Me.dgv2.Location = New System.Drawing.Point(10, 134)
+        Me.dgv2.Size = New System.Drawing.Size(540, 156)
         Me.dgv2.AllowUserToAddRows = False
         Me.dgv2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Bold, Me.Detete, Me.val1, Me.val2, Me.val3, Me.val4, Me.val5, Me.min, Me.max, Me.testcode, Me.method})
         Me.Panel4.Controls.Add(Me.dgv2)

@@ -181,9 +181,19 @@ Public Class BillingTests
         Assert.Equal(did, f.txtbillingid.Text)
         Assert.Equal({"Haemoglobin", "WBC"}, Column(f.dgv2, "val1"))
         f.dgv2.Rows(0).Cells(4).Value = "13.5"
+        ' the key that starts editing the last row's result goes into the cell and saves nothing yet
+        f.dgv2.CurrentCell = f.dgv2.Rows(1).Cells(4)
+        f.dgv2.BeginEdit(True)
+        Assert.Empty(Ui.Run(Sub() Raise(f.dgv2, "OnKeyPress", New KeyPressEventArgs("7"c))))
+        f.dgv2.EndEdit()
         f.dgv2.Rows(1).Cells(4).Value = "7200"
+        ' a click on the first row's Bold box, committed as the grid commits it when the focus moves on
+        f.dgv2.CurrentCell = f.dgv2.Rows(0).Cells("Bold")
+        Raise(f.dgv2, "OnCellContentClick", New DataGridViewCellEventArgs(0, 0))
+        f.dgv2.EndEdit()
         Ui.Press("Yes")
         Dim said = Ui.Run(Sub() f.Button3.PerformClick())
+        Assert.Equal({"1", "0"}, {Sql("select bold from tblreportdetails where val1='Haemoglobin'").ToString(), Sql("select bold from tblreportdetails where val1='WBC'").ToString()})
         Assert.Equal("Data Saved. Do you want print report ?", said.Last())
         Assert.Equal({"13.5", "7200"}, Shown().Rows.Rows.Cast(Of DataRow).Select(Function(r) r("val3").ToString()).ToArray())
         Assert.Equal("Done", Sql("select reporting from tblSalesInvoiceDetails where id=@id", "@id", did))
