@@ -137,6 +137,19 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub InstallerRunAgainAndAgainSaysEachOutcome()
+        Dim f = Started()
+        Installer(If(Environment.Is64BitOperatingSystem, "SQLEXPR_x64_ENU.exe", "SQLEXPR_x86_ENU.exe"))
+        For i = 0 To 7
+            f.txtdatapath.Text = If(i Mod 2 = 0, work, Path.Combine(work, "missing"))
+            Dim said = Ui.Run(Sub() f.Button2.PerformClick())
+            Assert.Equal({If(i Mod 2 = 0, "SQL Express Installation Complete.", "Err")}, said)
+        Next
+        Assert.Empty(Application.OpenForms.OfType(Of loader))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub DownloadCancelledAtTheFolderPickerDownloadsNothing()
         Dim f = Started()
         Dim before = f.txtdatapath.Text
