@@ -9,6 +9,8 @@ export MONO_IOMAP=all
 export LANG=en_IN.UTF-8
 # the programs' user settings start anew each run
 export XDG_DATA_HOME=$(mktemp -d)
+# and so do Mono's per-user files (~/.mono): the file dialog's last folder and the registry
+export HOME=$(mktemp -d)
 status=0
 log=$(mktemp)
 for dll in tests/*/bin/Debug/net48/*Tests.dll tests/*/bin/Debug/net48/*Tests.exe; do
