@@ -10,19 +10,20 @@ Public Class Form1
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Reading through a stream that is closed right away leaves no handle on the file, so the
-        ' Change buttons can later overwrite it with CopyFile. A missing image here throws before
-        ' the date and permission steps run.
+        ' Change buttons can later overwrite it with CopyFile; each image is copied into a Bitmap
+        ' of its own, as an image read from a stream needs that stream while it lives. A missing
+        ' image here throws before the date and permission steps run.
         Dim fs1 As New FileStream(appPath & "\img\left.jpg", FileMode.Open, FileAccess.Read)
-        pbleft.Image = Image.FromStream(fs1)
+        pbleft.Image = New Bitmap(Image.FromStream(fs1))
         fs1.Close()
         Dim fs As New FileStream(appPath & "\img\right.jpg", FileMode.Open, FileAccess.Read)
-        pbright.Image = Image.FromStream(fs)
+        pbright.Image = New Bitmap(Image.FromStream(fs))
         fs.Close()
         Dim fs2 As New FileStream(appPath & "\img\header.jpg", FileMode.Open, FileAccess.Read)
-        pbheader.Image = Image.FromStream(fs2)
+        pbheader.Image = New Bitmap(Image.FromStream(fs2))
         fs2.Close()
         Dim fs3 As New FileStream(appPath & "\img\footer.jpg", FileMode.Open, FileAccess.Read)
-        pbfooter.Image = Image.FromStream(fs3)
+        pbfooter.Image = New Bitmap(Image.FromStream(fs3))
         fs3.Close()
         ' The default installer folder is the user's Downloads folder. Button5 and Button7 replace
         ' it.
@@ -49,13 +50,13 @@ Public Class Form1
 
 
     ''' <summary>
-    ''' This adds an Allow rule giving Everyone (WorldSid) full control. Existing rules on the path
-    ''' are kept, not replaced.
+    ''' This adds an Allow rule giving the user who runs it the right to change the file. Existing
+    ''' rules on the path are kept, not replaced.
     ''' </summary>
     Private Sub GrantAccess(fullPath As String)
         Dim dInfo As New DirectoryInfo(fullPath)
         Dim dSecurity As DirectorySecurity = dInfo.GetAccessControl()
-        dSecurity.AddAccessRule(New FileSystemAccessRule(New SecurityIdentifier(WellKnownSidType.WorldSid, Nothing), FileSystemRights.FullControl, InheritanceFlags.ObjectInherit Or InheritanceFlags.ContainerInherit, PropagationFlags.NoPropagateInherit, AccessControlType.Allow))
+        dSecurity.AddAccessRule(New FileSystemAccessRule(WindowsIdentity.GetCurrent().User, FileSystemRights.Modify, InheritanceFlags.ObjectInherit Or InheritanceFlags.ContainerInherit, PropagationFlags.NoPropagateInherit, AccessControlType.Allow))
         dInfo.SetAccessControl(dSecurity)
     End Sub
 
@@ -100,8 +101,8 @@ Public Class Form1
 
             ' Quotes are stripped from the instance name so it cannot end the quoted argument
             ' early. The combo box offers MSSQLSERVER and SQLEXPRESS, and the typed text is used
-            ' as given.
-            ps.Arguments = ("/Q /ACTION=INSTALL /FEATURES=SQLEngine /INSTANCENAME=""" + txtserver.Text.Replace("""", "") + """ /SQLSVCACCOUNT=""NT AUTHORITY\SYSTEM"" /SQLSYSADMINACCOUNTS=""BUILTIN\ADMINISTRATORS"" /SECURITYMODE=SQL /SAPWD=""YOUR_SA_PASSWORD"" /IACCEPTSQLSERVERLICENSETERMS=""True""")
+            ' as given. The sa password is the site's own, set in the sapassword setting.
+            ps.Arguments = ("/Q /ACTION=INSTALL /FEATURES=SQLEngine /INSTANCENAME=""" + txtserver.Text.Replace("""", "") + """ /SQLSVCACCOUNT=""NT AUTHORITY\SYSTEM"" /SQLSYSADMINACCOUNTS=""BUILTIN\ADMINISTRATORS"" /SECURITYMODE=SQL /SAPWD=""" + My.Settings.sapassword + """ /IACCEPTSQLSERVERLICENSETERMS=""True""")
             ' CreateNoWindow only takes effect when UseShellExecute is False.
             ps.UseShellExecute = False
             ps.CreateNoWindow = True
@@ -215,12 +216,17 @@ Public Class Form1
 
 
         If (openFile.ShowDialog() = DialogResult.OK) Then
-            ' The old image is overwritten before the new one is decoded. A file that is not an
-            ' image makes FromStream throw after the copy.
-            My.Computer.FileSystem.CopyFile(openFile.FileName, appPath & "\img\header.jpg", True)
-            Dim fs2 As New FileStream(appPath & "\img\header.jpg", FileMode.Open, FileAccess.Read)
-            pbheader.Image = Image.FromStream(fs2)
-            fs2.Close()
+            ' The picked file is decoded before it replaces the stored image, so a file that is not
+            ' an image leaves the old one in place and says "Err".
+            Dim fs2 As New FileStream(openFile.FileName, FileMode.Open, FileAccess.Read)
+            Try
+                pbheader.Image = New Bitmap(Image.FromStream(fs2))
+                My.Computer.FileSystem.CopyFile(openFile.FileName, appPath & "\img\header.jpg", True)
+            Catch ex As Exception
+                MsgBox("Err")
+            Finally
+                fs2.Close()
+            End Try
         End If
     End Sub
 
@@ -234,10 +240,15 @@ Public Class Form1
 
 
         If (openFile.ShowDialog() = DialogResult.OK) Then
-            My.Computer.FileSystem.CopyFile(openFile.FileName, appPath & "\img\footer.jpg", True)
-            Dim fs2 As New FileStream(appPath & "\img\footer.jpg", FileMode.Open, FileAccess.Read)
-            pbfooter.Image = Image.FromStream(fs2)
-            fs2.Close()
+            Dim fs2 As New FileStream(openFile.FileName, FileMode.Open, FileAccess.Read)
+            Try
+                pbfooter.Image = New Bitmap(Image.FromStream(fs2))
+                My.Computer.FileSystem.CopyFile(openFile.FileName, appPath & "\img\footer.jpg", True)
+            Catch ex As Exception
+                MsgBox("Err")
+            Finally
+                fs2.Close()
+            End Try
         End If
     End Sub
 
@@ -251,10 +262,15 @@ Public Class Form1
 
 
         If (openFile.ShowDialog() = DialogResult.OK) Then
-            My.Computer.FileSystem.CopyFile(openFile.FileName, appPath & "\img\left.jpg", True)
-            Dim fs2 As New FileStream(appPath & "\img\left.jpg", FileMode.Open, FileAccess.Read)
-            pbleft.Image = Image.FromStream(fs2)
-            fs2.Close()
+            Dim fs2 As New FileStream(openFile.FileName, FileMode.Open, FileAccess.Read)
+            Try
+                pbleft.Image = New Bitmap(Image.FromStream(fs2))
+                My.Computer.FileSystem.CopyFile(openFile.FileName, appPath & "\img\left.jpg", True)
+            Catch ex As Exception
+                MsgBox("Err")
+            Finally
+                fs2.Close()
+            End Try
         End If
     End Sub
 
@@ -268,10 +284,15 @@ Public Class Form1
 
 
         If (openFile.ShowDialog() = DialogResult.OK) Then
-            My.Computer.FileSystem.CopyFile(openFile.FileName, appPath & "\img\right.jpg", True)
-            Dim fs2 As New FileStream(appPath & "\img\right.jpg", FileMode.Open, FileAccess.Read)
-            pbright.Image = Image.FromStream(fs2)
-            fs2.Close()
+            Dim fs2 As New FileStream(openFile.FileName, FileMode.Open, FileAccess.Read)
+            Try
+                pbright.Image = New Bitmap(Image.FromStream(fs2))
+                My.Computer.FileSystem.CopyFile(openFile.FileName, appPath & "\img\right.jpg", True)
+            Catch ex As Exception
+                MsgBox("Err")
+            Finally
+                fs2.Close()
+            End Try
         End If
     End Sub
 

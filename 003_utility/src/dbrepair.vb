@@ -17,6 +17,8 @@ Public Class dbrepair
             MsgBox("Done.", vbInformation, " Update")
         Catch ex As Exception
             MsgBox("Error" & Err.Description & "", vbCritical)
+        Finally
+            If cmd IsNot Nothing Then cmd.Connection.Close()
         End Try
 
 

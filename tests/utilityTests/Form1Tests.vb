@@ -79,6 +79,13 @@ Public Class Form1Tests
                 Assert.Equal(File.ReadAllBytes(picked), File.ReadAllBytes(Path.Combine(appPath, "img", names(i) & ".jpg")))
                 Assert.Equal(30 + i, boxes(i).Image.Width)
             Next
+            ' A file that is not an image leaves the stored one and the shown one as they were.
+            Dim notImage = Path.Combine(work, "notes.txt")
+            File.WriteAllText(notImage, "not an image")
+            Ui.PickFile(notImage)
+            Assert.Equal({"Err"}, Ui.Run(Sub() f.Button9.PerformClick()))
+            Assert.Equal(File.ReadAllBytes(Path.Combine(work, "header-new.jpg")), File.ReadAllBytes(Path.Combine(appPath, "img", "header.jpg")))
+            Assert.Equal(30, f.pbheader.Image.Width)
         Finally
             For Each n In names
                 File.WriteAllBytes(Path.Combine(appPath, "img", n & ".jpg"), saved(n))
