@@ -156,7 +156,7 @@ Partial Class Login
         Me.txtpassword.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.txtpassword.Size = New System.Drawing.Size(241, 26)
         Me.txtpassword.TabIndex = 161
-        Me.txtpassword.Text = "123"
+        Me.txtpassword.Text = ""
         '
         'txtuser
         '
@@ -165,7 +165,7 @@ Partial Class Login
         Me.txtuser.Name = "txtuser"
         Me.txtuser.Size = New System.Drawing.Size(241, 26)
         Me.txtuser.TabIndex = 160
-        Me.txtuser.Text = "admin"
+        Me.txtuser.Text = ""
         '
         'Timer1
         '

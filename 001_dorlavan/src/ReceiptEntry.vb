@@ -145,6 +145,8 @@ Public Class ReceiptEntry
     End Sub
     
     Private Sub txtname_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtname.TextChanged
+        ' A name typed over a picked one drops its id, so the client is picked again.
+        If ActiveControl Is txtname Then txtclientid.Clear()
         Dim str As String
         lstproduct.Items.Clear()
         Dim dt As DataTable = New DataTable

@@ -26,12 +26,12 @@ Public Class agentrefreport
         Dim stQuerycond2 As String 'For Operator
         Dim stQuerycond3 As String 'For Modality
         Dim stQuerycond4 As String 'For Test
-        Dim sd1 As String ' sd dates from text box in yy/mm/dd format
-        Dim st As String ' st dates from text box in yy/mm/dd format
-        Dim sdt As Date = Me.dtp1.Text
-        sd1 = sdt.Month.ToString + "/" + sdt.Day.ToString + "/" + sdt.Year.ToString
-        Dim dt1 As Date = Me.dtp2.Text
-        st = dt1.Month.ToString + "/" + dt1.Day.ToString + "/" + dt1.Year.ToString
+        Dim sd1 As String ' sd dates from the picker in yyyy-MM-dd format
+        Dim st As String ' st dates from the picker in yyyy-MM-dd format
+        Dim sdt As Date = Me.dtp1.Value
+        sd1 = sdt.ToString("yyyy-MM-dd")
+        Dim dt1 As Date = Me.dtp2.Value
+        st = dt1.ToString("yyyy-MM-dd")
 
         stQuerycond1 = ""
         stQuerycond2 = ""
@@ -48,7 +48,7 @@ Public Class agentrefreport
 
         da.SelectCommand = New SqlCommand(query, GlobalValues.con)
         If Me.CheckBox1.Checked = True Then
-            da.SelectCommand.Parameters.AddWithValue("@docid", Me.cmbdoctor.SelectedValue.ToString)
+            da.SelectCommand.Parameters.AddWithValue("@docid", Convert.ToString(Me.cmbdoctor.SelectedValue))
         End If
         da.Fill(dt)
         If dt.Rows.Count <> 0 Then
@@ -82,14 +82,14 @@ Public Class agentrefreport
         Dim stQuerycond2 As String 'For Operator
         Dim stQuerycond3 As String 'For Modality
         Dim stQuerycond4 As String 'For Test
-        Dim sd1 As String ' sd dates from text box in yy/mm/dd format
-        Dim st As String ' st dates from text box in yy/mm/dd format
-        Dim sdt As Date = Me.dtp1.Text
-        ' Builds M/D/YYYY with no zero padding, e.g. 5 March 2024 gives "3/5/2024". SQL Server
-        ' reads this literal by its session date format.
-        sd1 = sdt.Month.ToString + "/" + sdt.Day.ToString + "/" + sdt.Year.ToString
-        Dim dt1 As Date = Me.dtp2.Text
-        st = dt1.Month.ToString + "/" + dt1.Day.ToString + "/" + dt1.Year.ToString
+        Dim sd1 As String ' sd dates from the picker in yyyy-MM-dd format
+        Dim st As String ' st dates from the picker in yyyy-MM-dd format
+        Dim sdt As Date = Me.dtp1.Value
+        ' Builds yyyy-MM-dd, e.g. 5 March 2024 gives "2024-03-05", which SQL Server reads as a
+        ' date the same way under any session date format.
+        sd1 = sdt.ToString("yyyy-MM-dd")
+        Dim dt1 As Date = Me.dtp2.Value
+        st = dt1.ToString("yyyy-MM-dd")
 
         stQuerycond1 = ""
         stQuerycond2 = ""
@@ -114,9 +114,8 @@ Public Class agentrefreport
 
         da.SelectCommand = New SqlCommand(query, GlobalValues.con)
         If Me.CheckBox1.Checked = True Then
-            ' With the box checked, an associate must be selected, since SelectedValue is read
-            ' without a check.
-            da.SelectCommand.Parameters.AddWithValue("@agid", Me.cmbdoctor.SelectedValue.ToString)
+            ' With the box checked and no associate selected, the filter matches no invoice.
+            da.SelectCommand.Parameters.AddWithValue("@agid", Convert.ToString(Me.cmbdoctor.SelectedValue))
         End If
         da.Fill(dt)
         If dt.Rows.Count <> 0 Then

@@ -9,10 +9,10 @@ Partial Public Class frmProductEntry
         Dim dt1 As New DataTable
         da1 = New SqlDataAdapter
         Dim q As String
-        ' The inner joins need at least one detail row and a matching category. A test with no
-        ' detail rows returns nothing, so the form keeps whatever it showed before. Header fields
-        ' repeat on every row and are read from row 0.
-        q = "select d.*,f.*,catname from  tbltestheader d , tbltestdetails f, tblcategory g where d.testid=f.hid and d.type=g.catid and d.productid=@id order by f.did asc"
+        ' The inner join needs a matching category. A test with no detail rows returns its header
+        ' alone, with no row for the grid. Header fields repeat on every row and are read from
+        ' row 0.
+        q = "select d.*,f.*,catname from  tbltestheader d left join tbltestdetails f on d.testid=f.hid, tblcategory g where d.type=g.catid and d.productid=@id order by f.did asc"
         da1.SelectCommand = New SqlCommand(q, con)
         da1.SelectCommand.Parameters.AddWithValue("@id", If(id, ""))
         da1.Fill(dt1)
@@ -37,6 +37,7 @@ Partial Public Class frmProductEntry
             ' Emptying the grid first keeps a reload from appending to rows already shown.
             dgv.RowCount = 0
             For Each row As DataRow In dt1.Rows
+                If IsDBNull(row("did")) Then Continue For
                 With dgv
                     .Rows.Add()
                     .Rows(.Rows.Count - 1).Cells("val1").Value = row("val1")
@@ -100,6 +101,7 @@ Partial Public Class frmProductEntry
         ' commands on a connection with a pending local transaction unless they carry it. The
         ' connection must already be open.
         Dim tran As SqlTransaction = con.BeginTransaction
+        Dim newtest As Boolean = txtid.Text = ""
 
         Try
             If txtid.Text = "" Then
@@ -185,11 +187,13 @@ Partial Public Class frmProductEntry
             MsgBox("Data Saved..," & Err.Description & "", vbInformation)
 
         Catch ex As Exception
-            ' The rollback removes a header inserted in this call. Clearing txtid makes the next
-            ' save take the insert path again.
+            ' The rollback removes a header inserted in this call. Clearing txtid then makes the
+            ' next save take the insert path again; a stored test keeps its ids.
             tran.Rollback()
-            txtproid.Text = ""
-            txtid.Text = ""
+            If newtest Then
+                txtproid.Text = ""
+                txtid.Text = ""
+            End If
             MsgBox("Data Not Saved..," & Err.Description & "", vbCritical)
         End Try
     End Sub
@@ -206,7 +210,8 @@ Partial Public Class frmProductEntry
     Private Sub dgv_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgv.CellClick
         ' Columns are matched by position: 0 opens reference ranges, 1 removes the row, 2 opens
         ' advice texts. Cell 11 is taken as the test code, so moving grid columns in the designer
-        ' changes what these clicks do.
+        ' changes what these clicks do. A header click (row -1) has no row behind it.
+        If e.RowIndex < 0 Then Exit Sub
         If e.ColumnIndex = 1 Then
             dgv.Rows.Remove(dgv.Rows(e.RowIndex))
         ElseIf e.ColumnIndex = 2 Then
@@ -263,20 +268,24 @@ Partial Public Class frmProductEntry
             Dim row As DataGridViewRow
             Dim rows As DataGridViewRowCollection
             Dim maxIndex As Integer
-            maxIndex = .Rows.Count
-            indexRow = .SelectedCells.Item(0).OwningRow.Index
-            ' The last row cannot move down. This handler has no Try, so having no selected cell
-            ' throws.
-            If indexRow = maxIndex - 1 Then Exit Sub
-            indexCol = .SelectedCells.Item(0).OwningColumn.Index
-            rows = .Rows
-            row = rows.Item(indexRow)
-            rows.Remove(row)
-            rows.Insert((indexRow + 1), row)
-            .ClearSelection()
-            .Rows(indexRow + 1).Cells(indexCol).Selected = True
-            .FirstDisplayedScrollingRowIndex = indexRow + 1
-            .CurrentCell = .Item(.FirstDisplayedCell.ColumnIndex, indexRow + 1)
+            Try
+                maxIndex = .Rows.Count
+                indexRow = .SelectedCells.Item(0).OwningRow.Index
+                ' The last row cannot move down. As in the move up, errors such as having no
+                ' selected cell are swallowed by the empty Catch.
+                If indexRow = maxIndex - 1 Then Exit Sub
+                indexCol = .SelectedCells.Item(0).OwningColumn.Index
+                rows = .Rows
+                row = rows.Item(indexRow)
+                rows.Remove(row)
+                rows.Insert((indexRow + 1), row)
+                .ClearSelection()
+                .Rows(indexRow + 1).Cells(indexCol).Selected = True
+                .FirstDisplayedScrollingRowIndex = indexRow + 1
+                .CurrentCell = .Item(.FirstDisplayedCell.ColumnIndex, indexRow + 1)
+            Catch
+
+            End Try
         End With
     End Sub
 
@@ -292,7 +301,7 @@ Partial Public Class frmProductEntry
     End Sub
 
     Private Sub dgv1_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgv1.CellClick
-        If e.ColumnIndex = 0 Then
+        If e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 Then
             dgv1.Rows.Remove(dgv1.Rows(e.RowIndex))
         End If
     End Sub
@@ -349,7 +358,7 @@ Partial Public Class frmProductEntry
     End Sub
 
     Private Sub dgvrr_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvrr.CellClick
-        If e.ColumnIndex = 0 Then
+        If e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 Then
             dgvrr.Rows.Remove(dgvrr.Rows(e.RowIndex))
         End If
     End Sub

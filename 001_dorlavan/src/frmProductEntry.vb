@@ -223,6 +223,10 @@ y:      Try
             txtdesc.Text = dt.Rows(0).Item("description").ToString
             cmbunit.Text = dt.Rows(0).Item("unit").ToString
             txtprice.Text = dt.Rows(0).Item("price").ToString
+            cmbtype.Text = dt.Rows(0).Item("type").ToString
+            txthsn.Text = dt.Rows(0).Item("hsn").ToString
+            cmbgst.Text = dt.Rows(0).Item("gst").ToString
+            txtopbal.Text = dt.Rows(0).Item("opbalance").ToString
             PP_Filldetails_TEST(id)
         End If
         btnsave.Text = "Update"

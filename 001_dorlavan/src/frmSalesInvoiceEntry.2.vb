@@ -70,12 +70,12 @@ Partial Public Class frmSalesInvoiceEntry
                     .Rows(.Rows.Count - 1).Cells("reporting").Value = dr("reporting")
                     ' Only the exact values "Pending" and "Done" get a colour. Any other value
                     ' keeps the grid's default style.
-                    If dr("reporting") = "Pending" Then
+                    If dr("reporting").ToString = "Pending" Then
                         .Rows(.Rows.Count - 1).Cells("price").Style.BackColor = Color.LightPink
                         .Rows(.Rows.Count - 1).Cells("productname").Style.BackColor = Color.LightPink
                         .Rows(.Rows.Count - 1).Cells("productname").Style.ForeColor = Color.Black
                     End If
-                    If dr("reporting") = "Done" Then
+                    If dr("reporting").ToString = "Done" Then
                         .Rows(.Rows.Count - 1).Cells("price").Style.BackColor = Color.LightGreen
                         .Rows(.Rows.Count - 1).Cells("productname").Style.BackColor = Color.LightGreen
                         .Rows(.Rows.Count - 1).Cells("productname").Style.ForeColor = Color.Black
@@ -156,12 +156,12 @@ Partial Public Class frmSalesInvoiceEntry
                     .Rows(.Rows.Count - 1).Cells("unit").Value = dr("unit")
                     .Rows(.Rows.Count - 1).Cells("did").Value = dr("id")
                     .Rows(.Rows.Count - 1).Cells("reporting").Value = dr("reporting")
-                    If dr("reporting") = "Pending" Then
+                    If dr("reporting").ToString = "Pending" Then
                         .Rows(.Rows.Count - 1).Cells("price").Style.BackColor = Color.LightPink
                         .Rows(.Rows.Count - 1).Cells("productname").Style.BackColor = Color.LightPink
                         .Rows(.Rows.Count - 1).Cells("productname").Style.ForeColor = Color.Black
                     End If
-                    If dr("reporting") = "Done" Then
+                    If dr("reporting").ToString = "Done" Then
                         .Rows(.Rows.Count - 1).Cells("price").Style.BackColor = Color.LightGreen
                         .Rows(.Rows.Count - 1).Cells("productname").Style.BackColor = Color.LightGreen
                         .Rows(.Rows.Count - 1).Cells("productname").Style.ForeColor = Color.Black
@@ -300,6 +300,7 @@ Partial Public Class frmSalesInvoiceEntry
         If e.KeyCode = Keys.Down And lststudent.Items.Count > 0 Then
             lststudent.Focus()
             lststudent.Items(0).Selected = True
+            lststudent.Items(0).Focused = True
         End If
         If e.KeyCode = Keys.Enter Then
             Dim str As String

@@ -56,7 +56,7 @@ Partial Public Class frmSalesInvoiceEntry
 
 
     Private Sub lststudent_KeyDown(sender As Object, e As KeyEventArgs) Handles lststudent.KeyDown
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso lststudent.SelectedItems.Count > 0 Then
             ' The id is set first, which fires txtproductid_TextChanged and fills type, unit and
             ' price. Setting the name afterwards re-runs the search with the upper-cased name.
             txtproductid.Text = lststudent.SelectedItems.Item(0).SubItems(0).Text
@@ -114,15 +114,15 @@ Partial Public Class frmSalesInvoiceEntry
         Dim det As New SqlDataAdapter
         Dim tran As SqlTransaction
         tran = con.BeginTransaction
-        Dim clientid As String
-        ' CDate parses the text using the current culture. The result is then sent as a fixed
-        ' yyyy-MM-dd HH:mm:ss string.
-        Dim dtt As Date = CDate(txtdate.Text)
-        Dim sdate As String = dtt.ToString("yyyy-MM-dd HH:mm:ss")
-        Dim dttd As Date = CDate(txtddate.Text)
-        Dim sdated As String = dttd.ToString("yyyy-MM-dd HH:mm:ss")
-        Dim upd As String = CDate(txtupdatedon.Text).ToString("yyyy-MM-dd HH:mm:ss")
         Try
+            Dim clientid As String
+            ' CDate parses the text using the current culture. The result is then sent as a fixed
+            ' yyyy-MM-dd HH:mm:ss string; a text that is no date rolls the transaction back.
+            Dim dtt As Date = CDate(txtdate.Text)
+            Dim sdate As String = dtt.ToString("yyyy-MM-dd HH:mm:ss")
+            Dim dttd As Date = CDate(txtddate.Text)
+            Dim sdated As String = dttd.ToString("yyyy-MM-dd HH:mm:ss")
+            Dim upd As String = CDate(txtupdatedon.Text).ToString("yyyy-MM-dd HH:mm:ss")
             ' An empty client id means a new patient. The patient is inserted inside the same
             ' transaction, so a later failure also rolls back this row.
             If txtclientid.Text = "" Then

@@ -119,8 +119,8 @@ Partial Public Class frmSalesInvoiceEntry
         If e.KeyCode = Keys.Escape Then
             Me.Close()
         End If
-        ' Ctrl+R opens the first billed row only, and it needs dgv to hold at least one row.
-        If e.KeyCode = Keys.R AndAlso e.Modifiers = Keys.Control Then
+        ' Ctrl+R opens the first billed row only, and does nothing while dgv holds no row.
+        If e.KeyCode = Keys.R AndAlso e.Modifiers = Keys.Control AndAlso dgv.Rows.Count > 0 Then
             Dim dt As New DataTable
             Dim str As String
             str = "select billingid from tblreportheader where billingid=@billingid "
@@ -212,7 +212,7 @@ Partial Public Class frmSalesInvoiceEntry
             mymsg = MsgBox("Do you want delete test & report ?", MsgBoxStyle.YesNo)
             If mymsg = vbYes Then
                 Dim str As String
-                str = "delete from tblSalesInvoiceDetails where id=@id"
+                str = "delete from tblreportdetails where reid in (select reid from tblreportheader where billingid=@id) delete from tblreportheader where billingid=@id delete from tblSalesInvoiceDetails where id=@id"
                 daH.DeleteCommand = New SqlClient.SqlCommand(str, con)
                 daH.DeleteCommand.Parameters.AddWithValue("@id", Convert.ToString(dgv.Rows(e.RowIndex).Cells(4).Value))
                 ' The database row is deleted before the grid row is removed, so a failed delete

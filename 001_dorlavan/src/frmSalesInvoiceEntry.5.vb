@@ -204,10 +204,11 @@ Partial Public Class frmSalesInvoiceEntry
             insertCmd.CommandText = SQLstring
             da.InsertCommand = insertCmd
             da.InsertCommand.Parameters.AddWithValue("@headerid", txtid.Text)
-            da.InsertCommand.ExecuteNonQuery()
+            ' A package with no test ids has no test lines to add.
+            If testidParams.Count <> 0 Then da.InsertCommand.ExecuteNonQuery()
             PP_Filldetails(txtid.Text)
         Catch ex As Exception
-            MsgBox("ERROR")
+            MsgBox("ERROR," & Err.Description & "", MsgBoxStyle.Critical)
         End Try
 
     End Sub

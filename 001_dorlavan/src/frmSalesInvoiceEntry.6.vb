@@ -45,7 +45,7 @@ Partial Public Class frmSalesInvoiceEntry
                     ElseIf r.Cells(9).Value = "baso" Then
                         abs = Convert.ToDouble(r.Cells(4).Value)
                     End If
-                Catch ex As DivideByZeroException
+                Catch ex As Exception
 
                 End Try
 
@@ -96,7 +96,7 @@ Partial Public Class frmSalesInvoiceEntry
                     If r.Cells(9).Value = "absbaso" Then
                         r.Cells(4).Value = Math.Round((wbc * abs / 100) / 1000, 1)
                     End If
-                Catch ex As DivideByZeroException
+                Catch ex As Exception
 
                 End Try
 
@@ -127,7 +127,7 @@ Partial Public Class frmSalesInvoiceEntry
                         abs = Convert.ToDouble(r.Cells(4).Value)
                     End If
 
-                Catch ex As DivideByZeroException
+                Catch ex As Exception
 
                 End Try
 
@@ -156,7 +156,7 @@ Partial Public Class frmSalesInvoiceEntry
                     If r.Cells(9).Value = "absbaso" Then
                         r.Cells(4).Value = Math.Round((wbc * abs / 100) / 1000, 1)
                     End If
-                Catch ex As DivideByZeroException
+                Catch ex As Exception
 
                 End Try
 
@@ -167,12 +167,12 @@ Partial Public Class frmSalesInvoiceEntry
 
         If txthsn.Text.ToLower = "lp" Then
             cbformula.Visible = True
-            ' These are Double, so a zero HDL or LDL does not throw. The division gives Infinity
-            ' or NaN, and that is written to the cell; the catch does not apply here.
-            Dim tc As Double
-            Dim tg As Double
-            Dim hd As Double
-            Dim ld As Double
+            ' As in the other panels these are Decimal, so a zero HDL or LDL throws and the ratio
+            ' row keeps its old value.
+            Dim tc As Decimal
+            Dim tg As Decimal
+            Dim hd As Decimal
+            Dim ld As Decimal
             For Each r As DataGridViewRow In dgv2.Rows
                 Try
                     If r.Cells(9).Value = "totcho" Then
@@ -210,7 +210,7 @@ Partial Public Class frmSalesInvoiceEntry
                     If r.Cells(9).Value = "nonhdl" Then
                         r.Cells(4).Value = Math.Round(tc - hd, 2)
                     End If
-                Catch ex As DivideByZeroException
+                Catch ex As Exception
 
                 End Try
             Next
@@ -245,7 +245,7 @@ Partial Public Class frmSalesInvoiceEntry
                     If r.Cells(9).Value = "urcr" Then
                         r.Cells(4).Value = Math.Round(ure / crea, 2)
                     End If
-                Catch ex As DivideByZeroException
+                Catch ex As Exception
 
                 End Try
             Next
@@ -267,7 +267,7 @@ Partial Public Class frmSalesInvoiceEntry
                         r.Cells(4).Value = Math.Round(((28.7 * hba) - 46.7), 2)
                     End If
 
-                Catch ex As DivideByZeroException
+                Catch ex As Exception
 
                 End Try
 
@@ -293,7 +293,7 @@ Partial Public Class frmSalesInvoiceEntry
                         isi = Convert.ToDouble(r.Cells(4).Value)
                     End If
 
-                Catch ex As DivideByZeroException
+                Catch ex As Exception
 
                 End Try
             Next
@@ -311,7 +311,7 @@ Partial Public Class frmSalesInvoiceEntry
                     If r.Cells(9).Value = "inr" Then
                         r.Cells(4).Value = Math.Round((sv / nv) ^ isi, 2)
                     End If
-                Catch ex As DivideByZeroException
+                Catch ex As Exception
 
                 End Try
             Next
@@ -340,7 +340,7 @@ Partial Public Class frmSalesInvoiceEntry
                         albu = Convert.ToDouble(r.Cells(4).Value)
                     End If
 
-                Catch ex As DivideByZeroException
+                Catch ex As Exception
 
                 End Try
             Next
@@ -358,7 +358,7 @@ Partial Public Class frmSalesInvoiceEntry
                         r.Cells(4).Value = Math.Round(albu / (totp - albu), 2)
                     End If
 
-                Catch ex As DivideByZeroException
+                Catch ex As Exception
 
                 End Try
             Next
@@ -379,7 +379,7 @@ Partial Public Class frmSalesInvoiceEntry
                         alb = Convert.ToDouble(r.Cells(4).Value)
                     End If
 
-                Catch ex As DivideByZeroException
+                Catch ex As Exception
 
                 End Try
             Next
@@ -390,7 +390,7 @@ Partial Public Class frmSalesInvoiceEntry
                     End If
 
 
-                Catch ex As DivideByZeroException
+                Catch ex As Exception
 
                 End Try
             Next
@@ -420,7 +420,7 @@ Partial Public Class frmSalesInvoiceEntry
                     End If
 
 
-                Catch ex As DivideByZeroException
+                Catch ex As Exception
 
                 End Try
             Next
@@ -451,7 +451,7 @@ Partial Public Class frmSalesInvoiceEntry
                     End If
 
 
-                Catch ex As DivideByZeroException
+                Catch ex As Exception
 
                 End Try
             Next
@@ -478,7 +478,7 @@ Partial Public Class frmSalesInvoiceEntry
                     End If
 
 
-                Catch ex As DivideByZeroException
+                Catch ex As Exception
 
                 End Try
             Next

@@ -38,6 +38,7 @@ Partial Public Class frmSalesInvoiceEntry
         If e.KeyCode = Keys.Down And lstdoctor.Items.Count > 0 Then
             lstdoctor.Focus()
             lstdoctor.Items(0).Selected = True
+            lstdoctor.Items(0).Focused = True
         ElseIf e.KeyCode = Keys.Enter Then
             txtproduct.Focus()
         End If
@@ -52,6 +53,8 @@ Partial Public Class frmSalesInvoiceEntry
     End Sub
 
     Private Sub txtdoctor_TextChanged(sender As Object, e As EventArgs) Handles txtdoctor.TextChanged
+        ' A name typed over a picked one drops its id, so the doctor is picked again.
+        If ActiveControl Is txtdoctor Then txtdocid.Clear()
         Dim where As String
         lstdoctor.Items.Clear()
         Dim dt As New DataTable
@@ -101,7 +104,7 @@ Partial Public Class frmSalesInvoiceEntry
         End If
     End Sub
     Private Sub lstdoctor_KeyDown(sender As Object, e As KeyEventArgs) Handles lstdoctor.KeyDown
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso lstdoctor.SelectedItems.Count > 0 Then
             txtdocid.Text = lstdoctor.SelectedItems(0).SubItems(0).Text
             ' Setting txtdoctor.Text reruns the search in txtdoctor_TextChanged and shows the list
             ' again. The list is hidden once focus leaves lstdoctor on the next line.
@@ -334,10 +337,13 @@ Partial Public Class frmSalesInvoiceEntry
         dgv2.Enabled = True
         ' When the selected invoice row is not the last, the next row is loaded. On the last row
         ' the user is offered printing of every report instead.
-        If dgv.SelectedCells(0).RowIndex + 1 <> dgv.Rows.Count Then
+        ' The row is read once: with both rows selected, which comes first among SelectedCells
+        ' is the grid's own choice.
+        Dim cur As Integer = dgv.SelectedCells(0).RowIndex
+        If cur + 1 <> dgv.Rows.Count Then
 
-            dgv.Rows(dgv.SelectedCells(0).RowIndex + 1).Selected = True
-            dgv.Rows(dgv.SelectedCells(0).RowIndex - 1).Selected = False
+            dgv.Rows(cur + 1).Selected = True
+            dgv.Rows(cur).Selected = False
             Dim dtcheck As New DataTable
             Dim selquery As String = "select billingid from tblreportheader where billingid=@billingid "
             daH.SelectCommand = New SqlCommand(selquery, con)
@@ -358,7 +364,8 @@ Partial Public Class frmSalesInvoiceEntry
             End If
 
             dgv2.Select()
-            dgv2.CurrentCell = dgv2.Item(4, 0)
+            ' A test with no layout leaves dgv2 empty, with no cell to go to.
+            If dgv2.RowCount <> 0 Then dgv2.CurrentCell = dgv2.Item(4, 0)
 
         Else
             Dim msg As String = MsgBox("Do You Want To Print All Reports?", MsgBoxStyle.YesNo)

@@ -16,6 +16,7 @@ Partial Public Class frmSalesInvoiceEntry
             ' Down arrow moves into the list with the first row preselected, so Enter can choose
             ' it at once.
             lstagent.Items(0).Selected = True
+            lstagent.Items(0).Focused = True
         ElseIf e.KeyCode = Keys.Enter Then
             txtproduct.Focus()
             Return
@@ -32,6 +33,8 @@ Partial Public Class frmSalesInvoiceEntry
     ''' filter and lists the first 20 agents by name.
     ''' </summary>
     Private Sub txtagent_TextChanged(sender As Object, e As EventArgs) Handles txtagent.TextChanged
+        ' A name typed over a picked one drops its id, so the associate is picked again.
+        If ActiveControl Is txtagent Then txtagid.Clear()
         lstagent.Items.Clear()
         Dim dt As New DataTable, wherecls As String
         Dim sql As String, i As Integer
@@ -82,7 +85,7 @@ Partial Public Class frmSalesInvoiceEntry
         End If
     End Sub
     Private Sub lstagent_KeyDown(sender As Object, e As KeyEventArgs) Handles lstagent.KeyDown
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso lstagent.SelectedItems.Count > 0 Then
             txtagid.Text = lstagent.SelectedItems(0).SubItems(0).Text
             txtagent.Text = lstagent.FocusedItem.SubItems(1).Text
             txtproduct.Focus()
@@ -262,7 +265,9 @@ Partial Public Class frmSalesInvoiceEntry
     End Sub
     Private Sub dgvt_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvt.CellClick
         ' Column 0 edits and column 1 deletes. Cells 2 to 6 are read by position as tid, tdate,
-        ' tamount, tmode and tremark, so the grid's column order must not change.
+        ' tamount, tmode and tremark, so the grid's column order must not change. A header click
+        ' (row -1) has no receipt behind it.
+        If e.RowIndex < 0 Then Exit Sub
         If e.ColumnIndex = 0 Then
             ' The edit check reads MDIParent1.Label3 and the delete check reads Label4. Both are
             ' case-sensitive substring tests for "admin".
@@ -300,9 +305,14 @@ Partial Public Class frmSalesInvoiceEntry
             da.DeleteCommand.ExecuteNonQuery()
 
             MsgBox("Data Deleted Successfully")
-            ' The grid refresh also recomputes the paid total shown, but only while receipts
-            ' remain.
+            ' The grid refresh recomputes the paid total from the receipts left, 0 when none is
+            ' left, and the header takes it, as after a save.
+            txtpaidamount_main.Text = 0
             Fill_dgvbilling()
+            daH.UpdateCommand = New SqlCommand("update tblSalesInvoiceHeader set paidamount=@paidamount where id=@id", con)
+            daH.UpdateCommand.Parameters.AddWithValue("@paidamount", txtpaidamount_main.Text)
+            daH.UpdateCommand.Parameters.AddWithValue("@id", txtid.Text)
+            daH.UpdateCommand.ExecuteNonQuery()
 
         Catch ex As Exception
             MsgBox("Data Not Deleted !")

@@ -99,7 +99,7 @@ Partial Public Class frmSalesInvoiceEntry
             txtproduct.Focus()
 
         Catch ex As Exception
-
+            MsgBox("Data Not Saved..," & Err.Description & "", MsgBoxStyle.Critical)
         End Try
     End Sub
     ''' <summary>

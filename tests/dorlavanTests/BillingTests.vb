@@ -154,6 +154,8 @@ Public Class BillingTests
     <Fact>
     Public Sub ReopenedInvoiceChangesARateAndRemovesATest()
         Dim id = NewInvoice().txtid.Text
+        ' a line stored with no reporting state opens too
+        Sql("update tblSalesInvoiceDetails set reporting=null where productname='CBC'")
         CloseAll()
         Dim f = Billing()
         f.txtid.Text = id
@@ -202,6 +204,32 @@ Public Class BillingTests
         Assert.Equal({"13.5", "7200"}, Column(f.dgv2, "val3"))
     End Sub
 
+    ' A word in a panel's input still works out the rows made from it; Next goes on to a test
+    ' without a layout.
+    <Fact>
+    Public Sub PanelTakesAWordInAnInputAndNextGoesOnToATestWithoutLayout()
+        Dim hb = Sql("insert into tbltestheader (productname,price,hsn,newpage,type) values ('HB',100,'hb','0','1') select scope_identity()")
+        Sql("insert into tbltestdetails (hid,val1,val2,val3,val4,val5,min,max,mf,testcode,indv_method) values (@h,'Haemoglobin','g/dL','','','','12','16','','hb','')", "@h", hb)
+        Sql("insert into tbltestdetails (hid,val1,val2,val3,val4,val5,min,max,mf,testcode,indv_method) values (@h,'Haemoglobin %','%','','','','0','0','','hbper','')", "@h", hb)
+        Dim f = NewInvoice()
+        Assert.Empty(AddTest(f, "HB"))
+        Ui.Run(Sub() Raise(f.dgv, "OnCellClick", New DataGridViewCellEventArgs(1, 2)))
+        f.dgv2.Rows(0).Cells(4).Value = "nil"
+        Raise(f.dgv2, "OnCellEndEdit", New DataGridViewCellEventArgs(4, 0))
+        Assert.Equal("0", f.dgv2.Rows(1).Cells(4).Value.ToString())
+        f.dgv2.Rows(0).Cells(4).Value = "14"
+        Raise(f.dgv2, "OnCellEndEdit", New DataGridViewCellEventArgs(4, 0))
+        Assert.Equal("97", f.dgv2.Rows(1).Cells(4).Value.ToString())
+        ' CBC's results, then Next: LFT has no layout
+        f.dgv.CurrentCell = f.dgv.Rows(0).Cells(1)
+        Ui.Run(Sub() Raise(f.dgv, "OnCellClick", New DataGridViewCellEventArgs(1, 0)))
+        f.dgv2.Rows(0).Cells(4).Value = "13.5"
+        f.dgv2.Rows(1).Cells(4).Value = "7200"
+        Ui.Run(Sub() f.btnnext.PerformClick())
+        Assert.Equal(0, f.dgv2.RowCount)
+        Assert.Equal("Done", Sql("select reporting from tblSalesInvoiceDetails where productname='CBC'"))
+    End Sub
+
     Private Shared Function Shown() As ReportDocument
         Return CType(Forms.Print.crv.ReportSource, ReportDocument)
     End Function
@@ -222,9 +250,53 @@ Public Class BillingTests
         f.txttamount.Text = "250"
         Assert.Equal({"Data Updated Successfully"}, Ui.Run(Sub() f.Button8.PerformClick()))
         Assert.Equal(250.0, Sql("select tamount from tblreceipt"))
+        ' a header click edits and deletes nothing
+        Assert.Empty(Ui.Run(Sub() CallPrivate(f, "dgvt_CellClick", f.dgvt, New DataGridViewCellEventArgs(1, -1))))
         Ui.Press("Yes")
         Assert.Equal("Data Deleted Successfully", Ui.Run(Sub() Raise(f.dgvt, "OnCellClick", New DataGridViewCellEventArgs(1, 0)))(1))
         Assert.Equal(0, CInt(Sql("select count(*) from tblreceipt")))
+        ' with its only payment deleted, the invoice has nothing paid
+        Assert.Equal("0", f.txtpaidamount_main.Text)
+        Assert.Equal(0.0, Sql("select paidamount from tblSalesInvoiceHeader where id=@id", "@id", f.txtid.Text))
+    End Sub
+
+    ' Down then Enter in the associate list picks its first name; a name typed over it drops the pick.
+    <Fact>
+    Public Sub AssociateIsPickedByKeysAndDroppedWhenItsNameIsRetyped()
+        Sql("insert into tblagent (agid,agname) values (2,'City Clinic')")
+        Sql("insert into tblagent (agid,agname) values (3,'City Care')")
+        Dim f = Billing()
+        f.txtagent.Visible = True
+        f.txtagent.Focus()
+        f.txtagent.Text = "city"
+        Raise(f.txtagent, "OnKeyDown", New KeyEventArgs(Keys.Down))
+        Raise(f.lstagent, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        Assert.Equal(("3", "CITY CARE"), (f.txtagid.Text, f.txtagent.Text))
+        f.txtagent.Focus()
+        f.txtagent.Text = "city c"
+        Assert.Equal("", f.txtagid.Text)
+        ' Enter with nothing picked in the test list, and Ctrl+R with no test billed, do nothing
+        Raise(f.lststudent, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        Raise(f, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.R))
+        Assert.Equal(0, f.dgv.Rows.Count)
+    End Sub
+
+    ' A month-first machine cannot read the invoice's dd-MM-yyyy dates: the save says so and undoes
+    ' itself, and the next save, back on the lab's dates, goes through.
+    <Fact>
+    Public Sub SaveThatCannotReadItsDateIsUndone()
+        Sql("insert into tbltestheader (productname,price,hsn,newpage,type) values ('ESR',80,'ESR','0','1')")
+        Dim f = NewInvoice()
+        f.txtdate.Value = New Date(2026, 12, 20)
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+        Try
+            Assert.StartsWith("Data Not Saved..,", AddTest(f, "ESR").Single())
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Ui.Run(Sub() f.btnsave.PerformClick())
+        Assert.Equal(3, CInt(Sql("select count(*) from tblSalesInvoiceDetails where headerid=@id", "@id", f.txtid.Text)))
     End Sub
 
     <Fact>

@@ -151,6 +151,17 @@ Public Class MasterFormsTests
         f.txtname.Text = "Somebody New"
         f.txtamount.Text = "100"
         Assert.Equal({"No New Client Will Be Added From Here, Please Select The client Name From List."}, Ui.Run(Sub() f.btnsave.PerformClick()))
+        ' so is a name typed over a picked client, though it still matches others
+        Sql("insert into tblclient (clientname,mobile) values ('Ravi Shankar','98111')")
+        f.txtname.Focus()
+        f.txtname.Text = "ravi"
+        Ui.Run(Sub() f.lstproduct.Focus())
+        f.lstproduct.Items(0).Selected = True
+        Raise(f.lstproduct, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        Assert.Equal(client.ToString(), f.txtclientid.Text)
+        f.txtname.Focus()
+        f.txtname.Text = "ravi s"
+        Assert.Equal({"No New Client Will Be Added From Here, Please Select The client Name From List."}, Ui.Run(Sub() f.btnsave.PerformClick()))
         Assert.Equal(0, CInt(Sql("select count(*) from tblreceipt")))
     End Sub
 End Class

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports dorlavan
 
 ' Test entry (frmProductEntry) and the product list, from the Master menu.
@@ -83,6 +82,13 @@ Public Class MasterTests
         Assert.Equal(1, CInt(Sql("select count(*) from tbltestheader")))
         Assert.Equal("WBC", Sql("select val1 from tbltestdetails where hid=@id", "@id", id))
         Assert.Equal(1, CInt(Sql("select count(*) from tbltestdetails")))
+        ' an update that fails keeps the test's ids, so the next save updates it again
+        f.cmbtype.SelectedIndex = -1
+        Assert.StartsWith("Data Not Saved..,", Ui.Run(Sub() f.btnsave.PerformClick()).Single())
+        Assert.Equal(id, f.txtid.Text)
+        f.cmbtype.SelectedIndex = 0
+        Assert.Equal({"Data Saved..,"}, Ui.Run(Sub() f.btnsave.PerformClick()))
+        Assert.Equal(1, CInt(Sql("select count(*) from tbltestheader")))
     End Sub
 
     <Fact>
@@ -113,12 +119,16 @@ Public Class MasterTests
         Assert.Equal({"A", "C", "B"}, Column(f.dgv, "val1"))
         f.dgv.ClearSelection()
         f.dgv.Rows(0).Cells("val1").Selected = True
-        Try
-            ClickLink(f.LinkLabel3)
-        Catch ex As TargetInvocationException When TypeOf ex.InnerException Is NullReferenceException
-            ' Mono's DataGridView keeps FirstDisplayedCell Nothing, so the handler's last line,
-            ' after the row has moved, fails there.
-        End Try
+        ClickLink(f.LinkLabel3)
+        Assert.Equal({"C", "A", "B"}, Column(f.dgv, "val1"))
+        ' with no cell selected, a move does nothing; a header click opens and removes nothing
+        f.dgv.ClearSelection()
+        ClickLink(f.LinkLabel3)
+        For Each c In {0, 1, 2}
+            CallPrivate(f, "dgv_CellClick", f.dgv, New DataGridViewCellEventArgs(c, -1))
+        Next
+        CallPrivate(f, "dgv1_CellClick", f.dgv1, New DataGridViewCellEventArgs(0, -1))
+        CallPrivate(f, "dgvrr_CellClick", f.dgvrr, New DataGridViewCellEventArgs(0, -1))
         Assert.Equal({"C", "A", "B"}, Column(f.dgv, "val1"))
         f.dgv.ClearSelection()
         f.dgv.Rows(1).Cells("val1").Selected = True
@@ -157,7 +167,7 @@ Public Class MasterTests
     ' Tests made in another order than their products: each product opens with its own test.
     <Fact>
     Public Sub ProductsOpenFromTheListWithTheirOwnTestsAndSaveOnlyThemselves()
-        Sql("insert into tblproduct (productname,unit,price) values ('Sample Tube','Piece',20)")
+        Sql("insert into tblproduct (productname,unit,price,type,hsn,gst,opbalance) values ('Sample Tube','Piece',20,'Haematology','9018',12,40)")
         Dim cbc = Sql("insert into tblproduct (productname,unit,price) values ('CBC','Test',250) select scope_identity()")
         Dim sugar = Sql("insert into tblproduct (productname,unit,price) values ('Sugar','Test',90) select scope_identity()")
         SavedTest(sugar, "Sugar", "Glucose")
@@ -175,6 +185,11 @@ Public Class MasterTests
         Assert.Equal(20.0, Sql("select price from tblproduct where productname='Sample Tube'"))
         Assert.Equal(95.0, Sql("select price from tblproduct where productid=@id", "@id", sugar))
         Assert.Equal(260.0, Sql("select price from tblproduct where productid=@id", "@id", cbc))
+        ' a price change leaves the rest of a product as it was
+        Open("Sample Tube")
+        f.txtprice.Text = "25"
+        Assert.Equal({"Data Updated Successfully"}, Ui.Run(Sub() f.Button4.PerformClick()))
+        Assert.Equal(("Haematology", "9018", 12.0, 40.0), (CStr(Sql("select type from tblproduct where productname='Sample Tube'")), CStr(Sql("select hsn from tblproduct where productname='Sample Tube'")), CDbl(Sql("select gst from tblproduct where productname='Sample Tube'")), CDbl(Sql("select opbalance from tblproduct where productname='Sample Tube'"))))
         ' a product without a test, opened after CBC, shows no test
         Open("CBC")
         Open("Sample Tube")

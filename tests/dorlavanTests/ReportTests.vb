@@ -66,6 +66,25 @@ Public Class ReportTests
         Assert.Equal({"2"}, Shown().Rows.Rows.Cast(Of DataRow).Select(Function(r) r("Invoice No").ToString()).ToArray())
         CloseAll()
         Assert.Equal({"No Data Found."}, Report(New Date(2026, 12, 2), New Date(2026, 12, 9)))
+        ' the box ticked with no associate picked matches no invoice
+        CloseAll()
+        Report(New Date(2026, 11, 1), New Date(2026, 12, 31))
+        Forms.agentrefreport.CheckBox1.Checked = True
+        Forms.agentrefreport.cmbdoctor.SelectedIndex = -1
+        Assert.Equal({"No Data Found."}, Ui.Run(Sub() Forms.agentrefreport.Button1.PerformClick()))
+    End Sub
+
+    ' On a machine whose dates are month first, the picked days still bound the report.
+    <Fact>
+    Public Sub ReferralDetailsOnAMonthFirstMachine()
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+        Try
+            Assert.Empty(Report(New Date(2026, 11, 30), New Date(2026, 12, 1)))
+            Assert.Equal({"1", "3"}, Shown().Rows.Rows.Cast(Of DataRow).Select(Function(r) r("Invoice No").ToString()).ToArray())
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
     End Sub
 
     <Fact>
