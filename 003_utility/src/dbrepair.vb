@@ -3,7 +3,7 @@ Public Class dbrepair
 
     Private Sub btnDebug_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDebug.Click
         Dim con As New SqlConnection("Data Source='" & txtserver.Text & "';Initial Catalog=master;Integrated Security=True;Pooling=False")
-        Dim cmd As SqlCommand
+        Dim cmd As SqlCommand = Nothing
         Try
             ' Connects to master so this session does not occupy the database being switched to
             ' single-user mode.

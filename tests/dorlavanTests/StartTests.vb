@@ -56,6 +56,8 @@ Public Class StartTests
         Sql("insert into tblfirm (User_Name) values ('City Lab')")
         Sql("insert into tbluser (userid,pass,role,access,level) values ('admin',@p,'admin','master','1')", "@p", Forms.User_Entry.pswd_en("secret"))
         StartProgram()
+        ' the form offers no user or password of its own
+        Assert.Equal(("", ""), (Forms.Login.txtuser.Text, Forms.Login.txtpassword.Text))
         Forms.Login.txtuser.Text = "admin"
         Forms.Login.txtpassword.Text = "secret"
         Dim said = Ui.Run(Sub() Forms.Login.btnlogin.PerformClick())
