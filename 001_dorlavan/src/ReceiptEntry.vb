@@ -78,7 +78,7 @@ Public Class ReceiptEntry
             MsgBox("Data Saved", MsgBoxStyle.Information)
             tr.Commit()
         Catch ex As Exception
-            tr.Rollback() : MsgBox("Data Not Saved..," & (Err.Description).ToCharArray & "", MsgBoxStyle.Critical)
+            tr.Rollback() : MsgBox("Data Not Saved..," & Err.Description & "", MsgBoxStyle.Critical)
         End Try
     End Sub
     Private Sub pp_update()
@@ -99,7 +99,7 @@ Public Class ReceiptEntry
             ' txtid.
             PP_ClearAll()
         Catch ex As Exception
-            MsgBox("Data Not Saved..," & (Err.Description).ToCharArray & "", MsgBoxStyle.Critical)
+            MsgBox("Data Not Saved..," & Err.Description & "", MsgBoxStyle.Critical)
         End Try
 
     End Sub
@@ -245,9 +245,9 @@ Public Class ReceiptEntry
     End Sub
     Private Sub txtmobile_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtmobile.KeyPress
         ' And binds tighter than Or, so the no-existing-separator test applies only to "." and
-        ' ",". Digits and backspace (8) are always accepted. For example, after "98." a "," is
+        ' ",". Digits and backspace are always accepted. For example, after "98." a "," is
         ' rejected.
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = 8 Or
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = Keys.Back Or
            (e.KeyChar = "." Or e.KeyChar = ",") And
            sender.Text.IndexOf(".") = -1 And
            sender.Text.IndexOf(",") = -1)

@@ -56,7 +56,7 @@ Public Class autorefrange
             txtheaderid.Clear()
 
         Catch ex As Exception
-            MsgBox("Data Not Saved..," & Err.Description.ToCharArray & "", MsgBoxStyle.Critical)
+            MsgBox("Data Not Saved..," & Err.Description & "", MsgBoxStyle.Critical)
         End Try
     End Sub
 #End Region
@@ -85,7 +85,7 @@ Public Class autorefrange
             daS.UpdateCommand.ExecuteNonQuery()
             MsgBox("Data Updated Successfully", MsgBoxStyle.Information)
         Catch ex As Exception
-            MsgBox("Data Not Saved..," & Err.Description.ToCharArray & "", MsgBoxStyle.Critical)
+            MsgBox("Data Not Saved..," & Err.Description & "", MsgBoxStyle.Critical)
         End Try
     End Sub
 #End Region

@@ -124,7 +124,7 @@ Partial Public Class frmProductEntry
                 da.InsertCommand.Parameters.AddWithValue("@price", txtprice.Text)
                 ' The check state is stored as its numeric text: 0 unchecked, 1 checked, 2
                 ' indeterminate. The loader assigns that text straight back to CheckState.
-                da.InsertCommand.Parameters.AddWithValue("@newpage", CStr(CInt(cbnewpage.CheckState)))
+                da.InsertCommand.Parameters.AddWithValue("@newpage", CStr(cbnewpage.CheckState))
                 Dim returnValue As Object = da.InsertCommand.ExecuteScalar()
                 oldOrderId1 = returnValue.ToString
                 ' Storing the new id sends later saves down the update path. The suggestion and
@@ -140,7 +140,7 @@ Partial Public Class frmProductEntry
                 da.UpdateCommand.Parameters.AddWithValue("@type", cmbtype.SelectedValue.ToString)
                 da.UpdateCommand.Parameters.AddWithValue("@price", txtprice.Text)
                 da.UpdateCommand.Parameters.AddWithValue("@hsn", txthsn.Text)
-                da.UpdateCommand.Parameters.AddWithValue("@newpage", CStr(CInt(cbnewpage.CheckState)))
+                da.UpdateCommand.Parameters.AddWithValue("@newpage", CStr(cbnewpage.CheckState))
                 da.UpdateCommand.Parameters.AddWithValue("@testid", txtid.Text)
                 da.UpdateCommand.ExecuteNonQuery()
 

@@ -169,7 +169,7 @@ Partial Public Class frmSalesInvoiceEntry
             txttremark.Clear()
             txttmode.ResetText()
         Catch ex As Exception
-            MsgBox("Data Not Saved..," & New String(Err.Description) & "", MsgBoxStyle.Critical)
+            MsgBox("Data Not Saved..," & Err.Description & "", MsgBoxStyle.Critical)
         End Try
 
 
@@ -205,7 +205,7 @@ Partial Public Class frmSalesInvoiceEntry
             txttmode.ResetText()
             txttremark.Clear()
         Catch ex As Exception
-            MsgBox("Data Not Saved..," & New String(Err.Description) & "", MsgBoxStyle.Critical)
+            MsgBox("Data Not Saved..," & Err.Description & "", MsgBoxStyle.Critical)
         End Try
 
     End Sub

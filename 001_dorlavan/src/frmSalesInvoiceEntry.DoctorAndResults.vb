@@ -460,7 +460,7 @@ Partial Public Class frmSalesInvoiceEntry
 
         Catch ex As Exception
             tr.Rollback()
-            MsgBox("Data Not Saved..," & New String(Err.Description.ToCharArray()) & "", MsgBoxStyle.Critical)
+            MsgBox("Data Not Saved..," & Err.Description & "", MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -481,37 +481,37 @@ Partial Public Class frmSalesInvoiceEntry
 #Region "ENTER"
 
     Private Sub txtfather_KeyDown(sender As Object, e As KeyEventArgs) Handles txtfather.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             cmbsex.Focus()
         End If
     End Sub
 
     Private Sub cmbtitle_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbtitle.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtname.Focus()
         End If
     End Sub
 
     Private Sub txtmobile_KeyDown(sender As Object, e As KeyEventArgs) Handles txtmobile.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtaddress.Focus()
         End If
     End Sub
 
     Private Sub txtaddress_KeyDown(sender As Object, e As KeyEventArgs) Handles txtaddress.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtdoctor.Focus()
         End If
     End Sub
 
     Private Sub cmbsex_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbsex.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtage.Focus()
         End If
     End Sub
 
     Private Sub cmbdmy_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbdmy.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtmobile.Focus()
         End If
     End Sub

@@ -128,8 +128,7 @@ Partial Public Class frmSalesInvoiceEntry
     Private Sub txtaddpack_Click(sender As Object, e As EventArgs) Handles txtaddpack.Click
 
         Dim total As Decimal
-        ' A State of 0 is ConnectionState.Closed.
-        If con.State = 0 Then
+        If con.State = ConnectionState.Closed Then
             PP_Create_Connection()
         End If
 

@@ -396,7 +396,7 @@ Partial Public Class frmSalesInvoiceEntry
             Next
         Catch ex As Exception
             tran.Rollback()
-            MsgBox("Data Not Saved..," + New String(Err.Description.ToCharArray()) + "", MsgBoxStyle.Critical)
+            MsgBox("Data Not Saved..," + Err.Description + "", MsgBoxStyle.Critical)
         End Try
     End Sub
 

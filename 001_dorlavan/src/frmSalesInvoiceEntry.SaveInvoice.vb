@@ -245,7 +245,7 @@ Partial Public Class frmSalesInvoiceEntry
         Catch ex As Exception
             ' This undoes the new patient, the header and any detail rows written in this call.
             tran.Rollback()
-            MsgBox("Data Not Saved..," & New String(Err.Description.ToCharArray) & "", MsgBoxStyle.Critical)
+            MsgBox("Data Not Saved..," & Err.Description & "", MsgBoxStyle.Critical)
 
         End Try
     End Sub

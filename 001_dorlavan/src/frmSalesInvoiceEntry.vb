@@ -213,28 +213,28 @@ Partial Public Class frmSalesInvoiceEntry
     End Sub
 
     Private Sub TextBox9_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtmobile.KeyPress
-        ' Allows digits, backspace (code 8), and one '.' or ',' only while the text has neither.
+        ' Allows digits, backspace, and one '.' or ',' only while the text has neither.
         ' And binds tighter than Or, so the separator rule applies only to those two characters.
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = 8 Or ((e.KeyChar = ".") Or (e.KeyChar = ",")) And (sender.Text.IndexOf(".") = -1 And sender.Text.IndexOf(",") = -1))
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = Keys.Back Or ((e.KeyChar = ".") Or (e.KeyChar = ",")) And (sender.Text.IndexOf(".") = -1 And sender.Text.IndexOf(",") = -1))
     End Sub
 
     Private Sub txtqty_KeyPress(sender As Object, e As KeyPressEventArgs)
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = 8 Or ((e.KeyChar = ".") Or (e.KeyChar = ",")) And (sender.Text.IndexOf(".") = -1 And sender.Text.IndexOf(",") = -1))
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = Keys.Back Or ((e.KeyChar = ".") Or (e.KeyChar = ",")) And (sender.Text.IndexOf(".") = -1 And sender.Text.IndexOf(",") = -1))
 
     End Sub
     Private Sub txtprice_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtprice.KeyPress
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = 8 Or ((e.KeyChar = ".") Or (e.KeyChar = ",")) And (sender.Text.IndexOf(".") = -1 And sender.Text.IndexOf(",") = -1))
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = Keys.Back Or ((e.KeyChar = ".") Or (e.KeyChar = ",")) And (sender.Text.IndexOf(".") = -1 And sender.Text.IndexOf(",") = -1))
 
     End Sub
 
 
     Private Sub txtdiscountper_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtdiscountper.KeyPress
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = 8 Or ((e.KeyChar = ".") Or (e.KeyChar = ",")) And (sender.Text.IndexOf(".") = -1 And sender.Text.IndexOf(",") = -1))
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = Keys.Back Or ((e.KeyChar = ".") Or (e.KeyChar = ",")) And (sender.Text.IndexOf(".") = -1 And sender.Text.IndexOf(",") = -1))
 
     End Sub
 
     Private Sub txtpayment_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtpaidamount_main.KeyPress
-        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = 8 Or ((e.KeyChar = ".") Or (e.KeyChar = ",")) And (sender.Text.IndexOf(".") = -1 And sender.Text.IndexOf(",") = -1))
+        e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = Keys.Back Or ((e.KeyChar = ".") Or (e.KeyChar = ",")) And (sender.Text.IndexOf(".") = -1 And sender.Text.IndexOf(",") = -1))
 
     End Sub
     Private Sub txtname_Leave(sender As Object, e As EventArgs) Handles txtname.Leave
