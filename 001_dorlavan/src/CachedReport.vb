@@ -53,8 +53,7 @@ Public Class CachedReport
     End Function
 
     Public Overridable Function GetCustomizedCacheKey(request As RequestContext) As String Implements ICachedReport.GetCustomizedCacheKey
-        Dim key As String = Nothing
         ' Always Nothing; the request never varies the cache key.
-        Return key
+        Return Nothing
     End Function
 End Class

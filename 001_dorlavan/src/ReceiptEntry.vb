@@ -59,8 +59,6 @@ Public Class ReceiptEntry
                 ' tblreceipt also holds the invoice payments (theaderid, tamount, ...), so the
                 ' client receipt names its own columns: client, amount, mode, date.
                 Dim sql As String = "insert into tblreceipt (client_id,amount,mode,[date]) values(@clientid,@amount,@mode,@date)"
-                Dim lsId As Object
-                Dim invid As String
                 ' The batch returns the identity of the inserted row, so ExecuteScalar yields the
                 ' new rh_id rather than a row count.
                 sql = sql & "select scope_identity()"
@@ -69,11 +67,9 @@ Public Class ReceiptEntry
                 da.InsertCommand.Parameters.AddWithValue("@amount", txtamount.Text)
                 da.InsertCommand.Parameters.AddWithValue("@mode", cmbmode.Text)
                 da.InsertCommand.Parameters.AddWithValue("@date", s)
-                lsId = da.InsertCommand.ExecuteScalar
-                invid = lsId.ToString
                 ' A filled txtid sends the next Save click to pp_update, so pressing Save twice
                 ' edits this receipt instead of inserting another.
-                txtid.Text = invid
+                txtid.Text = da.InsertCommand.ExecuteScalar.ToString
             End If
             MsgBox("Data Saved", MsgBoxStyle.Information)
             tr.Commit()
@@ -104,9 +100,7 @@ Public Class ReceiptEntry
 
     End Sub
     Private Function PP_Validation() As Boolean
-        Dim valstatus As Boolean = True
-
-        Return valstatus
+        Return True
     End Function
     ''' <summary>
     ''' Colours the control pink and focuses it when its text fails the check, and resets it to

@@ -18,7 +18,6 @@ Public Class agentrefreport
     ''' Sums invoices per referring doctor and referral rate.
     ''' </summary>
     Sub PP_filldetails_refsum()
-        Dim ds As DataSet
         Dim da As New SqlDataAdapter
         Dim dt As New DataTable
         Dim query As String
@@ -26,12 +25,9 @@ Public Class agentrefreport
         Dim stQuerycond2 As String 'For Operator
         Dim stQuerycond3 As String 'For Modality
         Dim stQuerycond4 As String 'For Test
-        Dim sd1 As String ' sd dates from the picker in yyyy-MM-dd format
-        Dim st As String ' st dates from the picker in yyyy-MM-dd format
-        Dim sdt As Date = Me.dtp1.Value
-        sd1 = sdt.ToString("yyyy-MM-dd")
-        Dim dt1 As Date = Me.dtp2.Value
-        st = dt1.ToString("yyyy-MM-dd")
+        ' The pickers' dates in yyyy-MM-dd format
+        Dim fromdate As String = Me.dtp1.Value.ToString("yyyy-MM-dd")
+        Dim todate As String = Me.dtp2.Value.ToString("yyyy-MM-dd")
 
         stQuerycond1 = ""
         stQuerycond2 = ""
@@ -43,7 +39,7 @@ Public Class agentrefreport
 
         query = "select b.docname,b.f1 as per,count(total) as [no],sum(subtotal) as total,sum(othercharges) as outs,sum(discount) as discount,sum(paidamount) as paid " & _
                 "from tblSalesInvoiceHeader a,tbldoctor b where a.refby=b.docid and convert(date, a.edate, 105) " & _
-                "between '" & sd1 & "' and '" & st & "' " & stQuerycond1 & stQuerycond2 & stQuerycond3 & stQuerycond4 & _
+                "between '" & fromdate & "' and '" & todate & "' " & stQuerycond1 & stQuerycond2 & stQuerycond3 & stQuerycond4 & _
                 " group by b.docname,b.f1 order by docname"
 
         da.SelectCommand = New SqlCommand(query, GlobalValues.con)
@@ -74,7 +70,6 @@ Public Class agentrefreport
     End Sub
 
     Sub PP_filldetails_refdetail()
-        Dim ds As DataSet
         Dim da As New SqlDataAdapter
         Dim dt As New DataTable
         Dim query As String
@@ -82,14 +77,10 @@ Public Class agentrefreport
         Dim stQuerycond2 As String 'For Operator
         Dim stQuerycond3 As String 'For Modality
         Dim stQuerycond4 As String 'For Test
-        Dim sd1 As String ' sd dates from the picker in yyyy-MM-dd format
-        Dim st As String ' st dates from the picker in yyyy-MM-dd format
-        Dim sdt As Date = Me.dtp1.Value
         ' Builds yyyy-MM-dd, e.g. 5 March 2024 gives "2024-03-05", which SQL Server reads as a
         ' date the same way under any session date format.
-        sd1 = sdt.ToString("yyyy-MM-dd")
-        Dim dt1 As Date = Me.dtp2.Value
-        st = dt1.ToString("yyyy-MM-dd")
+        Dim fromdate As String = Me.dtp1.Value.ToString("yyyy-MM-dd")
+        Dim todate As String = Me.dtp2.Value.ToString("yyyy-MM-dd")
 
         stQuerycond1 = ""
         stQuerycond2 = ""
@@ -109,8 +100,8 @@ Public Class agentrefreport
                 "STUFF((SELECT '; ' + x.productname FROM tblSalesInvoiceDetails x WHERE b.id=x.headerid FOR XML PATH('')), 1, 1, '') [Test Name]" & _
                 ",b.Total,b.Total,b.subtotal,b.othercharges,b.paidamount,b.discount,c.docname,c.f1,(b.Total/100*c.f1) as [refamt],d.Userid,e.agname " & _
                 "from tblclient a,tblsalesinvoiceheader b, tbldoctor c, tbluser d,tblagent e where b.hosgroup=e.agid and a.clientid=b.clientid and b.refby=c.docid and b.userid=d.id and convert(date, b.edate, 105) " & _
-                "between '" & sd1 & "' and " & _
-                "'" & st & "' " & stQuerycond1 & stQuerycond2 & stQuerycond3 & stQuerycond4 & " order by b.id asc"
+                "between '" & fromdate & "' and " & _
+                "'" & todate & "' " & stQuerycond1 & stQuerycond2 & stQuerycond3 & stQuerycond4 & " order by b.id asc"
 
         da.SelectCommand = New SqlCommand(query, GlobalValues.con)
         If Me.CheckBox1.Checked = True Then

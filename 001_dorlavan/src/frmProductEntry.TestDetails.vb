@@ -94,7 +94,7 @@ Partial Public Class frmProductEntry
         PP_DGVAutoResize_Global(dgv)
     End Sub
     Private Sub PP_SaveHeader_And_Details()
-        Dim oldOrderId1, heading As String
+        Dim oldOrderId1 As String
         Dim ins_str, val1, val2, val3, val4, val5, min, max, mf, testcode, method As String
         Dim da As New SqlDataAdapter
         ' Every command run before Commit must be given this transaction. SqlClient rejects
@@ -125,8 +125,7 @@ Partial Public Class frmProductEntry
                 ' The check state is stored as its numeric text: 0 unchecked, 1 checked, 2
                 ' indeterminate. The loader assigns that text straight back to CheckState.
                 da.InsertCommand.Parameters.AddWithValue("@newpage", CStr(cbnewpage.CheckState))
-                Dim returnValue As Object = da.InsertCommand.ExecuteScalar()
-                oldOrderId1 = returnValue.ToString
+                oldOrderId1 = da.InsertCommand.ExecuteScalar().ToString
                 ' Storing the new id sends later saves down the update path. The suggestion and
                 ' reference-range links also refuse to work while txtid is empty.
                 txtid.Text = oldOrderId1
@@ -438,7 +437,7 @@ Partial Public Class frmProductEntry
 
     Private Sub PP_Save_Sugg()
         Dim da As New SqlDataAdapter
-        Dim test, tcode, sc, rrname, rrsc, rrid, hi, low, abn As String
+        Dim test, tcode, sc, abn As String
         Dim tran As SqlTransaction = con.BeginTransaction
         Dim ins_str As String
 
@@ -483,7 +482,7 @@ Partial Public Class frmProductEntry
     End Sub
     Private Sub PP_Save_Rrange()
         Dim da As New SqlDataAdapter
-        Dim test, tcode, sc, rrname, rrsc, rrid, hi, low, abn As String
+        Dim tcode, rrname, rrsc, hi, low As String
         Dim tran As SqlTransaction = con.BeginTransaction
         Dim ins_str As String
 

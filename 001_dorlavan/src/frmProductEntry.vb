@@ -37,10 +37,8 @@ Partial Public Class frmProductEntry
     Private Sub pp_save()
         Dim da As New SqlClient.SqlDataAdapter
         Dim sql As String
-        Dim chk As Boolean
 
-        chk = PP_Validation()
-        If chk = False Then Exit Sub
+        If PP_Validation() = False Then Exit Sub
         Dim dt As New DataTable
         ' Doubling single quotes lets a name such as O'Brien match literally inside the quoted SQL
         ' literal.
@@ -84,9 +82,7 @@ Partial Public Class frmProductEntry
     Private Sub pp_update()
         Dim da As New SqlClient.SqlDataAdapter
         Dim sql As String
-        Dim chk As Boolean
-        chk = PP_Validation()
-        If chk = False Then Exit Sub
+        If PP_Validation() = False Then Exit Sub
         ' txtchk holds the name as loaded, so a row matching an unchanged name would be this
         ' product itself. For example, a product loaded as "CBC" whose price is edited skips the
         ' check. Renaming it to an existing name is rejected.

@@ -299,7 +299,7 @@ Partial Public Class frmSalesInvoiceEntry
     Private Sub PP_Delete(ByVal id As String)
         Dim da As New SqlDataAdapter
         Try
-            Dim str As String = ("delete from tblreceipt where rh_id=@rh_id")
+            Dim str As String = "delete from tblreceipt where rh_id=@rh_id"
             da.DeleteCommand = New SqlCommand(str, con)
             da.DeleteCommand.Parameters.AddWithValue("@rh_id", id)
             da.DeleteCommand.ExecuteNonQuery()

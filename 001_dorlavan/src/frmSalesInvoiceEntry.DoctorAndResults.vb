@@ -422,17 +422,10 @@ Partial Public Class frmSalesInvoiceEntry
             txtsubtotal.Text = sum
             ' CDate throws on text it can't parse. That happens before any update, and the Catch
             ' rolls back.
-            Dim d11 As Date = CDate(txtdate.Text)
-            Dim TestDateString11 As String = d11.ToString("yyyy-MM-dd HH:mm:ss")
-
+            Dim edate As Date = CDate(txtdate.Text)
             Dim ddate As Date = CDate(txtddate.Text)
-            Dim ddateString As String = ddate.ToString("yyyy-MM-dd HH:mm:ss")
-
             Dim udate As Date = CDate(txtupdatedon.Text)
-            Dim udateString As String = udate.ToString("yyyy-MM-dd HH:mm:ss")
 
-            Dim dtp As New DataTable
-            Dim dap As New SqlDataAdapter
             Dim updateq As String = "update tblSalesInvoiceHeader set disper=@disper,othercharges=@othercharges,paidamount=@paidamount,subtotal=@subtotal,discount=@discount,total=@total,balance='0',due=@due where id=@id"
             daH.UpdateCommand = New SqlCommand(updateq, con, tr)
             daH.UpdateCommand.Parameters.AddWithValue("@disper", txtdiscountper.Text)

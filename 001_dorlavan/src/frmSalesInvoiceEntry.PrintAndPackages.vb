@@ -143,8 +143,7 @@ Partial Public Class frmSalesInvoiceEntry
             MsgBox("Update Available, Please contact Admin")
             Exit Sub
         End If
-        Dim valid As Boolean = PP_Validation()
-        If valid = False Then Exit Sub
+        If PP_Validation() = False Then Exit Sub
 
         Dim dt As New DataTable
         Dim da As New SqlDataAdapter
@@ -181,9 +180,6 @@ Partial Public Class frmSalesInvoiceEntry
         'Detail
         Try
 
-            Dim datestring As String
-            Dim dat As Date = System.DateTime.Now()
-            datestring = dat.Month.ToString & "/" & dat.Day.ToString & "/" & dat.Year.ToString
             Dim testids As String() = txtpackagetest.Text.Split(","c)
             Dim testidParams As New List(Of String)
             Dim insertCmd As New SqlCommand()

@@ -316,8 +316,7 @@ Partial Public Class frmSalesInvoiceEntry
                     .AddWithValue("@comment", txtcomment.Text)
                     .AddWithValue("@newpage", CStr(cbnewpage.CheckState))
                 End With
-                Dim i As Object = da.InsertCommand.ExecuteScalar
-                repid = i.ToString
+                repid = da.InsertCommand.ExecuteScalar.ToString
             Else
                 str = "update tblreportheader set heading=@heading,method=@method" & _
                 ",comment=@comment,repdate=@repdate,newpage=@newpage where reid=@reid"

@@ -118,10 +118,8 @@ Partial Public Class frmSalesInvoiceEntry
             Dim clientid As String
             ' CDate parses the text using the current culture. The result is then sent as a fixed
             ' yyyy-MM-dd HH:mm:ss string; a text that is no date rolls the transaction back.
-            Dim dtt As Date = CDate(txtdate.Text)
-            Dim sdate As String = dtt.ToString("yyyy-MM-dd HH:mm:ss")
-            Dim dttd As Date = CDate(txtddate.Text)
-            Dim sdated As String = dttd.ToString("yyyy-MM-dd HH:mm:ss")
+            Dim sdate As String = CDate(txtdate.Text).ToString("yyyy-MM-dd HH:mm:ss")
+            Dim sdated As String = CDate(txtddate.Text).ToString("yyyy-MM-dd HH:mm:ss")
             Dim upd As String = CDate(txtupdatedon.Text).ToString("yyyy-MM-dd HH:mm:ss")
             ' An empty client id means a new patient. The patient is inserted inside the same
             ' transaction, so a later failure also rolls back this row.
@@ -143,8 +141,7 @@ Partial Public Class frmSalesInvoiceEntry
                 det.InsertCommand.Parameters.AddWithValue("@title", cmbtitle.Text)
                 det.InsertCommand.Parameters.AddWithValue("@father", txtfather.Text)
                 det.InsertCommand.Parameters.AddWithValue("@upid", txtupid.Text)
-                Dim rr As Object = det.InsertCommand.ExecuteScalar()
-                clientid = rr.ToString
+                clientid = det.InsertCommand.ExecuteScalar().ToString
             Else
                 clientid = txtclientid.Text
             End If
@@ -179,8 +176,7 @@ Partial Public Class frmSalesInvoiceEntry
                 det.InsertCommand.Parameters.AddWithValue("@user", MDIParent1.Label2.Text)
                 det.InsertCommand.Parameters.AddWithValue("@hosgroup", txtagid.Text)
                 det.InsertCommand.Parameters.AddWithValue("@refby", txtdocid.Text)
-                Dim nid As Object = det.InsertCommand.ExecuteScalar()
-                mainid = nid.ToString
+                mainid = det.InsertCommand.ExecuteScalar().ToString
 
             Else
                 Dim query As String = "update tblSalesInvoiceHeader set invno=@invno,clientid=@clientid,edate=@edate" & _
