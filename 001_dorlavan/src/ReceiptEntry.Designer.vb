@@ -40,7 +40,7 @@ Partial Class ReceiptEntry
         Me.txtbalamt = New System.Windows.Forms.TextBox()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.btnnew = New System.Windows.Forms.Button()
-        Me.lstproduct = New System.Windows.Forms.ListView()
+        Me.lstclient = New System.Windows.Forms.ListView()
         Me.id = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
         Me.Name1 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
         Me.Mobile = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
@@ -256,7 +256,7 @@ Partial Class ReceiptEntry
         Me.Panel1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel1.Controls.Add(Me.btnnew)
-        Me.Panel1.Controls.Add(Me.lstproduct)
+        Me.Panel1.Controls.Add(Me.lstclient)
         Me.Panel1.Controls.Add(Me.Label2)
         Me.Panel1.Controls.Add(Me.btngetamt)
         Me.Panel1.Controls.Add(Me.btnnewold)
@@ -305,20 +305,20 @@ Partial Class ReceiptEntry
         Me.btnnew.Text = "New"
         Me.btnnew.UseVisualStyleBackColor = False
         '
-        'lstproduct
+        'lstclient
         '
-        Me.lstproduct.BackColor = System.Drawing.SystemColors.InactiveCaption
-        Me.lstproduct.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.id, Me.Name1, Me.Mobile})
-        Me.lstproduct.Font = New System.Drawing.Font("Calibri", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lstproduct.FullRowSelect = True
-        Me.lstproduct.GridLines = True
-        Me.lstproduct.Location = New System.Drawing.Point(93, 97)
-        Me.lstproduct.Name = "lstproduct"
-        Me.lstproduct.Size = New System.Drawing.Size(309, 141)
-        Me.lstproduct.TabIndex = 471
-        Me.lstproduct.UseCompatibleStateImageBehavior = False
-        Me.lstproduct.View = System.Windows.Forms.View.Details
-        Me.lstproduct.Visible = False
+        Me.lstclient.BackColor = System.Drawing.SystemColors.InactiveCaption
+        Me.lstclient.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.id, Me.Name1, Me.Mobile})
+        Me.lstclient.Font = New System.Drawing.Font("Calibri", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lstclient.FullRowSelect = True
+        Me.lstclient.GridLines = True
+        Me.lstclient.Location = New System.Drawing.Point(93, 97)
+        Me.lstclient.Name = "lstclient"
+        Me.lstclient.Size = New System.Drawing.Size(309, 141)
+        Me.lstclient.TabIndex = 471
+        Me.lstclient.UseCompatibleStateImageBehavior = False
+        Me.lstclient.View = System.Windows.Forms.View.Details
+        Me.lstclient.Visible = False
         '
         'id
         '
@@ -541,7 +541,7 @@ Partial Class ReceiptEntry
     Friend WithEvents txtname As System.Windows.Forms.TextBox
     Friend WithEvents btnnewold As System.Windows.Forms.Button
     Friend WithEvents txtclientid As System.Windows.Forms.TextBox
-    Friend WithEvents lstproduct As System.Windows.Forms.ListView
+    Friend WithEvents lstclient As System.Windows.Forms.ListView
     Friend WithEvents id As System.Windows.Forms.ColumnHeader
     Friend WithEvents Name1 As System.Windows.Forms.ColumnHeader
     Friend WithEvents Mobile As System.Windows.Forms.ColumnHeader

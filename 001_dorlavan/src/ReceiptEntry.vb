@@ -127,7 +127,7 @@ Public Class ReceiptEntry
         txtamount.Clear()
         cmbmode.SelectedIndex = -1
         cmbmode.ResetText()
-        lstproduct.Visible = False
+        lstclient.Visible = False
         btngetamt.Visible = True
         btnsave.Text = "save"
         PP_Billno()
@@ -142,7 +142,7 @@ Public Class ReceiptEntry
         ' A name typed over a picked one drops its id, so the client is picked again.
         If ActiveControl Is txtname Then txtclientid.Clear()
         Dim str As String
-        lstproduct.Items.Clear()
+        lstclient.Items.Clear()
         Dim dt As DataTable = New DataTable
         ' "--Select--" is treated like an empty box and lists all clients.
         If txtname.Text <> "" And txtname.Text <> "--Select--" Then
@@ -152,7 +152,7 @@ Public Class ReceiptEntry
             daH.SelectCommand.Parameters.AddWithValue("@name", txtname.Text.Trim)
             daH.Fill(dt)
             If dt.Rows.Count > 0 Then
-                With lstproduct
+                With lstclient
                     For i As Integer = 0 To dt.Rows.Count - 1
                         ' The item text holds clientid in a zero-width column. The double-click
                         ' and Enter handlers copy it into txtclientid.
@@ -161,9 +161,9 @@ Public Class ReceiptEntry
                         .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("mobile")))
                     Next
                 End With
-                lstproduct.Visible = True
+                lstclient.Visible = True
             Else
-                lstproduct.Visible = False
+                lstclient.Visible = False
                 txtclientid.Clear()
                 txtmobile.ReadOnly = False
                 txtaddress.ReadOnly = False
@@ -178,16 +178,16 @@ Public Class ReceiptEntry
             daH.SelectCommand = New SqlClient.SqlCommand(sql, con)
             daH.Fill(dt)
             If dt.Rows.Count > 0 Then
-                With lstproduct
+                With lstclient
                     For i As Integer = 0 To dt.Rows.Count - 1
                         .Items.Add(CStr(dt.Rows(i).Item("clientid")), 0)
                         .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("clientname")))
                         .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("mobile")))
                     Next
                 End With
-                lstproduct.Visible = True
+                lstclient.Visible = True
             Else
-                lstproduct.Visible = False
+                lstclient.Visible = False
                 txtclientid.Clear()
                 txtmobile.ReadOnly = False
                 txtaddress.ReadOnly = False
@@ -201,24 +201,24 @@ Public Class ReceiptEntry
     Private Sub txtname_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtname.KeyDown
         ' Moving focus to the list and selecting its first item lets Enter pick a client without
         ' the mouse.
-        If e.KeyCode = Keys.Down And lstproduct.Items.Count > 0 Then
-            lstproduct.Focus()
-            lstproduct.Items.Item(0).Selected = True
+        If e.KeyCode = Keys.Down And lstclient.Items.Count > 0 Then
+            lstclient.Focus()
+            lstclient.Items.Item(0).Selected = True
         End If
     End Sub
 
     Private Sub txtname_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtname.Enter
-        lstproduct.Visible = True
+        lstclient.Visible = True
         PP_FillCName_Search()
     End Sub
     Private Sub PP_FillCName_Search()
-        lstproduct.Visible = True
-        lstproduct.Items.Clear()
+        lstclient.Visible = True
+        lstclient.Items.Clear()
         Dim dt As DataTable = New DataTable
         Dim sql As String = "select clientid, clientname, mobile from tblclient"
         dt = GetDataTable(sql, dt)
         If dt.Rows.Count > 0 Then
-            With lstproduct
+            With lstclient
                 For i As Integer = 0 To dt.Rows.Count - 1
                     .Items.Add(CStr(dt.Rows(i).Item("clientid")), 0)
                     .Items(.Items.Count - 1).SubItems.Add(UCase(dt.Rows(i).Item("clientname")))
@@ -248,8 +248,8 @@ Public Class ReceiptEntry
     End Sub
     Private Sub txtname_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtname.Leave
         ' The list stays visible when focus went to it, so the user can still make a choice.
-        If ActiveControl IsNot lstproduct AndAlso Not lstproduct.Contains(ActiveControl) Then
-            lstproduct.Visible = False
+        If ActiveControl IsNot lstclient AndAlso Not lstclient.Contains(ActiveControl) Then
+            lstclient.Visible = False
         End If
         Dim dt As DataTable = New DataTable
         ' Each subquery sums over all rows for the client. A client with no invoices or no
@@ -263,34 +263,34 @@ Public Class ReceiptEntry
             txtinvamt.Text = dt.Rows(0).Item("total").ToString
         End If
     End Sub
-    Private Sub lstproduct_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstproduct.MouseDoubleClick
-        If lstproduct.SelectedItems.Count = 0 Then Exit Sub
+    Private Sub lstclient_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstclient.MouseDoubleClick
+        If lstclient.SelectedItems.Count = 0 Then Exit Sub
         Dim item As ListViewItem
-        item = lstproduct.SelectedItems(0)
+        item = lstclient.SelectedItems(0)
         txtclientid.Text = item.Text
         txtname.Text = item.SubItems(1).Text
         txtmobile.Text = item.SubItems(2).Text
 
         item = Nothing
-        lstproduct.Visible = False
+        lstclient.Visible = False
         btnnewold.BackColor = Color.Green
         btnnewold.Text = "Old"
     End Sub
-    Private Sub lstproduct_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lstproduct.KeyDown
+    Private Sub lstclient_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lstclient.KeyDown
         If e.KeyCode = Keys.Enter Then
-            If lstproduct.SelectedItems.Count = 0 Then Exit Sub
+            If lstclient.SelectedItems.Count = 0 Then Exit Sub
             Dim item As ListViewItem
-            item = lstproduct.SelectedItems(0)
+            item = lstclient.SelectedItems(0)
             txtclientid.Text = item.Text
             txtname.Text = item.SubItems(1).Text
             txtmobile.Text = item.SubItems(2).Text
             item = Nothing
-            lstproduct.Visible = False
+            lstclient.Visible = False
             btnnewold.BackColor = Color.Green
             btnnewold.Text = "Old"
         End If
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btngetamt.Click
+    Private Sub btngetamt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btngetamt.Click
         Dim dt As DataTable = New DataTable
         ' Balance is invoiced minus received. For example, invoices of 1500 and receipts of 1000
         ' give 500. Only the receipt sum is wrapped in isnull, so a client with no invoices gets
@@ -308,7 +308,7 @@ Public Class ReceiptEntry
     ''' </summary>
     Sub pp_filldetails(ByVal id As String)
         Dim dt As DataTable = New DataTable
-        lstproduct.Visible = False
+        lstclient.Visible = False
         txtrecno.Visible = True
         Label10.Visible = True
         Dim str As String = "Select tblclient.clientid,tblclient.clientname,tblclient.adress,tblclient.mobile,tblreceipt.rh_id,tblreceipt.client_id,tblreceipt.amount,tblreceipt.mode from tblreceipt,tblclient where tblclient.clientid=tblreceipt.client_id and tblreceipt.rh_id =@id"
@@ -325,7 +325,7 @@ Public Class ReceiptEntry
             txtrecno.Text = dt.Rows(0).Item("rh_id").ToString
             txtamount.Text = dt.Rows(0).Item("amount").ToString
             cmbmode.Text = dt.Rows(0).Item("mode").ToString
-            lstproduct.Visible = False
+            lstclient.Visible = False
             btngetamt.Visible = False
             ' In edit mode the balance is not recalculated. PP_ClearAll shows the button again.
             txtbalamt.Text = "N/A"

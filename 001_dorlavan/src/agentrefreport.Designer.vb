@@ -30,7 +30,7 @@ Partial Class agentrefreport
         Me.CheckBox2 = New System.Windows.Forms.CheckBox()
         Me.cmbtest = New System.Windows.Forms.ComboBox()
         Me.cmbmodality = New System.Windows.Forms.ComboBox()
-        Me.cmbdoctor = New System.Windows.Forms.ComboBox()
+        Me.cmbagent = New System.Windows.Forms.ComboBox()
         Me.CheckBox4 = New System.Windows.Forms.CheckBox()
         Me.CheckBox3 = New System.Windows.Forms.CheckBox()
         Me.CheckBox1 = New System.Windows.Forms.CheckBox()
@@ -63,7 +63,7 @@ Partial Class agentrefreport
         Me.GroupBox1.Controls.Add(Me.CheckBox2)
         Me.GroupBox1.Controls.Add(Me.cmbtest)
         Me.GroupBox1.Controls.Add(Me.cmbmodality)
-        Me.GroupBox1.Controls.Add(Me.cmbdoctor)
+        Me.GroupBox1.Controls.Add(Me.cmbagent)
         Me.GroupBox1.Controls.Add(Me.CheckBox4)
         Me.GroupBox1.Controls.Add(Me.CheckBox3)
         Me.GroupBox1.Controls.Add(Me.CheckBox1)
@@ -138,15 +138,15 @@ Partial Class agentrefreport
         Me.cmbmodality.TabIndex = 9
         Me.cmbmodality.Visible = False
         '
-        'cmbdoctor
+        'cmbagent
         '
-        Me.cmbdoctor.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
-        Me.cmbdoctor.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
-        Me.cmbdoctor.FormattingEnabled = True
-        Me.cmbdoctor.Location = New System.Drawing.Point(96, 95)
-        Me.cmbdoctor.Name = "cmbdoctor"
-        Me.cmbdoctor.Size = New System.Drawing.Size(229, 26)
-        Me.cmbdoctor.TabIndex = 7
+        Me.cmbagent.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
+        Me.cmbagent.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
+        Me.cmbagent.FormattingEnabled = True
+        Me.cmbagent.Location = New System.Drawing.Point(96, 95)
+        Me.cmbagent.Name = "cmbagent"
+        Me.cmbagent.Size = New System.Drawing.Size(229, 26)
+        Me.cmbagent.TabIndex = 7
         '
         'CheckBox4
         '
@@ -233,7 +233,7 @@ Partial Class agentrefreport
     Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
     Friend WithEvents cmbtest As System.Windows.Forms.ComboBox
     Friend WithEvents cmbmodality As System.Windows.Forms.ComboBox
-    Friend WithEvents cmbdoctor As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbagent As System.Windows.Forms.ComboBox
     Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox

@@ -5,7 +5,7 @@ Public Class agentrefreport
     Private Sub agentrefreport_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Me.MdiParent = MDIParent1
         Me.FormBorderStyle = Windows.Forms.FormBorderStyle.Fixed3D
-        GlobalValues.PP_FillCombo(Me.cmbdoctor, "SELECT agid,agname FROM tblagent", "agname", "agid")
+        GlobalValues.PP_FillCombo(Me.cmbagent, "SELECT agid,agname FROM tblagent", "agname", "agid")
     End Sub
 
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs)
@@ -44,7 +44,7 @@ Public Class agentrefreport
 
         da.SelectCommand = New SqlCommand(query, GlobalValues.con)
         If Me.CheckBox1.Checked = True Then
-            da.SelectCommand.Parameters.AddWithValue("@docid", Convert.ToString(Me.cmbdoctor.SelectedValue))
+            da.SelectCommand.Parameters.AddWithValue("@docid", Convert.ToString(Me.cmbagent.SelectedValue))
         End If
         da.Fill(dt)
         If dt.Rows.Count <> 0 Then
@@ -87,7 +87,7 @@ Public Class agentrefreport
         stQuerycond3 = ""
         stQuerycond4 = ""
         If Me.CheckBox1.Checked = True Then
-            ' cmbdoctor holds agid values from tblagent, so this filters on the invoice's
+            ' cmbagent holds agid values from tblagent, so this filters on the invoice's
             ' hosgroup, not on refby.
             stQuerycond1 = "and e.agid=@agid"
         End If
@@ -106,7 +106,7 @@ Public Class agentrefreport
         da.SelectCommand = New SqlCommand(query, GlobalValues.con)
         If Me.CheckBox1.Checked = True Then
             ' With the box checked and no associate selected, the filter matches no invoice.
-            da.SelectCommand.Parameters.AddWithValue("@agid", Convert.ToString(Me.cmbdoctor.SelectedValue))
+            da.SelectCommand.Parameters.AddWithValue("@agid", Convert.ToString(Me.cmbagent.SelectedValue))
         End If
         da.Fill(dt)
         If dt.Rows.Count <> 0 Then

@@ -12,7 +12,7 @@ Public Class autorefrange
     ''' Fills cmbtestcode with val1 as the text and testcode as the value for the given header id.
     ''' Single quotes are doubled before being placed in the SQL string.
     ''' </summary>
-    Sub pp_1(ByVal id As String)
+    Sub PP_Fill_Testcodes(ByVal id As String)
         PP_FillCombo(cmbtestcode, "SELECT testcode,val1 FROM tbltestdetails where hid='" & Replace(id, "'", "''") & "'", "val1", "testcode")
     End Sub
 

@@ -94,7 +94,7 @@ Partial Public Class frmProductEntry
         PP_DGVAutoResize_Global(dgv)
     End Sub
     Private Sub PP_SaveHeader_And_Details()
-        Dim oldOrderId1 As String
+        Dim testid As String
         Dim ins_str, val1, val2, val3, val4, val5, min, max, mf, testcode, method As String
         Dim da As New SqlDataAdapter
         ' Every command run before Commit must be given this transaction. SqlClient rejects
@@ -125,10 +125,10 @@ Partial Public Class frmProductEntry
                 ' The check state is stored as its numeric text: 0 unchecked, 1 checked, 2
                 ' indeterminate. The loader assigns that text straight back to CheckState.
                 da.InsertCommand.Parameters.AddWithValue("@newpage", CStr(cbnewpage.CheckState))
-                oldOrderId1 = da.InsertCommand.ExecuteScalar().ToString
+                testid = da.InsertCommand.ExecuteScalar().ToString
                 ' Storing the new id sends later saves down the update path. The suggestion and
                 ' reference-range links also refuse to work while txtid is empty.
-                txtid.Text = oldOrderId1
+                txtid.Text = testid
             Else
                 ins_str = "update tbltestheader set heading=@heading,method=@method,comment=@comment,productname=@productname,type=@type,price=@price,hsn=@hsn,newpage=@newpage where testid=@testid"
                 da.UpdateCommand = New SqlCommand(ins_str, con, tran)
@@ -143,10 +143,10 @@ Partial Public Class frmProductEntry
                 da.UpdateCommand.Parameters.AddWithValue("@testid", txtid.Text)
                 da.UpdateCommand.ExecuteNonQuery()
 
-                oldOrderId1 = txtid.Text
+                testid = txtid.Text
                 ' Details are replaced, not merged: every row of this test is deleted and the grid
                 ' is inserted again in its current order. That is how removed rows and up/down
-                ' reordering reach the database. The delete reads txtid, which equals oldOrderId1
+                ' reordering reach the database. The delete reads txtid, which equals testid
                 ' on this path.
                 PP_delete_details(tran)
             End If
@@ -168,7 +168,7 @@ Partial Public Class frmProductEntry
                 ins_str = "insert into tbltestdetails ([hid],[val1],[val2],[val3],[val4],[val5],[min],[max],[mf],[testcode],[indv_method])"
                 ins_str = ins_str & " values(@hid,@val1,@val2,@val3,@val4,@val5,@min,@max,@mf,@testcode,@method)"
                 da.InsertCommand = New SqlCommand(ins_str, con, tran)
-                da.InsertCommand.Parameters.AddWithValue("@hid", If(oldOrderId1, ""))
+                da.InsertCommand.Parameters.AddWithValue("@hid", If(testid, ""))
                 da.InsertCommand.Parameters.AddWithValue("@val1", If(val1, ""))
                 da.InsertCommand.Parameters.AddWithValue("@val2", If(val2, ""))
                 da.InsertCommand.Parameters.AddWithValue("@val3", If(val3, ""))
@@ -214,13 +214,13 @@ Partial Public Class frmProductEntry
         If e.ColumnIndex = 1 Then
             dgv.Rows.Remove(dgv.Rows(e.RowIndex))
         ElseIf e.ColumnIndex = 2 Then
-            pp_1(dgv.Rows(e.RowIndex).Cells(11).Value)
+            PP_Fill_Sugg(dgv.Rows(e.RowIndex).Cells(11).Value)
             ' cmbtcode lists the test's codes by name: the row's code is its value
-            ppt(txtid.Text)
+            PP_Fill_Testcodes(txtid.Text)
             cmbtcode.SelectedValue = dgv.Rows(e.RowIndex).Cells(11).Value
             GroupBox3.Visible = True
         ElseIf e.ColumnIndex = 0 Then
-            pp_2(dgv.Rows(e.RowIndex).Cells(11).Value)
+            PP_Fill_Rrange(dgv.Rows(e.RowIndex).Cells(11).Value)
             cmbtestcode.Text = dgv.Rows(e.RowIndex).Cells(11).Value
             GroupBox4.Visible = True
         End If
@@ -305,7 +305,7 @@ Partial Public Class frmProductEntry
         End If
     End Sub
 
-    Public Sub ppt(ByVal id As String)
+    Public Sub PP_Fill_Testcodes(ByVal id As String)
         Dim da1 As New SqlDataAdapter
         Dim dt1 As New DataTable
         da1.SelectCommand = New SqlCommand("SELECT testcode,val1 FROM tbltestdetails where hid=@hid", con)
@@ -324,7 +324,7 @@ Partial Public Class frmProductEntry
         ' Suggestions and ranges are keyed on testid, so the header must be saved first.
         If txtid.Text = "" Then MsgBox("Error") : Exit Sub
 
-        ppt(txtid.Text)
+        PP_Fill_Testcodes(txtid.Text)
         GroupBox3.Visible = True
 
     End Sub
@@ -340,7 +340,7 @@ Partial Public Class frmProductEntry
     Private Sub LinkLabel7_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel7.LinkClicked
         If txtid.Text = "" Then MsgBox("Error") : Exit Sub
 
-        autorefrange.pp_1(txtid.Text)
+        autorefrange.PP_Fill_Testcodes(txtid.Text)
         autorefrange.Show()
     End Sub
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
@@ -362,8 +362,8 @@ Partial Public Class frmProductEntry
         End If
     End Sub
 
-#Region "Billing"
-    Private Sub pp_1(ByVal id As String)
+#Region "Suggestions and reference ranges"
+    Private Sub PP_Fill_Sugg(ByVal id As String)
         Dim da1 As SqlDataAdapter
 
         Dim dt1 As New DataTable
@@ -400,12 +400,12 @@ Partial Public Class frmProductEntry
         End If
 
     End Sub
-    Private Sub pp_2(ByVal id As String)
+    Private Sub PP_Fill_Rrange(ByVal id As String)
         Dim da1 As SqlDataAdapter
 
         Dim dt1 As New DataTable
         da1 = New SqlDataAdapter
-        ' Same order as in pp_1: unbind, empty the grid, then fill it by hand.
+        ' Same order as in PP_Fill_Sugg: unbind, empty the grid, then fill it by hand.
         dgvrr.DataSource = Nothing
         dgvrr.RowCount = 0
         Dim q As String
@@ -445,7 +445,7 @@ Partial Public Class frmProductEntry
 
             ' Only rows for the selected test code are deleted. Every grid row is then inserted
             ' under its own tcode cell, so the grid is expected to hold just that code's rows, as
-            ' pp_1 loads them.
+            ' PP_Fill_Sugg loads them.
             ins_str = "delete from tblsuggestions where testid=@testid and proid=@proid "
             da.DeleteCommand = New SqlCommand(ins_str, con, tran)
             da.DeleteCommand.Parameters.AddWithValue("@testid", txtid.Text)

@@ -333,7 +333,7 @@ Partial Public Class frmSalesInvoiceEntry
     ''' address editable.
     ''' </summary>
     Private Sub btnnewold_Click(sender As Object, e As EventArgs) Handles btnnewold.Click
-        lstproduct.Visible = False
+        lstclient.Visible = False
         Me.txtclientid.Clear()
         txtupid.Clear()
         txtmobile.ReadOnly = False

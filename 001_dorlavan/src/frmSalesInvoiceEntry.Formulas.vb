@@ -16,14 +16,14 @@ Partial Public Class frmSalesInvoiceEntry
         If txthsn.Text.ToLower = "cbc" Then
             ' The checkbox is shown only for panels that have formulas.
             cbformula.Visible = True
-            Dim abs As Decimal
+            Dim baso As Decimal
             Dim lym As Decimal
             Dim hct As Decimal
             Dim hb As Decimal
             Dim neu As Decimal
             Dim rbc As Decimal
             Dim wbc As Decimal
-            Dim cc As Decimal
+            Dim mono As Decimal
             ' The first pass only collects inputs, so row order does not matter for this panel.
             ' Keys absent from the grid stay zero.
             For Each r As DataGridViewRow In dgv2.Rows
@@ -41,9 +41,9 @@ Partial Public Class frmSalesInvoiceEntry
                     ElseIf r.Cells(9).Value = "lymp" Then
                         lym = Convert.ToDouble(r.Cells(4).Value)
                     ElseIf r.Cells(9).Value = "mono" Then
-                        cc = Convert.ToDouble(r.Cells(4).Value)
+                        mono = Convert.ToDouble(r.Cells(4).Value)
                     ElseIf r.Cells(9).Value = "baso" Then
-                        abs = Convert.ToDouble(r.Cells(4).Value)
+                        baso = Convert.ToDouble(r.Cells(4).Value)
                     End If
                 Catch ex As Exception
 
@@ -74,7 +74,7 @@ Partial Public Class frmSalesInvoiceEntry
                         ' Assigning to Integer drops the decimal and D2 pads to two digits. For
                         ' example, 60 + 30 + 6 + 1 leaves 3, shown as "03".
                         Dim i As Integer
-                        i = Math.Round(100 - (neu + lym + cc + abs), 1)
+                        i = Math.Round(100 - (neu + lym + mono + baso), 1)
                         r.Cells(4).Value = i.ToString("D2")
                     End If
                     If r.Cells(9).Value = "absneut" Then
@@ -86,15 +86,15 @@ Partial Public Class frmSalesInvoiceEntry
                         r.Cells(4).Value = Math.Round((wbc * lym / 100) / 1000, 1)
                     End If
                     If r.Cells(9).Value = "absmono" Then
-                        r.Cells(4).Value = Math.Round((wbc * cc / 100) / 1000, 1)
+                        r.Cells(4).Value = Math.Round((wbc * mono / 100) / 1000, 1)
                     End If
                     If r.Cells(9).Value = "abseosin" Then
                         ' The eosinophil percent is the remainder after the other four
                         ' differentials, as in the eosino row.
-                        r.Cells(4).Value = Math.Round((wbc * (100 - (neu + lym + cc + abs)) / 100) / 1000, 1)
+                        r.Cells(4).Value = Math.Round((wbc * (100 - (neu + lym + mono + baso)) / 100) / 1000, 1)
                     End If
                     If r.Cells(9).Value = "absbaso" Then
-                        r.Cells(4).Value = Math.Round((wbc * abs / 100) / 1000, 1)
+                        r.Cells(4).Value = Math.Round((wbc * baso / 100) / 1000, 1)
                     End If
                 Catch ex As Exception
 
@@ -107,10 +107,10 @@ Partial Public Class frmSalesInvoiceEntry
 
         If txthsn.Text.ToLower = "tcdc" Then
             cbformula.Visible = True
-            Dim abs As Decimal
+            Dim baso As Decimal
             Dim lym As Decimal
             Dim wbc As Decimal
-            Dim cc As Decimal
+            Dim mono As Decimal
             Dim neu As Decimal
 
             For Each r As DataGridViewRow In dgv2.Rows
@@ -122,9 +122,9 @@ Partial Public Class frmSalesInvoiceEntry
                     ElseIf r.Cells(9).Value = "lymp" Then
                         lym = Convert.ToDouble(r.Cells(4).Value)
                     ElseIf r.Cells(9).Value = "mono" Then
-                        cc = Convert.ToDouble(r.Cells(4).Value)
+                        mono = Convert.ToDouble(r.Cells(4).Value)
                     ElseIf r.Cells(9).Value = "baso" Then
-                        abs = Convert.ToDouble(r.Cells(4).Value)
+                        baso = Convert.ToDouble(r.Cells(4).Value)
                     End If
 
                 Catch ex As Exception
@@ -138,7 +138,7 @@ Partial Public Class frmSalesInvoiceEntry
                     If r.Cells(9).Value = "eosino" Then
                         ' Unlike the full count, this writes the number with one decimal, not as a
                         ' padded whole number.
-                        r.Cells(4).Value = Math.Round((100 - (neu + lym + cc + abs)), 1)
+                        r.Cells(4).Value = Math.Round((100 - (neu + lym + mono + baso)), 1)
                     End If
 
                     If r.Cells(9).Value = "absneut" Then
@@ -148,13 +148,13 @@ Partial Public Class frmSalesInvoiceEntry
                         r.Cells(4).Value = Math.Round((wbc * lym / 100) / 1000, 1)
                     End If
                     If r.Cells(9).Value = "absmono" Then
-                        r.Cells(4).Value = Math.Round((wbc * cc / 100) / 1000, 1)
+                        r.Cells(4).Value = Math.Round((wbc * mono / 100) / 1000, 1)
                     End If
                     If r.Cells(9).Value = "abseosin" Then
-                        r.Cells(4).Value = Math.Round((wbc * (100 - (neu + lym + cc + abs)) / 100) / 1000, 1)
+                        r.Cells(4).Value = Math.Round((wbc * (100 - (neu + lym + mono + baso)) / 100) / 1000, 1)
                     End If
                     If r.Cells(9).Value = "absbaso" Then
-                        r.Cells(4).Value = Math.Round((wbc * abs / 100) / 1000, 1)
+                        r.Cells(4).Value = Math.Round((wbc * baso / 100) / 1000, 1)
                     End If
                 Catch ex As Exception
 

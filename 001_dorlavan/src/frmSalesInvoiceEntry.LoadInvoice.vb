@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 Partial Public Class frmSalesInvoiceEntry
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents lststudent As System.Windows.Forms.ListView
+    Friend WithEvents lsttest As System.Windows.Forms.ListView
     Friend WithEvents txtupdatedon As System.Windows.Forms.DateTimePicker
 
     Public Sub PP_Filldetails(ByVal id As String)
@@ -51,7 +51,7 @@ Partial Public Class frmSalesInvoiceEntry
             Me.cmbstatus.Text = dt.Rows(0).Item("status").ToString()
             Me.txtupdatedon.Text = dt.Rows(0).Item("updatedate").ToString()
             Me.chktotaldiscount.Checked = True
-            lstproduct.Visible = False
+            lstclient.Visible = False
             lstdoctor.Visible = False
             lstagent.Visible = False
             ' Clearing both grids stops a reload from appending to the previous invoice's lines.
@@ -142,7 +142,7 @@ Partial Public Class frmSalesInvoiceEntry
             Me.cmbstatus.Text = dt.Rows(0).Item("status").ToString()
             Me.txtupdatedon.Text = dt.Rows(0).Item("updatedate").ToString()
             Me.chktotaldiscount.Checked = True
-            lstproduct.Visible = False
+            lstclient.Visible = False
             lstdoctor.Visible = False
             lstagent.Visible = False
             dgv.RowCount = 0
@@ -269,11 +269,11 @@ Partial Public Class frmSalesInvoiceEntry
     ''' </summary>
     Private Sub txtproduct_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtproduct.Enter
         GroupBox2.Visible = True
-        PP_FillStudentName_Search()
+        PP_FillTestName_Search()
     End Sub
-    Private Sub PP_FillStudentName_Search()
-        lststudent.Visible = True
-        lststudent.Items.Clear()
+    Private Sub PP_FillTestName_Search()
+        lsttest.Visible = True
+        lsttest.Items.Clear()
         Dim str As String
         Dim dt As New DataTable
 
@@ -282,7 +282,7 @@ Partial Public Class frmSalesInvoiceEntry
         str = "select top 20 testid,productname,price,hsn from tbltestheader"
         dt = GetDataTable(str, dt)
         If dt.Rows.Count > 0 Then
-            With lststudent
+            With lsttest
                 For i = 0 To dt.Rows.Count - 1
                     ' Each item shows the test id with image index 0. Name and price are added as
                     ' upper-case sub-items, in that column order.
@@ -297,10 +297,10 @@ Partial Public Class frmSalesInvoiceEntry
     Private Sub txtproduct_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtproduct.KeyDown
         ' Down moves focus into the list and selects its first item. The count check keeps
         ' Items(0) from failing on an empty list.
-        If e.KeyCode = Keys.Down And lststudent.Items.Count > 0 Then
-            lststudent.Focus()
-            lststudent.Items(0).Selected = True
-            lststudent.Items(0).Focused = True
+        If e.KeyCode = Keys.Down And lsttest.Items.Count > 0 Then
+            lsttest.Focus()
+            lsttest.Items(0).Selected = True
+            lsttest.Items(0).Focused = True
         End If
         If e.KeyCode = Keys.Enter Then
             Dim str As String
@@ -315,9 +315,9 @@ Partial Public Class frmSalesInvoiceEntry
                 txtproduct.Text = dt.Rows(0)("productname").ToString
                 txtdesc.Text = dt.Rows(0)("type").ToString
                 txtprice.Text = dt.Rows(0)("price").ToString
-                ' Button1_Click runs while the four test fields still hold the found values. They
+                ' btnadd_Click runs while the four test fields still hold the found values. They
                 ' are cleared only after it returns.
-                Button1_Click(sender, e)
+                btnadd_Click(sender, e)
                 txtproductid.Clear()
                 txtproduct.Clear()
                 txtdesc.Clear()

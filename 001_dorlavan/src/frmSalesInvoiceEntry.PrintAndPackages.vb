@@ -125,7 +125,7 @@ Partial Public Class frmSalesInvoiceEntry
     ''' Adds the chosen package as one priced line, saves the invoice, then inserts the package's
     ''' tests as zero-priced "Pending" lines.
     ''' </summary>
-    Private Sub txtaddpack_Click(sender As Object, e As EventArgs) Handles txtaddpack.Click
+    Private Sub btnaddpack_Click(sender As Object, e As EventArgs) Handles btnaddpack.Click
 
         Dim total As Decimal
         If con.State = ConnectionState.Closed Then
@@ -212,7 +212,7 @@ Partial Public Class frmSalesInvoiceEntry
         GroupBox5.Visible = True
     End Sub
 
-    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles btnpackclose.Click
+    Private Sub btnpackclose_Click(sender As Object, e As EventArgs) Handles btnpackclose.Click
         GroupBox5.Visible = False
     End Sub
 
@@ -223,12 +223,12 @@ Partial Public Class frmSalesInvoiceEntry
 
     Private Sub txtproduct_Leave(sender As Object, e As EventArgs) Handles txtproduct.Leave
         ' Keeps the list open when focus moves into it, so an item can still be picked.
-        If ActiveControl Is lststudent OrElse lststudent.Contains(ActiveControl) Then Exit Sub
+        If ActiveControl Is lsttest OrElse lsttest.Contains(ActiveControl) Then Exit Sub
         GroupBox2.Visible = False
 
     End Sub
 
-    Private Sub lststudent_Leave(sender As Object, e As EventArgs) Handles lststudent.Leave
+    Private Sub lsttest_Leave(sender As Object, e As EventArgs) Handles lsttest.Leave
         GroupBox2.Visible = False
 
     End Sub

@@ -4,11 +4,11 @@ Partial Public Class frmSalesInvoiceEntry
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents btnnewold As System.Windows.Forms.Button
 
-    Private Sub lstproduct_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lstproduct.KeyDown
+    Private Sub lstclient_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lstclient.KeyDown
         Dim itemx As ListViewItem
         If e.KeyCode = Keys.Enter Then
-            If lstproduct.SelectedItems.Count <> 0 Then
-                itemx = lstproduct.SelectedItems(0)
+            If lstclient.SelectedItems.Count <> 0 Then
+                itemx = lstclient.SelectedItems(0)
                 ' Setting txtclientid fires TextChanged, which reloads the patient from tblclient.
                 ' The list values set after it then overwrite name, mobile, sex and age.
                 txtclientid.Text = itemx.Text
@@ -18,7 +18,7 @@ Partial Public Class frmSalesInvoiceEntry
                 cmbsex.Text = itemx.SubItems(3).Text
                 txtage.Text = itemx.SubItems(2).Text
                 itemx = Nothing
-                lstproduct.Visible = False
+                lstclient.Visible = False
                 btnnewold.BackColor = Color.Green
                 ' "Old" in green marks an existing patient picked from the list.
                 btnnewold.Text = "Old"
@@ -26,24 +26,24 @@ Partial Public Class frmSalesInvoiceEntry
         End If
     End Sub
 
-    Private Sub lstproduct_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstproduct.MouseDoubleClick
+    Private Sub lstclient_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstclient.MouseDoubleClick
         Dim itemx As ListViewItem
-        If lstproduct.SelectedItems.Count <> 0 Then
-            itemx = lstproduct.SelectedItems(0)
+        If lstclient.SelectedItems.Count <> 0 Then
+            itemx = lstclient.SelectedItems(0)
             txtclientid.Text = itemx.Text
             txtname.Text = itemx.SubItems(1).Text
             txtmobile.Text = itemx.SubItems(4).Text
             cmbsex.Text = itemx.SubItems(3).Text
             txtage.Text = itemx.SubItems(2).Text
             itemx = Nothing
-            lstproduct.Visible = False
+            lstclient.Visible = False
             btnnewold.BackColor = Color.Green
             btnnewold.Text = "Old"
         End If
     End Sub
 
-    Private Sub lstproduct_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstproduct.Leave
-        lstproduct.Visible = False
+    Private Sub lstclient_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstclient.Leave
+        lstclient.Visible = False
     End Sub
 
     Private Sub txtclientid_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtclientid.TextChanged

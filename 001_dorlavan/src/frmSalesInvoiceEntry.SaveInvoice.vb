@@ -6,7 +6,7 @@ Partial Public Class frmSalesInvoiceEntry
     Private Sub txtproduct_TextChanged(sender As Object, e As EventArgs) Handles txtproduct.TextChanged
 
         ' The list is rebuilt on every keystroke and holds at most 20 rows.
-        lststudent.Items.Clear()
+        lsttest.Items.Clear()
         Dim dtst As New DataTable
 
         Dim filt As String
@@ -22,14 +22,14 @@ Partial Public Class frmSalesInvoiceEntry
 
             daH.Fill(dtst)
             If dtst.Rows.Count > 0 Then
-                With lststudent
+                With lsttest
                     For i As Integer = 0 To dtst.Rows.Count - 1
                         ' The list layout is testid as the item text (SubItems(0)), the
                         ' upper-cased name at 1 and the price at 2. The hsn column is fetched but
                         ' not shown.
-                        lststudent.Items.Add(dtst.Rows(i).Item("testid"), 0)
-                        lststudent.Items(lststudent.Items.Count - 1).SubItems.Add(UCase(dtst.Rows(i).Item("productname")))
-                        lststudent.Items(lststudent.Items.Count - 1).SubItems.Add(UCase(dtst.Rows(i).Item("price")))
+                        lsttest.Items.Add(dtst.Rows(i).Item("testid"), 0)
+                        lsttest.Items(lsttest.Items.Count - 1).SubItems.Add(UCase(dtst.Rows(i).Item("productname")))
+                        lsttest.Items(lsttest.Items.Count - 1).SubItems.Add(UCase(dtst.Rows(i).Item("price")))
                     Next
                 End With
 
@@ -42,11 +42,11 @@ Partial Public Class frmSalesInvoiceEntry
 
             daH.Fill(dtst)
             If dtst.Rows.Count > 0 Then
-                With lststudent
+                With lsttest
                     For i As Integer = 0 To dtst.Rows.Count - 1
-                        lststudent.Items.Add(dtst.Rows(i).Item("testid"), 0)
-                        lststudent.Items(lststudent.Items.Count - 1).SubItems.Add(UCase(dtst.Rows(i).Item("productname")))
-                        lststudent.Items(lststudent.Items.Count - 1).SubItems.Add(UCase(dtst.Rows(i).Item("price")))
+                        lsttest.Items.Add(dtst.Rows(i).Item("testid"), 0)
+                        lsttest.Items(lsttest.Items.Count - 1).SubItems.Add(UCase(dtst.Rows(i).Item("productname")))
+                        lsttest.Items(lsttest.Items.Count - 1).SubItems.Add(UCase(dtst.Rows(i).Item("price")))
                     Next
                 End With
 
@@ -55,22 +55,22 @@ Partial Public Class frmSalesInvoiceEntry
     End Sub
 
 
-    Private Sub lststudent_KeyDown(sender As Object, e As KeyEventArgs) Handles lststudent.KeyDown
-        If e.KeyCode = Keys.Enter AndAlso lststudent.SelectedItems.Count > 0 Then
+    Private Sub lsttest_KeyDown(sender As Object, e As KeyEventArgs) Handles lsttest.KeyDown
+        If e.KeyCode = Keys.Enter AndAlso lsttest.SelectedItems.Count > 0 Then
             ' The id is set first, which fires txtproductid_TextChanged and fills type, unit and
             ' price. Setting the name afterwards re-runs the search with the upper-cased name.
-            txtproductid.Text = lststudent.SelectedItems.Item(0).SubItems(0).Text
-            txtproduct.Text = lststudent.FocusedItem.SubItems(1).Text
+            txtproductid.Text = lsttest.SelectedItems.Item(0).SubItems(0).Text
+            txtproduct.Text = lsttest.FocusedItem.SubItems(1).Text
             GroupBox2.Visible = False
-            Button1_Click(sender, e)
+            btnadd_Click(sender, e)
         End If
     End Sub
 
-    Private Sub lststudent_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles lststudent.MouseDoubleClick
-        txtproductid.Text = lststudent.SelectedItems.Item(0).SubItems(0).Text
-        txtproduct.Text = lststudent.FocusedItem.SubItems(1).Text
+    Private Sub lsttest_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles lsttest.MouseDoubleClick
+        txtproductid.Text = lsttest.SelectedItems.Item(0).SubItems(0).Text
+        txtproduct.Text = lsttest.FocusedItem.SubItems(1).Text
         GroupBox2.Visible = False
-        Button1_Click(sender, e)
+        btnadd_Click(sender, e)
     End Sub
 
     Private Sub txtdesc_Enter(sender As Object, e As EventArgs) Handles txtdesc.Enter
@@ -252,16 +252,16 @@ Partial Public Class frmSalesInvoiceEntry
     Private Sub txtname_KeyDown(sender As Object, e As KeyEventArgs) Handles txtname.KeyDown
         ' The Down key moves into the suggestions and selects the first one, but only when the
         ' list has items.
-        If e.KeyCode = Keys.Down And lstproduct.Items.Count > 0 Then
-            lstproduct.Focus()
-            lstproduct.Items(0).Selected = True
+        If e.KeyCode = Keys.Down And lstclient.Items.Count > 0 Then
+            lstclient.Focus()
+            lstclient.Items(0).Selected = True
         ElseIf e.KeyCode = Keys.Return Then
             txtfather.Focus()
         End If
     End Sub
 
     Private Sub txtname_TextChanged(sender As Object, e As EventArgs) Handles txtname.TextChanged
-        lstproduct.Items.Clear()
+        lstclient.Items.Clear()
         Dim dtst As New DataTable
         Dim filt As String
 
@@ -275,23 +275,23 @@ Partial Public Class frmSalesInvoiceEntry
             daH.SelectCommand.Parameters.AddWithValue("@filter", txtname.Text.Trim())
             daH.Fill(dtst)
             If dtst.Rows.Count > 0 Then
-                With lstproduct
+                With lstclient
                     For i As Integer = 0 To dtst.Rows.Count - 1
                         ' The client list layout is clientid as the item text, then name, age, sex
                         ' and mobile. The upid column is fetched but not shown.
-                        lstproduct.Items.Add(dtst.Rows(i).Item("clientid"), 0)
-                        lstproduct.Items(lstproduct.Items.Count - 1).SubItems.Add(UCase(dtst.Rows(i).Item("clientname")))
-                        lstproduct.Items(lstproduct.Items.Count - 1).SubItems.Add(dtst.Rows(i).Item("age"))
-                        lstproduct.Items(lstproduct.Items.Count - 1).SubItems.Add(UCase(dtst.Rows(i).Item("sex")))
-                        lstproduct.Items(lstproduct.Items.Count - 1).SubItems.Add(UCase(dtst.Rows(i).Item("mobile")))
+                        lstclient.Items.Add(dtst.Rows(i).Item("clientid"), 0)
+                        lstclient.Items(lstclient.Items.Count - 1).SubItems.Add(UCase(dtst.Rows(i).Item("clientname")))
+                        lstclient.Items(lstclient.Items.Count - 1).SubItems.Add(dtst.Rows(i).Item("age"))
+                        lstclient.Items(lstclient.Items.Count - 1).SubItems.Add(UCase(dtst.Rows(i).Item("sex")))
+                        lstclient.Items(lstclient.Items.Count - 1).SubItems.Add(UCase(dtst.Rows(i).Item("mobile")))
                     Next
                 End With
-                lstproduct.Visible = True
+                lstclient.Visible = True
             Else
                 ' No match means a new patient. The client and upid fields are cleared, mobile and
                 ' address are made editable, and the button is marked "New". A save then inserts a
                 ' tblclient row.
-                lstproduct.Visible = False
+                lstclient.Visible = False
                 txtclientid.Clear()
                 txtupid.Clear()
                 txtmobile.ReadOnly = False
@@ -307,18 +307,18 @@ Partial Public Class frmSalesInvoiceEntry
             daH.SelectCommand = New SqlCommand(str, con)
             daH.Fill(dtst)
             If dtst.Rows.Count > 0 Then
-                With lstproduct
+                With lstclient
                     For i As Integer = 0 To dtst.Rows.Count - 1
-                        lstproduct.Items.Add(dtst.Rows(i).Item("clientid"), 0)
-                        lstproduct.Items(lstproduct.Items.Count - 1).SubItems.Add(UCase(dtst.Rows(i).Item("clientname")))
-                        lstproduct.Items(lstproduct.Items.Count - 1).SubItems.Add(UCase(dtst.Rows(i).Item("age")))
-                        lstproduct.Items(lstproduct.Items.Count - 1).SubItems.Add(UCase(dtst.Rows(i).Item("sex")))
-                        lstproduct.Items(lstproduct.Items.Count - 1).SubItems.Add(UCase(dtst.Rows(i).Item("mobile")))
+                        lstclient.Items.Add(dtst.Rows(i).Item("clientid"), 0)
+                        lstclient.Items(lstclient.Items.Count - 1).SubItems.Add(UCase(dtst.Rows(i).Item("clientname")))
+                        lstclient.Items(lstclient.Items.Count - 1).SubItems.Add(UCase(dtst.Rows(i).Item("age")))
+                        lstclient.Items(lstclient.Items.Count - 1).SubItems.Add(UCase(dtst.Rows(i).Item("sex")))
+                        lstclient.Items(lstclient.Items.Count - 1).SubItems.Add(UCase(dtst.Rows(i).Item("mobile")))
                     Next
                 End With
-                lstproduct.Visible = True
+                lstclient.Visible = True
             Else
-                lstproduct.Visible = False
+                lstclient.Visible = False
                 txtclientid.Clear()
                 txtupid.Clear()
                 txtmobile.ReadOnly = False

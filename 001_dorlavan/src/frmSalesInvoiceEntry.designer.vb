@@ -37,7 +37,7 @@ Partial Class frmSalesInvoiceEntry
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Button4 = New System.Windows.Forms.Button()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
-        Me.txtaddpack = New System.Windows.Forms.Button()
+        Me.btnaddpack = New System.Windows.Forms.Button()
         Me.cmbpackage = New System.Windows.Forms.ComboBox()
         Me.GroupBox5 = New System.Windows.Forms.GroupBox()
         Me.LinkLabel5 = New System.Windows.Forms.LinkLabel()
@@ -166,7 +166,7 @@ Partial Class frmSalesInvoiceEntry
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.cmbstatus = New System.Windows.Forms.ComboBox()
         Me.txtdue = New System.Windows.Forms.TextBox()
-        Me.lstproduct = New System.Windows.Forms.ListView()
+        Me.lstclient = New System.Windows.Forms.ListView()
         Me.id = New System.Windows.Forms.ColumnHeader()
         Me.did1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.productname1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -174,7 +174,7 @@ Partial Class frmSalesInvoiceEntry
         Me.price1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.reporting1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.unit1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.lststudent = New System.Windows.Forms.ListView()
+        Me.lsttest = New System.Windows.Forms.ListView()
         Me.txtupdatedon = New System.Windows.Forms.DateTimePicker()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.btnnewold = New System.Windows.Forms.Button()
@@ -868,13 +868,13 @@ Partial Class frmSalesInvoiceEntry
         Me.cmbpackage.Size = New System.Drawing.Size(120, 24)
         Me.GroupBox5.Controls.Add(Me.cmbpackage)
         '
-        'txtaddpack
+        'btnaddpack
         '
-        Me.txtaddpack.Name = "txtaddpack"
-        Me.txtaddpack.Location = New System.Drawing.Point(230, 20)
-        Me.txtaddpack.Size = New System.Drawing.Size(100, 26)
-        Me.txtaddpack.Text = "Add"
-        Me.GroupBox5.Controls.Add(Me.txtaddpack)
+        Me.btnaddpack.Name = "btnaddpack"
+        Me.btnaddpack.Location = New System.Drawing.Point(230, 20)
+        Me.btnaddpack.Size = New System.Drawing.Size(100, 26)
+        Me.btnaddpack.Text = "Add"
+        Me.GroupBox5.Controls.Add(Me.btnaddpack)
         '
         'btnpackclose
         '
@@ -1131,37 +1131,37 @@ Partial Class frmSalesInvoiceEntry
         Me.unit1.Name = "unit1"
         Me.unit1.HeaderText = "Unit"
         '
-        'lstproduct
+        'lstclient
         '
-        Me.lstproduct.Name = "lstproduct"
-        Me.lstproduct.Location = New System.Drawing.Point(110, 110)
-        Me.lstproduct.Size = New System.Drawing.Size(420, 160)
-        Me.lstproduct.View = System.Windows.Forms.View.Details
-        Me.lstproduct.FullRowSelect = True
-        Me.lstproduct.Visible = False
-        Me.lstproduct.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.id})
+        Me.lstclient.Name = "lstclient"
+        Me.lstclient.Location = New System.Drawing.Point(110, 110)
+        Me.lstclient.Size = New System.Drawing.Size(420, 160)
+        Me.lstclient.View = System.Windows.Forms.View.Details
+        Me.lstclient.FullRowSelect = True
+        Me.lstclient.Visible = False
+        Me.lstclient.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.id})
         Me.id.Text = "Id"
         Me.id.Width = 0
-        Me.lstproduct.Columns.Add("Name", 150)
-        Me.lstproduct.Columns.Add("Age", 50)
-        Me.lstproduct.Columns.Add("Sex", 60)
-        Me.lstproduct.Columns.Add("Mobile", 150)
+        Me.lstclient.Columns.Add("Name", 150)
+        Me.lstclient.Columns.Add("Age", 50)
+        Me.lstclient.Columns.Add("Sex", 60)
+        Me.lstclient.Columns.Add("Mobile", 150)
         '
-        'lststudent
+        'lsttest
         '
-        Me.lststudent.Name = "lststudent"
-        Me.lststudent.Location = New System.Drawing.Point(10, 40)
-        Me.lststudent.Size = New System.Drawing.Size(440, 210)
-        Me.lststudent.View = System.Windows.Forms.View.Details
-        Me.lststudent.FullRowSelect = True
-        Me.lststudent.Visible = False
-        Me.lststudent.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.age, Me.sex})
-        Me.GroupBox2.Controls.Add(Me.lststudent)
+        Me.lsttest.Name = "lsttest"
+        Me.lsttest.Location = New System.Drawing.Point(10, 40)
+        Me.lsttest.Size = New System.Drawing.Size(440, 210)
+        Me.lsttest.View = System.Windows.Forms.View.Details
+        Me.lsttest.FullRowSelect = True
+        Me.lsttest.Visible = False
+        Me.lsttest.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.age, Me.sex})
+        Me.GroupBox2.Controls.Add(Me.lsttest)
         Me.age.Text = "Id"
         Me.age.Width = 0
         Me.sex.Text = "Name"
         Me.sex.Width = 200
-        Me.lststudent.Columns.Add("Price", 150)
+        Me.lsttest.Columns.Add("Price", 150)
         '
         'lstdoctor
         '
@@ -1194,7 +1194,7 @@ Partial Class frmSalesInvoiceEntry
         'frmSalesInvoiceEntry
         '
         Me.ClientSize = New System.Drawing.Size(1190, 800)
-        Me.Controls.Add(Me.lstproduct)
+        Me.Controls.Add(Me.lstclient)
         Me.Controls.Add(Me.lstdoctor)
         Me.Controls.Add(Me.lstagent)
         Me.Controls.Add(Me.GroupBox2)
@@ -1319,7 +1319,7 @@ Partial Class frmSalesInvoiceEntry
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Button4 As System.Windows.Forms.Button
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
-    Friend WithEvents txtaddpack As System.Windows.Forms.Button
+    Friend WithEvents btnaddpack As System.Windows.Forms.Button
     Friend WithEvents cmbpackage As System.Windows.Forms.ComboBox
     Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
     Friend WithEvents LinkLabel5 As System.Windows.Forms.LinkLabel

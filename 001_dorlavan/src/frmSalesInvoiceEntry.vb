@@ -28,7 +28,7 @@ Partial Public Class frmSalesInvoiceEntry
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents cmbstatus As System.Windows.Forms.ComboBox
     Friend WithEvents txtdue As System.Windows.Forms.TextBox
-    Friend WithEvents lstproduct As System.Windows.Forms.ListView
+    Friend WithEvents lstclient As System.Windows.Forms.ListView
     Friend WithEvents id As System.Windows.Forms.ColumnHeader
     Friend WithEvents did1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents productname1 As System.Windows.Forms.DataGridViewTextBoxColumn
@@ -90,7 +90,7 @@ Partial Public Class frmSalesInvoiceEntry
     End Sub
 
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnadd.Click
+    Private Sub btnadd_Click(sender As Object, e As EventArgs) Handles btnadd.Click
         Try
 
 
@@ -212,7 +212,7 @@ Partial Public Class frmSalesInvoiceEntry
         txtbalance.Text = Val(txtgtotal.Text) - Val(txtpaidamount_main.Text)
     End Sub
 
-    Private Sub TextBox9_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtmobile.KeyPress
+    Private Sub txtmobile_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtmobile.KeyPress
         ' Allows digits, backspace, and one '.' or ',' only while the text has neither.
         ' And binds tighter than Or, so the separator rule applies only to those two characters.
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = Keys.Back Or ((e.KeyChar = ".") Or (e.KeyChar = ",")) And (sender.Text.IndexOf(".") = -1 And sender.Text.IndexOf(",") = -1))
@@ -233,17 +233,17 @@ Partial Public Class frmSalesInvoiceEntry
 
     End Sub
 
-    Private Sub txtpayment_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtpaidamount_main.KeyPress
+    Private Sub txtpaidamount_main_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtpaidamount_main.KeyPress
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or Asc(e.KeyChar) = Keys.Back Or ((e.KeyChar = ".") Or (e.KeyChar = ",")) And (sender.Text.IndexOf(".") = -1 And sender.Text.IndexOf(",") = -1))
 
     End Sub
     Private Sub txtname_Leave(sender As Object, e As EventArgs) Handles txtname.Leave
         ' The list stays open while it has focus, so a click on an item is not lost when the name
         ' box loses focus.
-        If ActiveControl Is lstproduct OrElse lstproduct.Contains(ActiveControl) Then
+        If ActiveControl Is lstclient OrElse lstclient.Contains(ActiveControl) Then
 
         Else
-            lstproduct.Visible = False
+            lstclient.Visible = False
         End If
     End Sub
     Private Sub PP_Clearall()
@@ -299,7 +299,7 @@ Partial Public Class frmSalesInvoiceEntry
 
         txtdocid.Clear()
         txtdoctor.Clear()
-        lstproduct.Visible = False
+        lstclient.Visible = False
         lstdoctor.Visible = False
         lstagent.Visible = False
     End Sub

@@ -46,7 +46,7 @@ Public Class BillingTests
         Raise(f.txtproduct, "OnEnter", EventArgs.Empty)
         f.txtproduct.Text = ""
         f.txtproduct.Text = name
-        Return Ui.Run(Sub() Pick(f.lststudent))
+        Return Ui.Run(Sub() Pick(f.lsttest))
     End Function
 
     ' A new patient's invoice with CBC and LFT, the doctor picked from the list.
@@ -276,7 +276,7 @@ Public Class BillingTests
         f.txtagent.Text = "city c"
         Assert.Equal("", f.txtagid.Text)
         ' Enter with nothing picked in the test list, and Ctrl+R with no test billed, do nothing
-        Raise(f.lststudent, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        Raise(f.lsttest, "OnKeyDown", New KeyEventArgs(Keys.Enter))
         Raise(f, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.R))
         Assert.Equal(0, f.dgv.Rows.Count)
     End Sub

@@ -110,12 +110,12 @@ Public Class MasterFormsTests
         Dim f = Receipt()
         f.txtname.Focus()
         f.txtname.Text = "ravi"
-        Assert.Equal(1, f.lstproduct.Items.Count)
+        Assert.Equal(1, f.lstclient.Items.Count)
         ' the focus moving into the list, as a mouse press does, leaves it open
-        Ui.Run(Sub() f.lstproduct.Focus())
-        Assert.True(f.lstproduct.Visible)
-        f.lstproduct.Items(0).Selected = True
-        Raise(f.lstproduct, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        Ui.Run(Sub() f.lstclient.Focus())
+        Assert.True(f.lstclient.Visible)
+        f.lstclient.Items(0).Selected = True
+        Raise(f.lstclient, "OnKeyDown", New KeyEventArgs(Keys.Enter))
         Assert.Equal(client.ToString(), f.txtclientid.Text)
         Assert.Equal("RAVI KUMAR", f.txtname.Text)
         f.btngetamt.PerformClick()
@@ -135,8 +135,8 @@ Public Class MasterFormsTests
         Assert.Equal(-1, f.cmbmode.SelectedIndex)
         f.txtname.Focus()
         f.txtname.Text = "ravi"
-        Ui.Run(Sub() ItemArea(f.lstproduct).Focus())
-        Assert.True(f.lstproduct.Visible)
+        Ui.Run(Sub() ItemArea(f.lstclient).Focus())
+        Assert.True(f.lstclient.Visible)
     End Sub
 
     <Fact>
@@ -155,9 +155,9 @@ Public Class MasterFormsTests
         Sql("insert into tblclient (clientname,mobile) values ('Ravi Shankar','98111')")
         f.txtname.Focus()
         f.txtname.Text = "ravi"
-        Ui.Run(Sub() f.lstproduct.Focus())
-        f.lstproduct.Items(0).Selected = True
-        Raise(f.lstproduct, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        Ui.Run(Sub() f.lstclient.Focus())
+        f.lstclient.Items(0).Selected = True
+        Raise(f.lstclient, "OnKeyDown", New KeyEventArgs(Keys.Enter))
         Assert.Equal(client.ToString(), f.txtclientid.Text)
         f.txtname.Focus()
         f.txtname.Text = "ravi s"

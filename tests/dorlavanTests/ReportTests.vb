@@ -43,7 +43,7 @@ Public Class ReportTests
         f.dtp1.Value = from
         f.dtp2.Value = upto
         f.CheckBox1.Checked = agent IsNot Nothing
-        If agent IsNot Nothing Then f.cmbdoctor.SelectedValue = agent
+        If agent IsNot Nothing Then f.cmbagent.SelectedValue = agent
         Return Ui.Run(Sub() f.Button1.PerformClick())
     End Function
 
@@ -70,7 +70,7 @@ Public Class ReportTests
         CloseAll()
         Report(New Date(2026, 11, 1), New Date(2026, 12, 31))
         Forms.agentrefreport.CheckBox1.Checked = True
-        Forms.agentrefreport.cmbdoctor.SelectedIndex = -1
+        Forms.agentrefreport.cmbagent.SelectedIndex = -1
         Assert.Equal({"No Data Found."}, Ui.Run(Sub() Forms.agentrefreport.Button1.PerformClick()))
     End Sub
 
