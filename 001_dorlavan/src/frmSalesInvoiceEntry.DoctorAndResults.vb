@@ -1,6 +1,4 @@
 Imports System.Data.SqlClient
-Imports ThoughtWorks.QRCode.Codec
-Imports ThoughtWorks.QRCode.Codec.Data
 Imports System.Drawing.Imaging
 
 Partial Public Class frmSalesInvoiceEntry
