@@ -85,17 +85,17 @@ Public Class Form1
         If System.IO.Directory.GetFiles(My.Settings.instance & "\", "*.pdf").Count = 0 Then
             Exit Sub
         End If
-        Main()
+        UploadFiles()
     End Sub
-    Sub Main()
+    Sub UploadFiles()
         Try
             Timer1.Enabled = False
             Dim sessionOptions As New SessionOptions
             With sessionOptions
                 .Protocol = Protocol.Ftp
                 .HostName = My.Settings.server
-                .UserName = txtftpid.Text()
-                .Password = txtftppassword.Text()
+                .UserName = txtftpid.Text
+                .Password = txtftppassword.Text
             End With
 
             Using session As New Session
@@ -127,7 +127,7 @@ Public Class Form1
 
         Catch ex As Exception
             Timer1.Enabled = True
-            txtnos.AppendText("Error.." & New String(Err.Description.ToCharArray()))
+            txtnos.AppendText("Error.." & Err.Description)
         End Try
     End Sub
 

@@ -104,7 +104,7 @@ Public Class Form1Tests
             pdfupload.My.MySettings.Default.server = "127.0.0.1:" & port
             f.txtftpid.Text = "lab"
             f.txtftppassword.Text = password
-            f.Main()
+            f.UploadFiles()
         Finally
             server.Kill()
         End Try
