@@ -13,18 +13,18 @@ Public Class Form1
         ' Change buttons can later overwrite it with CopyFile; each image is copied into a Bitmap
         ' of its own, as an image read from a stream needs that stream while it lives. A missing
         ' image here throws before the date and permission steps run.
-        Dim fs1 As New FileStream(appPath & "\img\left.jpg", FileMode.Open, FileAccess.Read)
-        pbleft.Image = New Bitmap(Image.FromStream(fs1))
-        fs1.Close()
-        Dim fs As New FileStream(appPath & "\img\right.jpg", FileMode.Open, FileAccess.Read)
-        pbright.Image = New Bitmap(Image.FromStream(fs))
-        fs.Close()
-        Dim fs2 As New FileStream(appPath & "\img\header.jpg", FileMode.Open, FileAccess.Read)
-        pbheader.Image = New Bitmap(Image.FromStream(fs2))
-        fs2.Close()
-        Dim fs3 As New FileStream(appPath & "\img\footer.jpg", FileMode.Open, FileAccess.Read)
-        pbfooter.Image = New Bitmap(Image.FromStream(fs3))
-        fs3.Close()
+        Dim fsleft As New FileStream(appPath & "\img\left.jpg", FileMode.Open, FileAccess.Read)
+        pbleft.Image = New Bitmap(Image.FromStream(fsleft))
+        fsleft.Close()
+        Dim fsright As New FileStream(appPath & "\img\right.jpg", FileMode.Open, FileAccess.Read)
+        pbright.Image = New Bitmap(Image.FromStream(fsright))
+        fsright.Close()
+        Dim fsheader As New FileStream(appPath & "\img\header.jpg", FileMode.Open, FileAccess.Read)
+        pbheader.Image = New Bitmap(Image.FromStream(fsheader))
+        fsheader.Close()
+        Dim fsfooter As New FileStream(appPath & "\img\footer.jpg", FileMode.Open, FileAccess.Read)
+        pbfooter.Image = New Bitmap(Image.FromStream(fsfooter))
+        fsfooter.Close()
         ' The default installer folder is the user's Downloads folder. Button5 and Button7 replace
         ' it.
         txtdatapath.Text = Environment.GetFolderPath(Environment.SpecialFolder.UserProfile) + "\Downloads"
@@ -90,8 +90,7 @@ Public Class Form1
         Dim t As New Threading.Thread(AddressOf loader.ShowDialog)
         Try
             t.Start()
-            ' FileName is replaced below, so cmd.exe is never run.
-            Dim ps As New ProcessStartInfo("cmd.exe")
+            Dim ps As New ProcessStartInfo()
             ' These installer names must match the files that Button7 downloads.
             If Environment.Is64BitOperatingSystem = True Then
                 ps.FileName = txtdatapath.Text + "\SQLEXPR_x64_ENU.exe"
@@ -102,7 +101,7 @@ Public Class Form1
             ' Quotes are stripped from the instance name so it cannot end the quoted argument
             ' early. The combo box offers MSSQLSERVER and SQLEXPRESS, and the typed text is used
             ' as given. The sa password is the site's own, set in the sapassword setting.
-            ps.Arguments = ("/Q /ACTION=INSTALL /FEATURES=SQLEngine /INSTANCENAME=""" + txtserver.Text.Replace("""", "") + """ /SQLSVCACCOUNT=""NT AUTHORITY\SYSTEM"" /SQLSYSADMINACCOUNTS=""BUILTIN\ADMINISTRATORS"" /SECURITYMODE=SQL /SAPWD=""" + My.Settings.sapassword + """ /IACCEPTSQLSERVERLICENSETERMS=""True""")
+            ps.Arguments = "/Q /ACTION=INSTALL /FEATURES=SQLEngine /INSTANCENAME=""" + txtserver.Text.Replace("""", "") + """ /SQLSVCACCOUNT=""NT AUTHORITY\SYSTEM"" /SQLSYSADMINACCOUNTS=""BUILTIN\ADMINISTRATORS"" /SECURITYMODE=SQL /SAPWD=""" + My.Settings.sapassword + """ /IACCEPTSQLSERVERLICENSETERMS=""True"""
             ' CreateNoWindow only takes effect when UseShellExecute is False.
             ps.UseShellExecute = False
             ps.CreateNoWindow = True
@@ -127,12 +126,12 @@ Public Class Form1
         Try
 
             t.Start()
-            Dim ps As New ProcessStartInfo("cmd.exe")
+            Dim ps As New ProcessStartInfo()
 
             ps.FileName = "msiexec.exe"
             ' The folder is quoted so paths with spaces reach msiexec as one argument. /qb runs
             ' with basic UI only.
-            ps.Arguments = ("/i """ + txtdatapath.Text.Replace("""", "") + "\CRRuntime_32bit_13_0_20.msi"" /qb")
+            ps.Arguments = "/i """ + txtdatapath.Text.Replace("""", "") + "\CRRuntime_32bit_13_0_20.msi"" /qb"
             ps.UseShellExecute = False
             ps.CreateNoWindow = True
             ps.WindowStyle = ProcessWindowStyle.Hidden
@@ -166,14 +165,14 @@ Public Class Form1
         Dim t As New Threading.Thread(AddressOf loader.ShowDialog)
         Try
             Dim downloaded As Boolean = False
-            Dim files As String
+            Dim filename As String
             Dim url As String
             If Environment.Is64BitOperatingSystem Then
                 url = "https://download.microsoft.com/download/0/4/B/04BE03CD-EAF3-4797-9D8D-2E08E316C998/SQLEXPR_x64_ENU.exe"
-                files = "SQLEXPR_x64_ENU.exe"
+                filename = "SQLEXPR_x64_ENU.exe"
             Else
                 url = "https://download.microsoft.com/download/0/4/B/04BE03CD-EAF3-4797-9D8D-2E08E316C998/SQLEXPR_x86_ENU.exe"
-                files = "SQLEXPR_x86_ENU.exe"
+                filename = "SQLEXPR_x86_ENU.exe"
             End If
 
             With FolderBrowserDialog1
@@ -184,7 +183,7 @@ Public Class Form1
                     t.Start()
                     ' This overload does not overwrite, so an existing file of the same name
                     ' throws and ends in "Err".
-                    My.Computer.Network.DownloadFile(url, System.IO.Path.Combine(.SelectedPath, files))
+                    My.Computer.Network.DownloadFile(url, System.IO.Path.Combine(.SelectedPath, filename))
                     ' If the folder dialog is cancelled, no completion message is shown.
                     downloaded = True
                 End If

@@ -2,14 +2,12 @@ Imports System.Data.SqlClient
 Public Class dbrepair
 
     Private Sub btnDebug_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDebug.Click
-        Dim con As New SqlConnection("Data Source='" & txtserver.Text & "';Initial Catalog=master;Integrated Security=True;Pooling=False")
         Dim cmd As SqlCommand = Nothing
         Try
             ' Connects to master so this session does not occupy the database being switched to
             ' single-user mode.
             Dim myConnection As SqlConnection = New SqlConnection("Data Source='" & txtserver.Text & "';Initial Catalog=master;Integrated Security=True;Pooling=False")
-            Dim SQLstr As String = "" & cmbquery.Text & ""
-            cmd = New SqlCommand(SQLstr, myConnection)
+            cmd = New SqlCommand(cmbquery.Text, myConnection)
             cmd.Connection.Open()
             ' One statement runs per click; CHECKDB repair needs single-user mode set beforehand.
             cmd.ExecuteNonQuery()
