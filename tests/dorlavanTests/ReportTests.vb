@@ -7,6 +7,7 @@ Public Class ReportTests
     Private ReadOnly cbcLine As Object
     Private ReadOnly invoice As Object
     Private ReadOnly apollo As Object
+    Private ReadOnly packaged As Object
 
     Public Sub New()
         For Each t In {"tblfirm", "tbluser", "tbldoctor", "tblagent", "tblclient", "tblSalesInvoiceHeader", "tblSalesInvoiceDetails", "tblreportheader", "tblreportdetails"}
@@ -21,7 +22,7 @@ Public Class ReportTests
         Dim add = Function(no As String, day As Date, agent As Object, total As Integer) Sql("insert into tblSalesInvoiceHeader (invno,clientid,edate,subtotal,total,userid,hosgroup,refby) values (@n,@c,@d,@t,@t,@u,@a,@r) select scope_identity()",
                                                                                              "@n", no, "@c", client, "@d", day, "@t", total, "@u", user, "@a", agent, "@r", doctor)
         invoice = add("1", New Date(2026, 12, 1, 9, 30, 0), walkin, 2000)
-        add("2", New Date(2026, 12, 10, 18, 0, 0), apollo, 500)
+        packaged = add("2", New Date(2026, 12, 10, 18, 0, 0), apollo, 500)
         add("3", New Date(2026, 11, 30, 12, 0, 0), walkin, 700)
         cbcLine = Sql("insert into tblSalesInvoiceDetails (headerid,productname,price,amount) values (@h,'CBC',1200,1200) select scope_identity()", "@h", invoice)
         Sql("insert into tblSalesInvoiceDetails (headerid,productname,price,amount) values (@h,'LFT',800,800)", "@h", invoice)
@@ -87,11 +88,16 @@ Public Class ReportTests
         End Try
     End Sub
 
+    ' Another invoice holds a package line, stored as Billing stores it, with no test category
+    ' (description ''): each invoice prints its own lines.
     <Fact>
     Public Sub InvoicePrintShowsItsTestsAndTotals()
+        Sql("insert into tblSalesInvoiceDetails (headerid,productid,productname,description,price,amount) values (@h,0,'HEALTH CHECK',@d,500,500)", "@h", packaged, "@d", "")
         StartProgram()
-        Forms.Print.PP_filldetails_Invoice(invoice.ToString())
+        Forms.Print.PP_filldetails_Invoice(packaged.ToString())
         Ui.Run(Sub() Forms.Print.Show())
+        Assert.Equal({"HEALTH CHECK"}, Shown().Rows.Rows.Cast(Of DataRow).Select(Function(r) r("productname").ToString()).ToArray())
+        Forms.Print.PP_filldetails_Invoice(invoice.ToString())
         Dim rows = Shown().Rows.Rows.Cast(Of DataRow).ToList()
         Assert.Equal({"CBC", "LFT"}, rows.Select(Function(r) r("productname").ToString()).ToArray())
         Assert.Equal(("Ravi Kumar", "1", 2000D, "Dr. Rao", "City Lab"), (rows(0)("clientname").ToString(), rows(0)("invno1").ToString(), CDec(rows(0)("total")), rows(0)("docname").ToString(), rows(0)("User_Name").ToString()))
